@@ -1,0 +1,774 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmAmaCruise
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents lblMsType As System.Windows.Forms.Label
+    Friend WithEvents lblITVar As System.Windows.Forms.Label
+    Friend WithEvents txtTtlPrice As System.Windows.Forms.TextBox
+    Friend WithEvents lblTtlPrice As System.Windows.Forms.Label
+    Friend WithEvents lblFamt As System.Windows.Forms.Label
+    Friend WithEvents lblFC As System.Windows.Forms.Label
+    Friend WithEvents lblFD As System.Windows.Forms.Label
+    Friend WithEvents txtFA As System.Windows.Forms.TextBox
+    Friend WithEvents txtFC As System.Windows.Forms.TextBox
+    Friend WithEvents lblCCtype As System.Windows.Forms.Label
+    Friend WithEvents lblCCNum As System.Windows.Forms.Label
+    Friend WithEvents lblCCExp As System.Windows.Forms.Label
+    Friend WithEvents txtCCType As System.Windows.Forms.TextBox
+    Friend WithEvents txtCCNum As System.Windows.Forms.TextBox
+    Friend WithEvents txtCCExp As System.Windows.Forms.TextBox
+    Friend WithEvents lblPayDt As System.Windows.Forms.Label
+    Friend WithEvents btnOK As System.Windows.Forms.Button
+    Friend WithEvents dtpFD As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpPayDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnBack As System.Windows.Forms.Button
+    Friend WithEvents lblInvType As System.Windows.Forms.Label
+    Friend WithEvents lblPayMethod As System.Windows.Forms.Label
+    Friend WithEvents cboPayMethod As System.Windows.Forms.ComboBox
+    Friend WithEvents cboCruiseLine As System.Windows.Forms.ComboBox
+    Friend WithEvents txtConf As System.Windows.Forms.TextBox
+    Friend WithEvents txtSegCity As System.Windows.Forms.TextBox
+    Friend WithEvents txtNumPax As System.Windows.Forms.TextBox
+    Friend WithEvents dtpRet As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpDep As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblCfm As System.Windows.Forms.Label
+    Friend WithEvents lblEmbark As System.Windows.Forms.Label
+    Friend WithEvents lblLine As System.Windows.Forms.Label
+    Friend WithEvents lblNumPax As System.Windows.Forms.Label
+    Friend WithEvents lblRet As System.Windows.Forms.Label
+    Friend WithEvents lblDep As System.Windows.Forms.Label
+    Friend WithEvents DataSet1 As Global.LorneZo.DataSet1
+    Friend WithEvents CVendorBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents cboGroup As System.Windows.Forms.ComboBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents lblErr As System.Windows.Forms.Label
+    Friend WithEvents lblTaxes As System.Windows.Forms.Label
+    Friend WithEvents lblPrice As System.Windows.Forms.Label
+    Friend WithEvents txtDisc As System.Windows.Forms.TextBox
+    Friend WithEvents txtTaxes As System.Windows.Forms.TextBox
+    Friend WithEvents txtFare As System.Windows.Forms.TextBox
+    Friend WithEvents lblDiscount As System.Windows.Forms.Label
+    Friend WithEvents lblPreCruise As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtPre As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPost As System.Windows.Forms.TextBox
+    Friend WithEvents lblOpt As System.Windows.Forms.Label
+    Friend WithEvents txtComm As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblSegment As System.Windows.Forms.Label
+    Friend WithEvents txtCruSeg As System.Windows.Forms.TextBox
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAmaCruise))
+        Me.txtTtlPrice = New System.Windows.Forms.TextBox
+        Me.lblTtlPrice = New System.Windows.Forms.Label
+        Me.dtpFD = New System.Windows.Forms.DateTimePicker
+        Me.txtFC = New System.Windows.Forms.TextBox
+        Me.lblFD = New System.Windows.Forms.Label
+        Me.lblFC = New System.Windows.Forms.Label
+        Me.lblFamt = New System.Windows.Forms.Label
+        Me.txtFA = New System.Windows.Forms.TextBox
+        Me.txtCCExp = New System.Windows.Forms.TextBox
+        Me.txtCCNum = New System.Windows.Forms.TextBox
+        Me.lblCCExp = New System.Windows.Forms.Label
+        Me.lblCCNum = New System.Windows.Forms.Label
+        Me.lblCCtype = New System.Windows.Forms.Label
+        Me.txtCCType = New System.Windows.Forms.TextBox
+        Me.lblPayDt = New System.Windows.Forms.Label
+        Me.dtpPayDate = New System.Windows.Forms.DateTimePicker
+        Me.btnOK = New System.Windows.Forms.Button
+        Me.btnBack = New System.Windows.Forms.Button
+        Me.lblInvType = New System.Windows.Forms.Label
+        Me.lblITVar = New System.Windows.Forms.Label
+        Me.lblMsType = New System.Windows.Forms.Label
+        Me.cboPayMethod = New System.Windows.Forms.ComboBox
+        Me.lblPayMethod = New System.Windows.Forms.Label
+        Me.cboCruiseLine = New System.Windows.Forms.ComboBox
+        Me.CVendorBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSet1 = New Global.LorneZo.DataSet1
+        Me.txtConf = New System.Windows.Forms.TextBox
+        Me.txtSegCity = New System.Windows.Forms.TextBox
+        Me.txtNumPax = New System.Windows.Forms.TextBox
+        Me.dtpRet = New System.Windows.Forms.DateTimePicker
+        Me.dtpDep = New System.Windows.Forms.DateTimePicker
+        Me.lblCfm = New System.Windows.Forms.Label
+        Me.lblEmbark = New System.Windows.Forms.Label
+        Me.lblLine = New System.Windows.Forms.Label
+        Me.lblNumPax = New System.Windows.Forms.Label
+        Me.lblRet = New System.Windows.Forms.Label
+        Me.lblDep = New System.Windows.Forms.Label
+        Me.cboGroup = New System.Windows.Forms.ComboBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.lblErr = New System.Windows.Forms.Label
+        Me.lblTaxes = New System.Windows.Forms.Label
+        Me.lblPrice = New System.Windows.Forms.Label
+        Me.txtDisc = New System.Windows.Forms.TextBox
+        Me.txtTaxes = New System.Windows.Forms.TextBox
+        Me.txtFare = New System.Windows.Forms.TextBox
+        Me.lblDiscount = New System.Windows.Forms.Label
+        Me.lblPreCruise = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.txtPre = New System.Windows.Forms.TextBox
+        Me.TextBox2 = New System.Windows.Forms.TextBox
+        Me.txtPost = New System.Windows.Forms.TextBox
+        Me.lblOpt = New System.Windows.Forms.Label
+        Me.txtComm = New System.Windows.Forms.TextBox
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.lblSegment = New System.Windows.Forms.Label
+        Me.txtCruSeg = New System.Windows.Forms.TextBox
+        CType(Me.CVendorBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'txtTtlPrice
+        '
+        Me.txtTtlPrice.BackColor = System.Drawing.Color.LightYellow
+        Me.txtTtlPrice.Location = New System.Drawing.Point(96, 182)
+        Me.txtTtlPrice.Name = "txtTtlPrice"
+        Me.txtTtlPrice.Size = New System.Drawing.Size(72, 20)
+        Me.txtTtlPrice.TabIndex = 12
+        '
+        'lblTtlPrice
+        '
+        Me.lblTtlPrice.AutoSize = True
+        Me.lblTtlPrice.ForeColor = System.Drawing.Color.Red
+        Me.lblTtlPrice.Location = New System.Drawing.Point(6, 185)
+        Me.lblTtlPrice.Name = "lblTtlPrice"
+        Me.lblTtlPrice.Size = New System.Drawing.Size(86, 13)
+        Me.lblTtlPrice.TabIndex = 33
+        Me.lblTtlPrice.Tag = ""
+        Me.lblTtlPrice.Text = "Received Today"
+        Me.lblTtlPrice.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'dtpFD
+        '
+        Me.dtpFD.BackColor = System.Drawing.Color.LightYellow
+        Me.dtpFD.CalendarMonthBackground = System.Drawing.Color.LightYellow
+        Me.dtpFD.CustomFormat = "MM/dd/yy"
+        Me.dtpFD.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpFD.Location = New System.Drawing.Point(352, 276)
+        Me.dtpFD.Name = "dtpFD"
+        Me.dtpFD.Size = New System.Drawing.Size(77, 20)
+        Me.dtpFD.TabIndex = 22
+        '
+        'txtFC
+        '
+        Me.txtFC.BackColor = System.Drawing.Color.LightYellow
+        Me.txtFC.Location = New System.Drawing.Point(205, 278)
+        Me.txtFC.Name = "txtFC"
+        Me.txtFC.Size = New System.Drawing.Size(60, 20)
+        Me.txtFC.TabIndex = 21
+        '
+        'lblFD
+        '
+        Me.lblFD.AutoSize = True
+        Me.lblFD.ForeColor = System.Drawing.Color.Red
+        Me.lblFD.Location = New System.Drawing.Point(268, 281)
+        Me.lblFD.Name = "lblFD"
+        Me.lblFD.Size = New System.Drawing.Size(78, 13)
+        Me.lblFD.TabIndex = 41
+        Me.lblFD.Text = "Final Due Date"
+        Me.lblFD.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblFC
+        '
+        Me.lblFC.AutoSize = True
+        Me.lblFC.ForeColor = System.Drawing.Color.Red
+        Me.lblFC.Location = New System.Drawing.Point(142, 281)
+        Me.lblFC.Name = "lblFC"
+        Me.lblFC.Size = New System.Drawing.Size(61, 13)
+        Me.lblFC.TabIndex = 40
+        Me.lblFC.Text = "Final Comm"
+        Me.lblFC.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblFamt
+        '
+        Me.lblFamt.AutoSize = True
+        Me.lblFamt.ForeColor = System.Drawing.Color.Red
+        Me.lblFamt.Location = New System.Drawing.Point(2, 281)
+        Me.lblFamt.Name = "lblFamt"
+        Me.lblFamt.Size = New System.Drawing.Size(68, 13)
+        Me.lblFamt.TabIndex = 39
+        Me.lblFamt.Text = "Final Amount"
+        Me.lblFamt.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'txtFA
+        '
+        Me.txtFA.BackColor = System.Drawing.Color.LightYellow
+        Me.txtFA.Location = New System.Drawing.Point(76, 278)
+        Me.txtFA.Name = "txtFA"
+        Me.txtFA.Size = New System.Drawing.Size(60, 20)
+        Me.txtFA.TabIndex = 20
+        '
+        'txtCCExp
+        '
+        Me.txtCCExp.BackColor = System.Drawing.Color.LightYellow
+        Me.txtCCExp.Location = New System.Drawing.Point(298, 243)
+        Me.txtCCExp.Name = "txtCCExp"
+        Me.txtCCExp.Size = New System.Drawing.Size(40, 20)
+        Me.txtCCExp.TabIndex = 18
+        Me.txtCCExp.Tag = "fopboxes"
+        Me.txtCCExp.Visible = False
+        '
+        'txtCCNum
+        '
+        Me.txtCCNum.BackColor = System.Drawing.Color.LightYellow
+        Me.txtCCNum.Location = New System.Drawing.Point(187, 242)
+        Me.txtCCNum.Name = "txtCCNum"
+        Me.txtCCNum.Size = New System.Drawing.Size(105, 20)
+        Me.txtCCNum.TabIndex = 17
+        Me.txtCCNum.Tag = "fopboxes"
+        Me.txtCCNum.Visible = False
+        '
+        'lblCCExp
+        '
+        Me.lblCCExp.AutoSize = True
+        Me.lblCCExp.ForeColor = System.Drawing.Color.Red
+        Me.lblCCExp.Location = New System.Drawing.Point(298, 222)
+        Me.lblCCExp.Name = "lblCCExp"
+        Me.lblCCExp.Size = New System.Drawing.Size(51, 13)
+        Me.lblCCExp.TabIndex = 42
+        Me.lblCCExp.Tag = "fopboxes"
+        Me.lblCCExp.Text = "Exp Date"
+        Me.lblCCExp.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblCCExp.Visible = False
+        '
+        'lblCCNum
+        '
+        Me.lblCCNum.AutoSize = True
+        Me.lblCCNum.ForeColor = System.Drawing.Color.Red
+        Me.lblCCNum.Location = New System.Drawing.Point(187, 223)
+        Me.lblCCNum.Name = "lblCCNum"
+        Me.lblCCNum.Size = New System.Drawing.Size(61, 13)
+        Me.lblCCNum.TabIndex = 41
+        Me.lblCCNum.Tag = "fopboxes"
+        Me.lblCCNum.Text = "CC Number"
+        Me.lblCCNum.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblCCNum.Visible = False
+        '
+        'lblCCtype
+        '
+        Me.lblCCtype.AutoSize = True
+        Me.lblCCtype.ForeColor = System.Drawing.Color.Red
+        Me.lblCCtype.Location = New System.Drawing.Point(142, 222)
+        Me.lblCCtype.Name = "lblCCtype"
+        Me.lblCCtype.Size = New System.Drawing.Size(48, 13)
+        Me.lblCCtype.TabIndex = 40
+        Me.lblCCtype.Tag = "fopboxes"
+        Me.lblCCtype.Text = "CC Type"
+        Me.lblCCtype.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblCCtype.Visible = False
+        '
+        'txtCCType
+        '
+        Me.txtCCType.BackColor = System.Drawing.Color.LightYellow
+        Me.txtCCType.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtCCType.Location = New System.Drawing.Point(142, 242)
+        Me.txtCCType.Name = "txtCCType"
+        Me.txtCCType.Size = New System.Drawing.Size(39, 20)
+        Me.txtCCType.TabIndex = 16
+        Me.txtCCType.Tag = "fopboxes"
+        Me.txtCCType.Visible = False
+        '
+        'lblPayDt
+        '
+        Me.lblPayDt.AutoSize = True
+        Me.lblPayDt.ForeColor = System.Drawing.Color.Red
+        Me.lblPayDt.Location = New System.Drawing.Point(352, 223)
+        Me.lblPayDt.Name = "lblPayDt"
+        Me.lblPayDt.Size = New System.Drawing.Size(69, 13)
+        Me.lblPayDt.TabIndex = 42
+        Me.lblPayDt.Text = "Ck Due Date"
+        Me.lblPayDt.Visible = False
+        '
+        'dtpPayDate
+        '
+        Me.dtpPayDate.BackColor = System.Drawing.Color.LightYellow
+        Me.dtpPayDate.CalendarMonthBackground = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.dtpPayDate.CustomFormat = "MM/dd/yy"
+        Me.dtpPayDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpPayDate.Location = New System.Drawing.Point(352, 242)
+        Me.dtpPayDate.Name = "dtpPayDate"
+        Me.dtpPayDate.Size = New System.Drawing.Size(77, 20)
+        Me.dtpPayDate.TabIndex = 19
+        Me.dtpPayDate.Visible = False
+        '
+        'btnOK
+        '
+        Me.btnOK.Location = New System.Drawing.Point(244, 351)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.Size = New System.Drawing.Size(75, 23)
+        Me.btnOK.TabIndex = 23
+        Me.btnOK.Text = "&Next"
+        '
+        'btnBack
+        '
+        Me.btnBack.CausesValidation = False
+        Me.btnBack.DialogResult = System.Windows.Forms.DialogResult.No
+        Me.btnBack.Location = New System.Drawing.Point(145, 351)
+        Me.btnBack.Name = "btnBack"
+        Me.btnBack.Size = New System.Drawing.Size(75, 23)
+        Me.btnBack.TabIndex = 24
+        Me.btnBack.Text = "&Previous"
+        '
+        'lblInvType
+        '
+        Me.lblInvType.Location = New System.Drawing.Point(12, 9)
+        Me.lblInvType.Name = "lblInvType"
+        Me.lblInvType.Size = New System.Drawing.Size(72, 13)
+        Me.lblInvType.TabIndex = 50
+        Me.lblInvType.Tag = ""
+        Me.lblInvType.Text = "Invoice Type"
+        '
+        'lblITVar
+        '
+        Me.lblITVar.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblITVar.Location = New System.Drawing.Point(202, 9)
+        Me.lblITVar.Name = "lblITVar"
+        Me.lblITVar.Size = New System.Drawing.Size(72, 13)
+        Me.lblITVar.TabIndex = 1
+        Me.lblITVar.Tag = ""
+        '
+        'lblMsType
+        '
+        Me.lblMsType.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMsType.Location = New System.Drawing.Point(90, 9)
+        Me.lblMsType.Name = "lblMsType"
+        Me.lblMsType.Size = New System.Drawing.Size(91, 13)
+        Me.lblMsType.TabIndex = 51
+        Me.lblMsType.Tag = ""
+        '
+        'cboPayMethod
+        '
+        Me.cboPayMethod.AutoCompleteCustomSource.AddRange(New String() {"Cash", "Check", "CC Direct to Vendor", "CC Merchant"})
+        Me.cboPayMethod.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.SuggestAppend
+        Me.cboPayMethod.BackColor = System.Drawing.Color.LightYellow
+        Me.cboPayMethod.FormattingEnabled = True
+        Me.cboPayMethod.Items.AddRange(New Object() {"Cash", "Check", "CC Direct to Vendor", "CC Merchant"})
+        Me.cboPayMethod.Location = New System.Drawing.Point(11, 242)
+        Me.cboPayMethod.MaxDropDownItems = 6
+        Me.cboPayMethod.Name = "cboPayMethod"
+        Me.cboPayMethod.Size = New System.Drawing.Size(125, 21)
+        Me.cboPayMethod.TabIndex = 15
+        '
+        'lblPayMethod
+        '
+        Me.lblPayMethod.AutoSize = True
+        Me.lblPayMethod.ForeColor = System.Drawing.Color.Red
+        Me.lblPayMethod.Location = New System.Drawing.Point(8, 223)
+        Me.lblPayMethod.Name = "lblPayMethod"
+        Me.lblPayMethod.Size = New System.Drawing.Size(87, 13)
+        Me.lblPayMethod.TabIndex = 61
+        Me.lblPayMethod.Text = "Payment Method"
+        Me.lblPayMethod.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'cboCruiseLine
+        '
+        Me.cboCruiseLine.DataSource = Me.CVendorBindingSource
+        Me.cboCruiseLine.DisplayMember = "Line"
+        Me.cboCruiseLine.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboCruiseLine.FormattingEnabled = True
+        Me.cboCruiseLine.Location = New System.Drawing.Point(98, 64)
+        Me.cboCruiseLine.Name = "cboCruiseLine"
+        Me.cboCruiseLine.Size = New System.Drawing.Size(187, 21)
+        Me.cboCruiseLine.TabIndex = 4
+        Me.cboCruiseLine.ValueMember = "IID"
+        '
+        'CVendorBindingSource
+        '
+        Me.CVendorBindingSource.DataMember = "CVendor"
+        Me.CVendorBindingSource.DataSource = Me.DataSet1
+        Me.CVendorBindingSource.Sort = "Line"
+        '
+        'DataSet1
+        '
+        Me.DataSet1.DataSetName = "DataSet1"
+        Me.DataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'txtConf
+        '
+        Me.txtConf.BackColor = System.Drawing.Color.LightYellow
+        Me.txtConf.Location = New System.Drawing.Point(198, 91)
+        Me.txtConf.MaxLength = 20
+        Me.txtConf.Name = "txtConf"
+        Me.txtConf.Size = New System.Drawing.Size(98, 20)
+        Me.txtConf.TabIndex = 6
+        '
+        'txtSegCity
+        '
+        Me.txtSegCity.BackColor = System.Drawing.Color.LightYellow
+        Me.txtSegCity.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
+        Me.txtSegCity.Location = New System.Drawing.Point(96, 91)
+        Me.txtSegCity.Name = "txtSegCity"
+        Me.txtSegCity.Size = New System.Drawing.Size(40, 20)
+        Me.txtSegCity.TabIndex = 5
+        '
+        'txtNumPax
+        '
+        Me.txtNumPax.BackColor = System.Drawing.Color.LightYellow
+        Me.txtNumPax.Location = New System.Drawing.Point(374, 40)
+        Me.txtNumPax.Name = "txtNumPax"
+        Me.txtNumPax.Size = New System.Drawing.Size(24, 20)
+        Me.txtNumPax.TabIndex = 3
+        '
+        'dtpRet
+        '
+        Me.dtpRet.BackColor = System.Drawing.Color.LightYellow
+        Me.dtpRet.CalendarMonthBackground = System.Drawing.Color.LightYellow
+        Me.dtpRet.CustomFormat = "MM/dd/yy"
+        Me.dtpRet.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpRet.Location = New System.Drawing.Point(245, 40)
+        Me.dtpRet.Name = "dtpRet"
+        Me.dtpRet.Size = New System.Drawing.Size(72, 20)
+        Me.dtpRet.TabIndex = 2
+        '
+        'dtpDep
+        '
+        Me.dtpDep.BackColor = System.Drawing.Color.LightYellow
+        Me.dtpDep.CalendarMonthBackground = System.Drawing.Color.LightYellow
+        Me.dtpDep.CustomFormat = "MM/dd/yy"
+        Me.dtpDep.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpDep.Location = New System.Drawing.Point(98, 40)
+        Me.dtpDep.Name = "dtpDep"
+        Me.dtpDep.Size = New System.Drawing.Size(72, 20)
+        Me.dtpDep.TabIndex = 1
+        '
+        'lblCfm
+        '
+        Me.lblCfm.AutoSize = True
+        Me.lblCfm.ForeColor = System.Drawing.Color.Red
+        Me.lblCfm.Location = New System.Drawing.Point(153, 95)
+        Me.lblCfm.Name = "lblCfm"
+        Me.lblCfm.Size = New System.Drawing.Size(39, 13)
+        Me.lblCfm.TabIndex = 78
+        Me.lblCfm.Tag = "v"
+        Me.lblCfm.Text = "Conf #"
+        Me.lblCfm.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblEmbark
+        '
+        Me.lblEmbark.AutoSize = True
+        Me.lblEmbark.ForeColor = System.Drawing.Color.Red
+        Me.lblEmbark.Location = New System.Drawing.Point(7, 95)
+        Me.lblEmbark.Name = "lblEmbark"
+        Me.lblEmbark.Size = New System.Drawing.Size(86, 13)
+        Me.lblEmbark.TabIndex = 76
+        Me.lblEmbark.Text = "Embarkation City"
+        Me.lblEmbark.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblLine
+        '
+        Me.lblLine.AutoSize = True
+        Me.lblLine.ForeColor = System.Drawing.Color.Red
+        Me.lblLine.Location = New System.Drawing.Point(34, 68)
+        Me.lblLine.Name = "lblLine"
+        Me.lblLine.Size = New System.Drawing.Size(59, 13)
+        Me.lblLine.TabIndex = 72
+        Me.lblLine.Text = "Cruise Line"
+        Me.lblLine.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblNumPax
+        '
+        Me.lblNumPax.AutoSize = True
+        Me.lblNumPax.ForeColor = System.Drawing.Color.Red
+        Me.lblNumPax.Location = New System.Drawing.Point(323, 44)
+        Me.lblNumPax.Name = "lblNumPax"
+        Me.lblNumPax.Size = New System.Drawing.Size(43, 13)
+        Me.lblNumPax.TabIndex = 69
+        Me.lblNumPax.Text = "# Psgrs"
+        Me.lblNumPax.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblRet
+        '
+        Me.lblRet.AutoSize = True
+        Me.lblRet.ForeColor = System.Drawing.Color.Red
+        Me.lblRet.Location = New System.Drawing.Point(176, 44)
+        Me.lblRet.Name = "lblRet"
+        Me.lblRet.Size = New System.Drawing.Size(65, 13)
+        Me.lblRet.TabIndex = 68
+        Me.lblRet.Text = "Return Date"
+        Me.lblRet.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblDep
+        '
+        Me.lblDep.AutoSize = True
+        Me.lblDep.ForeColor = System.Drawing.Color.Red
+        Me.lblDep.Location = New System.Drawing.Point(28, 44)
+        Me.lblDep.Name = "lblDep"
+        Me.lblDep.Size = New System.Drawing.Size(65, 13)
+        Me.lblDep.TabIndex = 66
+        Me.lblDep.Text = "Depart Date"
+        Me.lblDep.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'cboGroup
+        '
+        Me.cboGroup.FormattingEnabled = True
+        Me.cboGroup.Location = New System.Drawing.Point(333, 181)
+        Me.cboGroup.MaxLength = 20
+        Me.cboGroup.Name = "cboGroup"
+        Me.cboGroup.Size = New System.Drawing.Size(96, 21)
+        Me.cboGroup.TabIndex = 14
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(289, 185)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(36, 13)
+        Me.Label2.TabIndex = 82
+        Me.Label2.Tag = ""
+        Me.Label2.Text = "Group"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'lblErr
+        '
+        Me.lblErr.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblErr.ForeColor = System.Drawing.Color.Red
+        Me.lblErr.Location = New System.Drawing.Point(15, 320)
+        Me.lblErr.Name = "lblErr"
+        Me.lblErr.Size = New System.Drawing.Size(411, 17)
+        Me.lblErr.TabIndex = 84
+        '
+        'lblTaxes
+        '
+        Me.lblTaxes.AutoSize = True
+        Me.lblTaxes.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTaxes.Location = New System.Drawing.Point(172, 120)
+        Me.lblTaxes.Name = "lblTaxes"
+        Me.lblTaxes.Size = New System.Drawing.Size(120, 15)
+        Me.lblTaxes.TabIndex = 89
+        Me.lblTaxes.Text = "Misc Cruise Charges"
+        '
+        'lblPrice
+        '
+        Me.lblPrice.AutoSize = True
+        Me.lblPrice.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPrice.ForeColor = System.Drawing.Color.Red
+        Me.lblPrice.Location = New System.Drawing.Point(23, 120)
+        Me.lblPrice.Name = "lblPrice"
+        Me.lblPrice.Size = New System.Drawing.Size(70, 15)
+        Me.lblPrice.TabIndex = 88
+        Me.lblPrice.Text = "Cruise Fare"
+        '
+        'txtDisc
+        '
+        Me.txtDisc.Location = New System.Drawing.Point(96, 145)
+        Me.txtDisc.MaxLength = 10
+        Me.txtDisc.Name = "txtDisc"
+        Me.txtDisc.Size = New System.Drawing.Size(60, 20)
+        Me.txtDisc.TabIndex = 9
+        '
+        'txtTaxes
+        '
+        Me.txtTaxes.Location = New System.Drawing.Point(331, 115)
+        Me.txtTaxes.MaxLength = 10
+        Me.txtTaxes.Name = "txtTaxes"
+        Me.txtTaxes.Size = New System.Drawing.Size(47, 20)
+        Me.txtTaxes.TabIndex = 8
+        '
+        'txtFare
+        '
+        Me.txtFare.BackColor = System.Drawing.Color.LightYellow
+        Me.txtFare.Location = New System.Drawing.Point(96, 117)
+        Me.txtFare.MaxLength = 12
+        Me.txtFare.Name = "txtFare"
+        Me.txtFare.Size = New System.Drawing.Size(60, 20)
+        Me.txtFare.TabIndex = 7
+        '
+        'lblDiscount
+        '
+        Me.lblDiscount.AutoSize = True
+        Me.lblDiscount.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDiscount.Location = New System.Drawing.Point(5, 146)
+        Me.lblDiscount.Name = "lblDiscount"
+        Me.lblDiscount.Size = New System.Drawing.Size(84, 15)
+        Me.lblDiscount.TabIndex = 90
+        Me.lblDiscount.Text = "Less Discount"
+        '
+        'lblPreCruise
+        '
+        Me.lblPreCruise.AutoSize = True
+        Me.lblPreCruise.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPreCruise.Location = New System.Drawing.Point(161, 150)
+        Me.lblPreCruise.Name = "lblPreCruise"
+        Me.lblPreCruise.Size = New System.Drawing.Size(50, 15)
+        Me.lblPreCruise.TabIndex = 91
+        Me.lblPreCruise.Text = "Pre Pkg"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(270, 150)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(55, 15)
+        Me.Label3.TabIndex = 92
+        Me.Label3.Text = "Post Pkg"
+        '
+        'txtPre
+        '
+        Me.txtPre.Location = New System.Drawing.Point(217, 147)
+        Me.txtPre.MaxLength = 10
+        Me.txtPre.Name = "txtPre"
+        Me.txtPre.Size = New System.Drawing.Size(47, 20)
+        Me.txtPre.TabIndex = 10
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(610, 108)
+        Me.TextBox2.MaxLength = 10
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(59, 20)
+        Me.TextBox2.TabIndex = 94
+        '
+        'txtPost
+        '
+        Me.txtPost.Location = New System.Drawing.Point(331, 147)
+        Me.txtPost.MaxLength = 10
+        Me.txtPost.Name = "txtPost"
+        Me.txtPost.Size = New System.Drawing.Size(47, 20)
+        Me.txtPost.TabIndex = 11
+        '
+        'lblOpt
+        '
+        Me.lblOpt.AutoSize = True
+        Me.lblOpt.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblOpt.Location = New System.Drawing.Point(12, 161)
+        Me.lblOpt.Name = "lblOpt"
+        Me.lblOpt.Size = New System.Drawing.Size(61, 15)
+        Me.lblOpt.TabIndex = 95
+        Me.lblOpt.Text = "(Optional)"
+        '
+        'txtComm
+        '
+        Me.txtComm.BackColor = System.Drawing.Color.LightYellow
+        Me.txtComm.Location = New System.Drawing.Point(216, 182)
+        Me.txtComm.Name = "txtComm"
+        Me.txtComm.Size = New System.Drawing.Size(60, 20)
+        Me.txtComm.TabIndex = 13
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.ForeColor = System.Drawing.Color.Red
+        Me.Label1.Location = New System.Drawing.Point(173, 185)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(36, 13)
+        Me.Label1.TabIndex = 97
+        Me.Label1.Text = "Comm"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'lblSegment
+        '
+        Me.lblSegment.AutoSize = True
+        Me.lblSegment.ForeColor = System.Drawing.Color.Red
+        Me.lblSegment.Location = New System.Drawing.Point(285, 9)
+        Me.lblSegment.Name = "lblSegment"
+        Me.lblSegment.Size = New System.Drawing.Size(81, 13)
+        Me.lblSegment.TabIndex = 98
+        Me.lblSegment.Text = "Cruise Segment"
+        Me.lblSegment.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'txtCruSeg
+        '
+        Me.txtCruSeg.BackColor = System.Drawing.Color.LightYellow
+        Me.txtCruSeg.Location = New System.Drawing.Point(374, 6)
+        Me.txtCruSeg.MaxLength = 2
+        Me.txtCruSeg.Name = "txtCruSeg"
+        Me.txtCruSeg.Size = New System.Drawing.Size(24, 20)
+        Me.txtCruSeg.TabIndex = 0
+        '
+        'frmAmaCruise
+        '
+        Me.AcceptButton = Me.btnOK
+        Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
+        Me.CancelButton = Me.btnBack
+        Me.ClientSize = New System.Drawing.Size(464, 406)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.txtCruSeg)
+        Me.Controls.Add(Me.lblSegment)
+        Me.Controls.Add(Me.txtComm)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblOpt)
+        Me.Controls.Add(Me.txtPost)
+        Me.Controls.Add(Me.TextBox2)
+        Me.Controls.Add(Me.txtPre)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.lblPreCruise)
+        Me.Controls.Add(Me.lblDiscount)
+        Me.Controls.Add(Me.lblTaxes)
+        Me.Controls.Add(Me.lblPrice)
+        Me.Controls.Add(Me.txtDisc)
+        Me.Controls.Add(Me.txtTaxes)
+        Me.Controls.Add(Me.txtFare)
+        Me.Controls.Add(Me.lblErr)
+        Me.Controls.Add(Me.cboGroup)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.cboCruiseLine)
+        Me.Controls.Add(Me.txtConf)
+        Me.Controls.Add(Me.txtSegCity)
+        Me.Controls.Add(Me.txtNumPax)
+        Me.Controls.Add(Me.dtpRet)
+        Me.Controls.Add(Me.dtpDep)
+        Me.Controls.Add(Me.lblCfm)
+        Me.Controls.Add(Me.lblEmbark)
+        Me.Controls.Add(Me.lblLine)
+        Me.Controls.Add(Me.lblNumPax)
+        Me.Controls.Add(Me.lblRet)
+        Me.Controls.Add(Me.lblDep)
+        Me.Controls.Add(Me.dtpFD)
+        Me.Controls.Add(Me.lblPayMethod)
+        Me.Controls.Add(Me.lblFD)
+        Me.Controls.Add(Me.txtFC)
+        Me.Controls.Add(Me.txtCCExp)
+        Me.Controls.Add(Me.cboPayMethod)
+        Me.Controls.Add(Me.lblFC)
+        Me.Controls.Add(Me.txtFA)
+        Me.Controls.Add(Me.lblFamt)
+        Me.Controls.Add(Me.lblCCExp)
+        Me.Controls.Add(Me.txtCCType)
+        Me.Controls.Add(Me.lblMsType)
+        Me.Controls.Add(Me.lblITVar)
+        Me.Controls.Add(Me.lblInvType)
+        Me.Controls.Add(Me.btnBack)
+        Me.Controls.Add(Me.btnOK)
+        Me.Controls.Add(Me.txtTtlPrice)
+        Me.Controls.Add(Me.lblTtlPrice)
+        Me.Controls.Add(Me.lblCCtype)
+        Me.Controls.Add(Me.lblPayDt)
+        Me.Controls.Add(Me.dtpPayDate)
+        Me.Controls.Add(Me.txtCCNum)
+        Me.Controls.Add(Me.lblCCNum)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "frmAmaCruise"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Amadeus Cruise"
+        CType(Me.CVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class

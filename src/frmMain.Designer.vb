@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Private WithEvents oSess As k1aHostToolKit.HostSession
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
+    Friend WithEvents mnuFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuContentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVendorsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuRefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tspToolStripStatusLabel5 As System.Windows.Forms.StatusStrip
+    Friend WithEvents tspStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnuExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsHomeCity As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnCInfo As System.Windows.Forms.Button
+    Friend WithEvents mnuSUDefaultSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuSUTravelTypesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnFeeMco As System.Windows.Forms.Button
+    Friend WithEvents btnFeeSVC As System.Windows.Forms.Button
+    Friend WithEvents tspCID As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tspToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tspToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tspToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnGkAir As System.Windows.Forms.Button
+    Friend WithEvents tspToolStripStatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btnNonArc As System.Windows.Forms.Button
+    Friend WithEvents btnConsol As System.Windows.Forms.Button
+    Friend WithEvents btnHotel As System.Windows.Forms.Button
+    Friend WithEvents btnCar As System.Windows.Forms.Button
+    Friend WithEvents btnExchange As System.Windows.Forms.Button
+    Friend WithEvents mnuVenAddToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVACruiseLinesToolStripMIAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVACruiseShipsToolStripMIAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVATourVendorsToolStripMIAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVANonARCAirToolStripMIAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVAInsuranceToolStripMIAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVAConsolidatorToolStripMIAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVenModifyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVMCruiseLinesToolStripMIMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVMCruiseShipsToolStripMIMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVMTourVendorsToolStripMIMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVMNonARCAirToolStripMIMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVMInsuranceToolStripMIMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVMConsolidatorToolStripMIMod As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVenDeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVDCruiseLinesToolStripMIDel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuVDCruiseShipsToolStripMIDel As System.Windows.Forms.ToolStripMenuItem
+End Class
