@@ -8,18 +8,6 @@ Partial Class NewDataSet
         Inherits DataTable
         Implements System.Collections.IEnumerable
 
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event destinationRowChanging As destinationRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event destinationRowChanged As destinationRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event destinationRowDeleting As destinationRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event destinationRowDeleted As destinationRowChangeEventHandler
-
         <System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Private Sub InitClass()
@@ -572,18 +560,6 @@ Partial Class NewDataSet
                 Return Me.columnhotelname
             End Get
         End Property
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event hotelRowChanging As hotelRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event hotelRowChanged As hotelRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event hotelRowDeleting As hotelRowChangeEventHandler
-
-        <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-        Public Event hotelRowDeleted As hotelRowChangeEventHandler
 
     End Class
 

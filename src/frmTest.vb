@@ -46,7 +46,7 @@ Public Class frmTest
             enddate = seguita.DepartureDate & " " & seguita.DepartureTime
             ' The first segment has no earlier arrival, so its gap counts as zero.
             If startdate <> "" Then
-                daterange = DateDiff(DateInterval.Minute, startdate, enddate)
+                daterange = DateDiff(DateInterval.Minute, CDate(startdate), CDate(enddate))
             Else
                 daterange = 0
             End If

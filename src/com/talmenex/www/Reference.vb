@@ -56,7 +56,7 @@ Namespace com.talmenex.www
     
 End Namespace
 
-Namespace com.talmenex.www
+Namespace com.zalravel.www
     
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.7.3056.0"),  _
      System.Diagnostics.DebuggerStepThroughAttribute(),  _
