@@ -27,6 +27,20 @@ Partial Public Class frmCarDtl
         AddHandler Load, AddressOf frmCarDtl_Load
     End Sub
 
+    ''' <summary>
+    ''' Opens the session the car is booked through and sets the defaults no designer control
+    ''' holds: a daily rate picked up at the airport, commission tracked, not prepaid.
+    ''' </summary>
+    Private Sub frmCarDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        oSess = New HostSession
+        rdoDaily.Checked = True
+        rdoApt.Checked = True
+        rdoNonApt_CheckedChanged(sender, e)
+        rdoTrack.Checked = True
+        ckBxPPD.Checked = False
+        ckBxPPD_CheckedChanged(sender, e)
+    End Sub
+
     Private Sub send_cmds()
 
         Dim mypnr As New S1aPNR.PNRClass

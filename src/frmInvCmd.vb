@@ -67,11 +67,8 @@ Public Class frmInvCmd
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click, Button3.Click
         lblErr.Text = ""
-        ' This flag is set before validation and is never cleared here, so it stays set even if
-        ' validation then stops the click.
-        If rdoLeave.Checked = True Then
-            bkg.DoNotEnter = True
-        End If
+        ' Follows the current choice, so going back from Leave on screen to Send sends again.
+        bkg.DoNotEnter = rdoLeave.Checked
         If rdoSendCmds.Checked = True Then
             If (rdoBasic.Checked = False) And (rdoExtended.Checked = False) Then
                 lblErr.Text = "Please select one from each section"

@@ -38,6 +38,21 @@ Partial Public Class frmMain
             End
         End If
     End Sub
+    ''' <summary>
+    ''' Opens the session Read_JD_Screen reads the sign-in through (it ends the program when the
+    ''' agent is not signed in), then fills the status bar and the version About and Updates show.
+    ''' </summary>
+    Private Sub init()
+        oSess = New k1aHostToolKit.HostSessionClass
+        Read_JD_Screen()
+        amaStatus = True
+        version = My.Application.Info.Version.ToString
+        vernum = CLng(version.Replace(".", ""))
+        tspStatus.Text = "Signed In"
+        tsHomeCity.Text = city
+        tspCID.Text = Trim(cid)
+        tspToolStripStatusLabel1.Text = Format(Today, "MM/dd/yyyy")
+    End Sub
     Private Sub Read_JD_Screen()
         Dim sline As String = ""
         Dim i As Short = 1

@@ -49,7 +49,7 @@ Partial Public Class frmMain
     Private frmAIAN As frmAIAN
     Private frmAmaCruise As frmAmaCruise
     Private frmAncillary As frmAncillary
-    Private frmARCExchange As frmARCExchange
+    Private frmARCExchange As frmExchTrams
     Private frmCapSave As frmCapSave
     Private frmCarDtl As frmCarDtl
     Private frmClientInfo As frmClientInfo
