@@ -397,7 +397,6 @@ Partial Class frmAmaCruise
         '
         Me.CVendorBindingSource.DataMember = "CVendor"
         Me.CVendorBindingSource.DataSource = Me.DataSet1
-        Me.CVendorBindingSource.Sort = "Line"
         '
         'DataSet1
         '
@@ -766,6 +765,7 @@ Partial Class frmAmaCruise
         Me.Text = "Amadeus Cruise"
         CType(Me.CVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CVendorBindingSource.Sort = "Line"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

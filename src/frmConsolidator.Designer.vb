@@ -199,7 +199,6 @@ Partial Class frmConsolidator
         '
         Me.ConBindingSource.DataMember = "ConVend"
         Me.ConBindingSource.DataSource = Me.DataSet11
-        Me.ConBindingSource.Sort = "Company"
         '
         'DataSet11
         '
@@ -553,6 +552,7 @@ Partial Class frmConsolidator
         CType(Me.ConBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ttBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ConBindingSource.Sort = "Company"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

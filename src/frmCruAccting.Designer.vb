@@ -375,7 +375,6 @@ Partial Class frmCruAccting
         '
         Me.CVendorBindingSource.DataMember = "CVendor"
         Me.CVendorBindingSource.DataSource = Me.DataSet1
-        Me.CVendorBindingSource.Sort = "Line"
         '
         'DataSet1
         '
@@ -617,6 +616,7 @@ Partial Class frmCruAccting
         Me.Text = "Cruise Accounting"
         CType(Me.CVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CVendorBindingSource.Sort = "Line"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

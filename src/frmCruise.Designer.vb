@@ -404,7 +404,6 @@ Partial Class frmCruise
         '
         Me.CVendorBindingSource.DataMember = "CVendor"
         Me.CVendorBindingSource.DataSource = Me.DataSet1
-        Me.CVendorBindingSource.Sort = "Line"
         '
         'DataSet1
         '
@@ -424,9 +423,10 @@ Partial Class frmCruise
         '
         'CVendorShipsBindingSource
         '
-        Me.CVendorShipsBindingSource.DataMember = "CVendor_Ships"
-        Me.CVendorShipsBindingSource.DataSource = Me.CVendorBindingSource
-        Me.CVendorShipsBindingSource.Sort = "Shipname"
+        ' The ships table, filtered on the chosen line in code: Mono's BindingSource can't follow
+        ' the CVendor_Ships relation.
+        Me.CVendorShipsBindingSource.DataMember = "Ships"
+        Me.CVendorShipsBindingSource.DataSource = Me.DataSet1
         '
         'cboTable
         '
@@ -594,6 +594,8 @@ Partial Class frmCruise
         CType(Me.CVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CVendorShipsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CVendorShipsBindingSource.Sort = "ShipName"
+        Me.CVendorBindingSource.Sort = "Line"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -19,6 +19,7 @@ Public Class frmCruise
         Set(ByVal Value As LorneZo.DataSet1)
             DataSet1 = Value
             CVendorBindingSource.DataSource = DataSet1
+            CVendorShipsBindingSource.DataSource = DataSet1
         End Set
     End Property
    
@@ -238,6 +239,7 @@ Public Class frmCruise
     Private Sub cboCruiseLine_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCruiseLine.SelectedIndexChanged
         bkg.cruiseline = cboCruiseLine.Text
         bkg.vencode = CStr(cboCruiseLine.SelectedValue)
+        CVendorShipsBindingSource.Filter = "LineLink = '" & bkg.vencode & "'"
     End Sub
 
     Private Sub txtDebarkCity_TextChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles txtDebarkCity.TextChanged

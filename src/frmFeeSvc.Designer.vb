@@ -327,7 +327,6 @@ Partial Class frmFeeSvc
         '
         Me.TTBindingSource.DataMember = "TravelTypes"
         Me.TTBindingSource.DataSource = Me.DataSet1
-        Me.TTBindingSource.Sort = "TvlNum"
         '
         'DataSet1
         '
@@ -389,7 +388,6 @@ Partial Class frmFeeSvc
         '
         Me.FeeVendorSource.DataMember = "FeeVend"
         Me.FeeVendorSource.DataSource = Me.DataSet1
-        Me.FeeVendorSource.Sort = "VendorName"
         '
         'frmFeeSvc
         '
@@ -436,6 +434,8 @@ Partial Class frmFeeSvc
         CType(Me.TTBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.FeeVendorSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TTBindingSource.Sort = "TvlNum"
+        Me.FeeVendorSource.Sort = "VendorName"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -1042,7 +1042,6 @@ Partial Class frmHotDtl
         '
         Me.TVendorBindingSource.DataMember = "TVendor"
         Me.TVendorBindingSource.DataSource = Me.DataSet11
-        Me.TVendorBindingSource.Sort = "Company"
         '
         'DataSet11
         '
@@ -1163,6 +1162,7 @@ Partial Class frmHotDtl
         Me.gbxPpd.PerformLayout()
         CType(Me.TVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TVendorBindingSource.Sort = "Company"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -452,7 +452,6 @@ Partial Class frmIns3Pty
         '
         Me.IVendorBindingSource.DataMember = "IVendor"
         Me.IVendorBindingSource.DataSource = Me.DataSet1
-        Me.IVendorBindingSource.Sort = "Company"
         '
         'DataSet1
         '
@@ -531,6 +530,7 @@ Partial Class frmIns3Pty
         Me.grpBoxPerAll.PerformLayout()
         CType(Me.IVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.IVendorBindingSource.Sort = "Company"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -379,7 +379,6 @@ Partial Class frmLimo
         '
         Me.VendorBindingSrc.DataMember = "TVendor"
         Me.VendorBindingSrc.DataSource = Me.DataSet1
-        Me.VendorBindingSrc.Sort = "Company"
         '
         'DataSet1
         '
@@ -1037,6 +1036,7 @@ Partial Class frmLimo
         CType(Me.VendorBindingSrc, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TvlTypeBindingSrc, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.VendorBindingSrc.Sort = "Company"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.Panel2.ResumeLayout(False)

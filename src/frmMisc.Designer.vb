@@ -371,9 +371,8 @@ Partial Class frmMisc
         '
         'TVendorBindingSource
         '
-        Me.TVendorBindingSource.DataMember = "AllVendors"
-        Me.TVendorBindingSource.DataSource = Me.DataSetAllVendors
-        Me.TVendorBindingSource.Sort = "Company"
+        ' Bound to the table itself: Mono resolves a DataMember once, before the table joins the DataSet.
+        Me.TVendorBindingSource.DataSource = Me.AllVendors
         '
         'DataSetAllVendors
         '
@@ -503,7 +502,6 @@ Partial Class frmMisc
         '
         Me.TTBindingSource.DataMember = "TravelTypes"
         Me.TTBindingSource.DataSource = Me.DataSet11
-        Me.TTBindingSource.Sort = "TvlNum"
         '
         'frmMisc
         '
@@ -559,6 +557,8 @@ Partial Class frmMisc
         CType(Me.DataSetAllVendors, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AllVendors, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TTBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TVendorBindingSource.Sort = "Company"
+        Me.TTBindingSource.Sort = "TvlNum"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

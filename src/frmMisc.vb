@@ -22,7 +22,7 @@ Public Class frmMisc
             DataSet11 = Value
             LoadAllVendors()
             ' Load Vendors
-            TVendorBindingSource.DataSource = DataSetAllVendors
+            TVendorBindingSource.DataSource = AllVendors
             If TVendorBindingSource.Count < 1 Then
                 MsgBox("No vendors found")
                 novendors = True

@@ -202,7 +202,6 @@ Partial Class frmNonArc
         '
         Me.AVendorBindingSource1.DataMember = "AVendor"
         Me.AVendorBindingSource1.DataSource = Me.DataSet11
-        Me.AVendorBindingSource1.Sort = "Company"
         '
         'DataSet11
         '
@@ -589,6 +588,7 @@ Partial Class frmNonArc
         CType(Me.AVendorBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TravelTypesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AVendorBindingSource1.Sort = "Company"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

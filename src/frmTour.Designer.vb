@@ -325,7 +325,6 @@ Partial Class frmTour
         '
         Me.TVendorBindingSource.DataMember = "TVendor"
         Me.TVendorBindingSource.DataSource = Me.DataSet11
-        Me.TVendorBindingSource.Sort = "Company"
         '
         'txtArrCity
         '
@@ -474,6 +473,7 @@ Partial Class frmTour
         CType(Me.errProv, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TVendorBindingSource.Sort = "Company"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

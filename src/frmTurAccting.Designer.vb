@@ -375,7 +375,6 @@ Partial Class frmTurAccting
         '
         Me.TVendorBindingSource.DataMember = "TVendor"
         Me.TVendorBindingSource.DataSource = Me.DataSet1
-        Me.TVendorBindingSource.Sort = "Company"
         '
         'DataSet1
         '
@@ -617,6 +616,7 @@ Partial Class frmTurAccting
         Me.Text = "Tour Accounting"
         CType(Me.TVendorBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TVendorBindingSource.Sort = "Company"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
