@@ -52,6 +52,11 @@ Partial Public Class frmMain
         tsHomeCity.Text = city
         tspCID.Text = Trim(cid)
         tspToolStripStatusLabel1.Text = Format(Today, "MM/dd/yyyy")
+        ' Nothing in the program fills the other labels, so their designer text is cleared.
+        tspToolStripStatusLabel2.Text = ""
+        tspToolStripStatusLabel3.Text = ""
+        tspToolStripStatusLabel4.Text = ""
+        ToolStripStatusLabel5.Text = ""
     End Sub
     Private Sub Read_JD_Screen()
         Dim sline As String = ""
@@ -218,6 +223,9 @@ Partial Public Class frmMain
 
         g = InStr(InScreen, "INSTT:")
         If g > 0 Then oMV.InsTT = Trim(InScreen.Substring(g + 5, 40))
+
+        g = InStr(InScreen, "SVCFEEAM:")
+        If g > 0 Then oMV.SvcFeeAM = Val(InScreen.Substring(g + 8, 10))
 
         g = InStr(InScreen, "SVCFEETT:")
         If g > 0 Then oMV.SvcFeeTT = Trim(InScreen.Substring(g + 8, 40))

@@ -404,13 +404,14 @@ Public Class frmSettings
         If txtSfAmt.TextLength > 0 Then txtSfAmt.Text = Format(CDbl(txtSfAmt.Text), "")
 
         ' setDirty gates every host write. When it is False, OK only validates, and the dialog
-        ' stays open because btnOK sets no DialogResult.
+        ' stays open.
         If setDirty = True Then
             If frmMain.firsttime Then
                 ' Make_new runs even when create_vendors skipped the vendor profiles because Home
                 ' Office vendors is checked.
                 create_vendors()
                 Make_new()
+                frmMain.firsttime = False
 
             Else
 
@@ -564,6 +565,7 @@ Public Class frmSettings
             oSess.Send("PEE", True)
             ' Set only after the whole profile has been written.
             frmMain.needrefresh = True
+            Me.DialogResult = Windows.Forms.DialogResult.OK
 
         End If
     End Sub
@@ -586,7 +588,11 @@ Public Class frmSettings
 
         ' 45 is the Windows virtual-key code for Insert. When GetKeyState reports it, one Insert
         ' key is sent to the host session.
-        If GetKeyState(45) Then oSess.SendSpecialKey(k1aHostConstantsLib.AmaKeyValues.KEY_INSERT)
+        ' Where user32 is missing (Mono), the Insert state can't be read and nothing is sent.
+        Try
+            If GetKeyState(45) Then oSess.SendSpecialKey(k1aHostConstantsLib.AmaKeyValues.KEY_INSERT)
+        Catch ex As TypeLoadException
+        End Try
         ' An empty HomeCity means no saved settings. In that case the Else branch fills in
         ' first-setup defaults and marks the form dirty.
         If omv.HomeCity <> "" Then
@@ -708,7 +714,7 @@ Public Class frmSettings
                 txtSFVenName.Text = omv.SvcFeeVendor
             End If
 
-            If omv.InsRmks = False Then
+            If omv.InsRmks = True Then
                 rdoInsMandatory.Checked = True
             Else
                 rdoInsAllowNone.Checked = True
