@@ -96,12 +96,14 @@ Public Class frmShipAdd
             create_vendor()
         End If
         ' Reads the five characters after the "PROFILE NOTES" label, which is 13 characters plus
-        ' one separator, as the last used note number; for "   12" the first blank is 13. CInt
-        ' throws if those characters are not a number.
-        firstblank = CInt(Mid(oResp.Text, InStr(oResp.Text, "PROFILE NOTES") + 14, 5)) + 1
-        oResp = oSess.Send("MS" + CStr(firstblank), True)
+        ' one separator, as the last used note number; for "   12" the first blank is 13. Without
+        ' the notes display (the host was already in profile mode) no position is set.
+        If InStr(oResp.Text, "PROFILE NOTES") > 0 Then
+            firstblank = CInt(Mid(oResp.Text, InStr(oResp.Text, "PROFILE NOTES") + 14, 5)) + 1
+            oResp = oSess.Send("MS" + CStr(firstblank), True)
 
-        first_line()
+            first_line()
+        End If
     End Sub
     Private Sub add_a_line()
         Dim strcvt, strhotel As String

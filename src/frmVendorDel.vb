@@ -93,9 +93,13 @@ Public Class frmVendorDel
         oSess = New HostSessionClass()
         Dim temstr As String
         ' &H2D is the Insert virtual key; a non-zero state sends Insert to the host first.
-        If GetKeyState(&H2D) = True Then
-            oSess.SendSpecialKey(AmaKeyValues.k1aAmaKeyValueInsert)
-        End If
+        ' Where user32 is missing (Mono), the Insert state can't be read and nothing is sent.
+        Try
+            If GetKeyState(&H2D) = True Then
+                oSess.SendSpecialKey(AmaKeyValues.k1aAmaKeyValueInsert)
+            End If
+        Catch ex As TypeLoadException
+        End Try
         oResp = oSess.Send("PDN/" & ventype & "/,NOT", True)
         If ventype = "TFARECODES" Then
             Me.Text = "Delete Fare Savings Codes"

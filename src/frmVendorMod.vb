@@ -34,9 +34,13 @@ Public Class frmVendorMod
         oSess = New k1aHostToolKit.HostSession
         ' 45 is the Win32 virtual-key code for Insert. When its state is nonzero, Insert is sent
         ' once to the host session.
-        If GetKeyState(45) Then
-            oSess.SendSpecialKey(k1aHostConstantsLib.AmaKeyValues.xkInsertKey)
-        End If
+        ' Where user32 is missing (Mono), the Insert state can't be read and nothing is sent.
+        Try
+            If GetKeyState(45) Then
+                oSess.SendSpecialKey(k1aHostConstantsLib.AmaKeyValues.xkInsertKey)
+            End If
+        Catch ex As TypeLoadException
+        End Try
         oResp = oSess.Send("PDN/" & ventype & "/,NOT", True)
         ' A profile without the "DO NOT DELETE" remark gets the two PPR warning lines added once,
         ' when it enters profile mode.
@@ -225,12 +229,13 @@ Public Class frmVendorMod
         fromline = CInt(txtFixFrom.Text)
         line2change = 1
         Do While line2change <= linect
+            errcode = ""
             oSess.Send("MS" & fromline, True)
             ' The code is read from the third buffer line. Setting Line2Mod to 2 below moves the
             ' cursor down two lines from Home, onto that same line.
             linebuf = oSess.LastResponse.GetLineFromBuffer(3)
             loccode = InStr(1, linebuf, "V*", CompareMethod.Binary)
-            locspace = InStr(1, linebuf, " ", CompareMethod.Binary)
+            locspace = InStr(loccode + 1, linebuf, " ", CompareMethod.Binary)
             If loccode > 0 And locspace > 0 Then
                 locid = Mid(linebuf, loccode + 2, locspace - loccode - 2)
                 numspaces = Len(locid)
@@ -245,6 +250,9 @@ Public Class frmVendorMod
                 If MsgBox(locid & " spacing appears ok. Continue?", MsgBoxStyle.YesNo, "Space Check") = MsgBoxResult.No Then Exit Sub
             Else
                 If locspace > 0 Then
+                    ' The name starts where the text found in the code field starts; it ends at the
+                    ' first double blank after that.
+                    toline = InStr(locspace, linebuf, errcode, CompareMethod.Binary)
                     locv = InStr(toline + 1, linebuf, "  ", CompareMethod.Binary)
                     locline = locv - locspace
                     locname = Mid(linebuf, locspace + 1, locline)

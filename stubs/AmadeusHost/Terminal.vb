@@ -159,6 +159,8 @@ Namespace k1aHostToolKit
                 If u = "ET" Then Return Lines("END OF TRANSACTION COMPLETE")
                 Return ShowPnr()
             End If
+            ' A car segment's type, after its dates, is an ACRISS code: category, type, transmission, fuel/air.
+            If u.StartsWith("CU1A") AndAlso Not Regex.IsMatch(u, "^CU1A\w*?\d{1,2}[A-Z]{3}-\d{1,2}[A-Z]{3}[MNEHCDIJSRFGPULWOX][BCDWVLSTFJXPQZEMRHYNGK][MNCABD][RNDQHIECLSABMFVZUX](/|$)") Then Return Lines("INVALID OR MISSING CAR TYPE")
             Dim added As List(Of String) = NewElements(e)
             If added IsNot Nothing Then
                 If pnrHeader Is Nothing Then pnrHeader = "RP/" & Office() & "/"
@@ -237,16 +239,20 @@ Namespace k1aHostToolKit
 
         ''' <summary>
         ''' The notes of the profile in work from note n, as "001 *V*CODE       NAME": the number,
-        ''' then the category letter between stars and the text from column 8.
+        ''' then the category letter between stars and the text from column 8, in a row of 80
+        ''' columns (frmVendorMod's spacing fix finds the end of a name by the blanks after it).
+        ''' MS n shows note n-1 first, so note n stands on the display's second row (buffer line 3),
+        ''' where frmVendorMod's spacing fix reads it; Home and Down then reach note n-1, as the REFRESH
+        ''' stamp (frmMain.6.vb, after MS4) reaches TCONFIG's note 3.
         ''' </summary>
         Private Function ShowNotes(n As Integer) As List(Of String)
             If profName Is Nothing OrElse Not File.Exists(ProfilePath(profName)) Then Return Lines(InvalidFormat)
             Dim notes As New List(Of String)
             For Each line As String In File.ReadAllLines(ProfilePath(profName))
-                If line.Length > 1 AndAlso line(1) = " "c Then notes.Add((notes.Count + 1).ToString("000") & " *" & line(0) & "*" & line.Substring(2))
+                If line.Length > 1 AndAlso line(1) = " "c Then notes.Add(((notes.Count + 1).ToString("000") & " *" & line(0) & "*" & line.Substring(2)).PadRight(80))
             Next
             If n < 1 OrElse n > notes.Count + 1 Then Return Lines(NotScrollable)
-            Return Show("PROFILE NOTES " & notes.Count.ToString("000") & "  " & profName, notes, EndOfDisplay, True, n - 1)
+            Return Show("PROFILE NOTES " & notes.Count.ToString("000") & "  " & profName, notes, EndOfDisplay, True, Math.Max(0, n - 2))
         End Function
 
         ' --- the PNR --------------------------------------------------------------------------
