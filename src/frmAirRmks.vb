@@ -37,7 +37,7 @@ Public Class frmAirRmks
                         lblErr.Text = "Required Field"
                         txtRetFrom.Focus()
                     Else
-                        airRmkCmd = "RIIAir from " + outfrom + " to " + outto + " on " + Format(outdate, "MMMM d  yyyy")
+                        airRmkCmd = "RIIAir from " + outfrom + " to " + outto + " on " + Format(outdate, "MMMM d yyyy")
                         If airline <> "" Then
                             airRmkCmd = airRmkCmd + " on " + airline
                         End If

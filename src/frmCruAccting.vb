@@ -595,15 +595,6 @@ Public Class frmCruAccting
         End If
     End Sub
 
-    ''' <summary>
-    ''' This keeps the booking's line name and vendor code in step with the list selection.
-    ''' </summary>
-    Private Sub cboCruiseLine_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCruiseLine.SelectedIndexChanged
-        bkg.cruiseline = cboCruiseLine.Text
-        bkg.vencode = cboCruiseLine.SelectedValue
-
-    End Sub
-
     Private Sub txtComm_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtComm.TextChanged
         If (txtComm.TextLength > 0) Then
             txtComm.BackColor = System.Drawing.Color.White

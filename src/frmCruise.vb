@@ -51,6 +51,7 @@ Public Class frmCruise
         If dtpRet.Value <= dtpDep.Value Then
             lblErr.Text = "Return Date Must be later than Depart Date"
             dtpRet.Focus()
+            Exit Sub
         End If
 
         If txtNumPax.TextLength = 0 Then
@@ -114,6 +115,7 @@ Public Class frmCruise
         bkg.deck = txtDeck.Text
         bkg.cabin = txtCabin.Text
         bkg.cruiseline = cboCruiseLine.Text
+        bkg.venname = bkg.cruiseline
         bkg.vencode = CStr(cboCruiseLine.SelectedValue)
         bkg.shipname = cboShips.Text
         ' This only ever sets True, so a True already on bkg stays even if the box is cleared.

@@ -154,8 +154,8 @@ Public Class frmDelRmks
       Me.Cursor = Cursors.Default
     End If
     ' When no elements were found, msline is always empty, so for tour and cruise bookings the
-    ' not-found question is always asked.
-    If lncount = 0 Then
+    ' not-found question is always asked. A list kept from an earlier showing is shown again.
+    If lncount = 0 And clbRmks.Items.Count = 0 Then
       normks = True
       If bkg.invtype = "Deposit" Or bkg.invtype = "Full" Then
         Exit Sub

@@ -19,6 +19,7 @@ Public Class frmIns3Pty
     Dim depdate As Date
     Dim vencode As String
     Dim venname As String
+    Dim ttnum As String
     Dim segcity As String
     Dim cfm As String
     Dim insttl_n As Double
@@ -221,7 +222,7 @@ Public Class frmIns3Pty
                 If cbo2Bkgs.Checked = True Then 'MCO MS60S to 3rdParty
                     ' The split booking puts the full cost on an MS60S line with zero commission,
                     ' and the commission on a separate MS61C line with a zero total.
-                    insCmd = "RM*MS60S *VC" & vencode & " *TF" & insttl & " *CM0 *TT" & bkg.ttnum & ";" 'S = suppress RIU's
+                    insCmd = "RM*MS60S *VC" & vencode & " *TF" & insttl & " *CM0 *TT" & ttnum & ";" 'S = suppress RIU's
                     insCmd = insCmd & "RM*MS60 *CF" & cfm & useTACC & " *FP" & insfop
 
                     If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
@@ -236,7 +237,7 @@ Public Class frmIns3Pty
 
                         insCmd = insCmd & " *VRAGYCC"
                     End If
-                    insCmd = insCmd & ";RM*MS61C*VC" & vencode & "*TF0.00*CM$" & comttl & " *TT" & bkg.ttnum & ";"
+                    insCmd = insCmd & ";RM*MS61C*VC" & vencode & "*TF0.00*CM$" & comttl & " *TT" & ttnum & ";"
                     insCmd = insCmd & "RM*MS61 *CF" & cfm & useTACC & " "
                     If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
 
@@ -244,34 +245,34 @@ Public Class frmIns3Pty
                     If cbxUseTACC.Checked Then
                         ' This differs from the non-agency-card branch only by the MS61 commission
                         ' lines, which are added when bkg.invcomm is above zero.
-                        insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & bkg.ttnum & ";"
+                        insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & ttnum & ";"
                         insCmd = insCmd & "RM*MS60 *CF" & cfm & " *FP" & insfop
                         If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
                         If bkg.invcomm > 0 Then
-                            insCmd = insCmd & ";RM*MS61C*VC" & vencode & "*TF0.00*CM$" & comttl & " *TT" & bkg.ttnum & ";"
+                            insCmd = insCmd & ";RM*MS61C*VC" & vencode & "*TF0.00*CM$" & comttl & " *TT" & ttnum & ";"
                             insCmd = insCmd & "RM*MS61 *CF" & cfm & useTACC & " "
                             If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
                         End If
 
                     Else ' Not 3rd party
-                        insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & bkg.ttnum & ";"
+                        insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & ttnum & ";"
                         insCmd = insCmd & "RM*MS60 *CF" & cfm & " *FP" & insfop
                         If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
                     End If
                 End If
             Else
                 If cbxUseTACC.Checked Then
-                    insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & bkg.ttnum & ";"
+                    insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & ttnum & ";"
                     insCmd = insCmd & "RM*MS60 *CF" & cfm & " *FP" & insfop
                     If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
                     If bkg.invcomm > 0 Then
-                        insCmd = insCmd & ";RM*MS61C*VC" & vencode & "*TF0.00*CM$" & comttl & " *TT" & bkg.ttnum & ";"
+                        insCmd = insCmd & ";RM*MS61C*VC" & vencode & "*TF0.00*CM$" & comttl & " *TT" & ttnum & ";"
                         insCmd = insCmd & "RM*MS61 *CF" & cfm & useTACC & " "
                         If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
                     End If
 
                 Else ' Not 3rd party
-                    insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & bkg.ttnum & ";"
+                    insCmd = "RM*MS60" & submitto & "*VC" & vencode & "*TF" & insttl & "*CM" & cmtype & comttl & " *TT" & ttnum & ";"
                     insCmd = insCmd & "RM*MS60 *CF" & cfm & " *FP" & insfop
                     If insfop = "CC" Then insCmd = insCmd & insccstr & " *XP" & insfpxp & ccmerchor
                 End If
@@ -372,14 +373,14 @@ Public Class frmIns3Pty
 
         Dim mvttline As DataSet1.TravelTypesRow
         ' oMV.InsTT holds either the travel type number or its name. A name is looked up in
-        ' TravelTypes, and bkg.ttnum stays unchanged when no row matches.
+        ' TravelTypes, and ttnum stays unchanged when no row matches.
         If oMV.InsTT <> "" Then 'We know which one to use
             If IsNumeric(oMV.InsTT) Then 'We Already have the number
-                bkg.ttnum = oMV.InsTT
+                ttnum = oMV.InsTT
             Else 'We need to find the number
                 For Each mvttline In Me.DataSet1.TravelTypes.Rows
                     If mvttline.TvlType = oMV.InsTT Then
-                        bkg.ttnum = mvttline.TvlNum
+                        ttnum = mvttline.TvlNum
                         Exit For
                     End If
                 Next
@@ -488,8 +489,8 @@ Public Class frmIns3Pty
     End Sub
 
     Private Sub cboVendor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboVendor.SelectedIndexChanged
-        bkg.venname = cboVendor.Text
-        bkg.vencode = cboVendor.ValueMember
+        venname = cboVendor.Text
+        vencode = cboVendor.SelectedValue
     End Sub
 
     Private Sub cboNumPax_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboNumPax.SelectedIndexChanged

@@ -15,6 +15,7 @@ Public Class frmInvEdit
             Exit Sub
         Else
             ' Setting DialogResult closes the modal dialog.
+            InvCmdMod = txtInvCmdLine.Text
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
         End If
     End Sub

@@ -383,9 +383,10 @@ Partial Public Class frmMain
             Exit Sub
         End If
         If frmInvcmd.DialogResult = System.Windows.Forms.DialogResult.No Then
-            ' For a Final invoice, going back returns to the type's accounting or cruise screen.
-            ' Otherwise it returns to NonARC or payment.
-            If bkg.invtype = "Final" Then
+            ' For a Final invoice, going back returns to the type's accounting or cruise screen;
+            ' Misc has none. Otherwise it returns to NonARC, the consolidator or payment; Limo, whose
+            ' own Back also leaves, returns to the main window.
+            If bkg.invtype = "Final" And msType <> "Misc" Then
                 If msType = "Cruise" Then
                     Call ShowCruAccountingDialog()
                 Else
@@ -398,6 +399,13 @@ Partial Public Class frmMain
             Else
                 If msType = "NonARCAir" Then
                     ShowNonARCDialog()
+                ElseIf msType = "Consolidator" Then
+                    ShowConsolidatorDialog()
+                ElseIf msType = "Limo" Then
+                    Me.Show()
+                ElseIf msType = "Hotel" Then
+                    ' The hotel form has already entered its segment and remarks: back to the main window.
+                    Me.Show()
                 Else
                     Call ShowPaymentDialog()
                 End If

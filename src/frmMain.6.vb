@@ -253,19 +253,15 @@ Partial Public Class frmMain
                     ShowInsureOptsDialog()
             End Select
         Else
-            ' When both are ticked, pre-cruise runs before post-cruise. Pricing follows when at
-            ' least one was ticked. When neither was ticked, the flow goes to transfer options
-            ' instead.
+            ' When both are ticked, pre-cruise runs before post-cruise, and each package's own
+            ' result check goes on to the next step. When neither was ticked, the flow goes to
+            ' transfer options instead.
             If frmPrePostOpts.precruise Then
                 ShowPreCruiseDialog()
-            End If
-            If frmPrePostOpts.postcruise Then
+            ElseIf frmPrePostOpts.postcruise Then
                 ShowPostCruiseDialog()
-            End If
-            If (frmPrePostOpts.precruise = False) And (frmPrePostOpts.postcruise = False) Then
-                ShowTfrOptDialog()
             Else
-                ShowPricedialog()
+                ShowTfrOptDialog()
             End If
         End If
 
@@ -279,13 +275,18 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Only No is handled here. Any other result returns to CheckPrePostOptsResults, which
-    ''' continues with the post-cruise step.
+    ''' Forward goes to the post-cruise package when it was ticked, otherwise to pricing.
     ''' </summary>
     Private Sub CheckPreCruiseDialogResults()
 
-        If frmPreCruise.DialogResult = Windows.Forms.DialogResult.No Then
+        If frmPreCruise.DialogResult = Windows.Forms.DialogResult.Cancel Then
+            Me.Show()
+        ElseIf frmPreCruise.DialogResult = Windows.Forms.DialogResult.No Then
             ShowPrePostOptsDialog()
+        ElseIf frmPrePostOpts.postcruise Then
+            ShowPostCruiseDialog()
+        Else
+            ShowPricedialog()
         End If
 
     End Sub
@@ -303,6 +304,8 @@ Partial Public Class frmMain
             Me.Show()
         ElseIf frmPostCruise.DialogResult = Windows.Forms.DialogResult.No Then
             ShowPrePostOptsDialog()
+        Else
+            ShowPricedialog()
         End If
 
     End Sub
@@ -563,8 +566,8 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Standalone insurance flow. It uses a local dialog and never hides the main form. Only a No
-    ''' result ends here; every other result goes on to frmSending.
+    ''' Standalone insurance flow. It uses a local dialog and never hides the main form. Only an OK
+    ''' result goes on to frmSending.
     ''' </summary>
     Private Sub btnInsure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInsure.Click
 
@@ -580,7 +583,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
         ins3ptyForm.ShowDialog()
-        If ins3ptyForm.DialogResult = Windows.Forms.DialogResult.No Then
+        If ins3ptyForm.DialogResult <> Windows.Forms.DialogResult.OK Then
             Exit Sub
         End If
         frmSending.ShowDialog()
@@ -642,6 +645,8 @@ Partial Public Class frmMain
         frmPricing.bkg = bkg
         frmpayment = New frmPayment
         frmpayment.bkg = bkg
+        frmDiscounts = New frmDiscounts
+        frmDiscounts.bkg = bkg
         frmSending.bkg = bkg
         frmMisc = New frmMisc
         frmMisc.bkg = bkg
@@ -690,15 +695,8 @@ Partial Public Class frmMain
         End If
         Try
             ftpdir = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+            If ftpdir <> "" Then My.Computer.FileSystem.CreateDirectory(Path.Combine(ftpdir, "AmaTrams"))
         Catch ex As Exception
-            If ftpdir <> "" Then
-                Try
-                    My.Computer.FileSystem.CreateDirectory(ftpdir + "AmaTrams")
-                Catch ex1 As Exception
-
-                End Try
-
-            End If
         End Try
         If ftpdir <> "" Then
             ppath = ftpdir
@@ -820,7 +818,7 @@ Partial Public Class frmMain
 
     Private Sub Default_Settings()
         frmSettings.omv = oMV
-        frmSettings.DataSet1 = DataSet11
+        frmSettings.settingsource = DataSet11
         Me.Hide()
         frmPwd.ShowDialog()
         Me.Show()

@@ -219,10 +219,10 @@ Public Class frmMisc
         If bkg.invtype = "Final" Or bkg.invtype = "AddDep" Then
             ' Skips dates that were never set on the booking, which still hold the DateTime
             ' default.
-            If bkg.depdate.ToString <> "1/1/0001 12:00:00 AM" Then
+            If bkg.depdate <> Nothing Then
                 dtpDep.Value = bkg.depdate
             End If
-            If bkg.retdate.ToString <> "1/1/0001 12:00:00 AM" Then
+            If bkg.retdate <> Nothing Then
                 dtpRet.Value = bkg.retdate
             End If
             If bkg.numpax > 0 Then

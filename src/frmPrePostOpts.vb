@@ -1,19 +1,14 @@
 Public Class frmPrePostOpts
 
     ''' <summary>
-    ''' Next only ever sets these to True; they return to False only when Previous is pressed.
+    ''' Next sets these from the boxes; Previous clears them.
     ''' </summary>
     Public precruise, postcruise As Boolean
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
-        If cbxPost.Checked = True Then
-            postcruise = True
-        End If
-
-        If cbxPre.Checked = True Then
-            precruise = True
-        End If
+        postcruise = cbxPost.Checked
+        precruise = cbxPre.Checked
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
 

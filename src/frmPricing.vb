@@ -34,6 +34,9 @@ Public Class frmPricing
             End If
         End If
 
+        ' Each Next totals afresh, so going back and forward does not add the charges twice.
+        misctax = 0 : othchg1 = 0 : othchg2 = 0
+        bkg.ttltaxes = 0 : bkg.ttlothertaxes = 0 : bkg.ttlfuelcharge = 0
         If txtTaxes.TextLength > 0 Then
             ' Text is converted to Double implicitly. The Leave handlers have already reduced each
             ' amount box to formatted numeric text or to empty.
@@ -57,8 +60,7 @@ Public Class frmPricing
                     Exit Sub
                 End If
                 othchg1 = txtOC1Amt.Text
-                ' These amounts are added to bkg.ttlothertaxes, not assigned, so the sum includes
-                ' whatever bkg already held.
+                ' Both other charges are added into bkg.ttlothertaxes.
                 bkg.ttlothertaxes = bkg.ttlothertaxes + othchg1
             End If
             If txtOC2Amt.Text <> "" Then

@@ -44,6 +44,7 @@ Public Class frmTour
         bkg.retdate = dtpRet.Text
         bkg.segcity = txtArrCity.Text
         bkg.tourco = cboTourCo.Text
+        bkg.venname = bkg.tourco
         bkg.turhotelname = txtHotel.Text
         bkg.destination = txtDest.Text
         bkg.turadddescript = txtDesc.Text

@@ -17,8 +17,8 @@ Public Class frmTransfers
         ' required.
         rdoFromShipYes.Checked = True
         rdo2ShipYes.Checked = True
-        dtpRet.Value = bkg.retdate
         dtpDep.Value = bkg.depdate
+        dtpRet.Value = bkg.retdate
          
     End Sub
 
@@ -54,6 +54,7 @@ Public Class frmTransfers
         End If
 
       
+        tfraCmd = "" : tfrbCmd = "" : tfrRiaCmd = ""
         ' With neither direction included no amount is asked for and the stored total stays 0.
         If rdo2ShipNo.Checked And rdoFromShipNo.Checked Then
             tfraCmd &= "RIITransfers are not included;"

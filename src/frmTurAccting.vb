@@ -518,15 +518,6 @@ Public Class frmTurAccting
         End If
     End Sub
 
-    ''' <summary>
-    ''' Writes straight into bkg on every selection, so bkg changes even if the user then chooses
-    ''' Previous.
-    ''' </summary>
-    Private Sub cboTourco_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboTourco.SelectedIndexChanged
-        bkg.tourco = cboTourco.Text
-        bkg.vencode = cboTourco.SelectedValue
-    End Sub
-
     Private Sub cboWhichTur_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboWhichTur.SelectedIndexChanged
         If cboWhichTur.SelectedItem <> "1st" Then
             bkg.msNum += CInt(Mid(cboWhichTur.SelectedItem, 1, 1))
