@@ -39,9 +39,9 @@ Public Class frmAirGK
     Friend AddAcctng As Boolean
 
     ''' <summary>
-    ''' Accounting is meant to start ticked.
+    ''' Accounting starts ticked.
     ''' </summary>
-    Private Sub frmAirGK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmAirGK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cbxAcctng.Checked = True
     End Sub
 
@@ -631,6 +631,7 @@ Public Class frmAirGK
 
         ' Rows go out in order 1 to 8, each as its own command. No host reply is read between
         ' sends, so a rejected row does not stop later rows or the OK result.
+        oSess = New HostSession
         If seg1 <> "" Then
             oSess.Send(seg1, True)
         End If

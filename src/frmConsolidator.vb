@@ -205,6 +205,8 @@ Public Class frmConsolidator
                 bkg.submitto = "C"
             End If
         End If
+        ' A choice in Override Submit To replaces the default by its first letter: S or C.
+        If cboSubmit.Text <> "" Then bkg.submitto = UCase(Mid(cboSubmit.Text, 1, 1))
 
 
         ' When the agency card paid and there is commission, the fare line goes to the supplier

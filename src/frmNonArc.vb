@@ -26,10 +26,10 @@ Public Class frmNonArc
     Private Sub frmNonArc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting these from the global vars settings.
         If oMV.NonARCTT <> "" Then
-            ' A numeric setting is set as the text. Otherwise the first entry starting with it is
-            ' selected, and no match leaves nothing selected.
+            ' A numeric setting is matched against the TvlNum value. Otherwise the first entry
+            ' starting with it is selected, and no match leaves nothing selected.
             If IsNumeric(oMV.NonARCTT) = True Then
-                cboTT.Text = oMV.NonARCTT
+                cboTT.SelectedValue = oMV.NonARCTT
             Else
                 cboTT.SelectedIndex = cboTT.FindString(oMV.NonARCTT)
             End If
