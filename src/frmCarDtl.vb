@@ -29,7 +29,7 @@ Partial Public Class frmCarDtl
 
     ''' <summary>
     ''' Opens the session the car is booked through and sets the defaults no designer control
-    ''' holds: a daily rate picked up at the airport, commission tracked, not prepaid.
+    ''' holds: a daily rate picked up at the airport, commission tracked, not prepaid (no card fields).
     ''' </summary>
     Private Sub frmCarDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
         oSess = New HostSession
@@ -39,6 +39,7 @@ Partial Public Class frmCarDtl
         rdoTrack.Checked = True
         ckBxPPD.Checked = False
         ckBxPPD_CheckedChanged(sender, e)
+        cboPayMethod_SelectedIndexChanged(sender, e)
     End Sub
 
     Private Sub send_cmds()
@@ -59,7 +60,6 @@ Partial Public Class frmCarDtl
         If InStr(oSess.LastResponse.Text, "CHECK DATE") > 0 Then
             cardateerror = True
             lblErr.Text = "Invalid Date"
-            cardateerror = False
             Exit Sub
         End If
         'get the segment number of the car
@@ -165,8 +165,8 @@ Partial Public Class frmCarDtl
             txtComm.Focus()
             Exit Sub
         End If
-        ' cartypeerror is set by send_cmds during an earlier click, so a rejected car type is only
-        ' reported the next time Next is pressed.
+        ' send_cmds sets cartypeerror or cardateerror when the terminal refuses the car; this
+        ' handler then runs again at once to report it here, before any remark is sent.
         If cartypeerror Then
             cartypeerror = False
             lblErr.Text = "Invalid Car Type"
@@ -305,6 +305,7 @@ Partial Public Class frmCarDtl
         ' send_cmds must run before carMsCmd is built, because it sets msNum from the booked
         ' segment.
         send_cmds()
+        If cartypeerror Or cardateerror Then btnOk_Click(sender, e) : Exit Sub
 
         'Send RII message
         If txtRII1.TextLength > 0 Then carRiiCmd = "RII" & carcompany & " " & txtRII1.Text & ";"

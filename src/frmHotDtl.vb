@@ -55,9 +55,10 @@ Public Class frmHotDtl
     ''' </summary>
     Private Sub frmHotDtl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oPnr = New s1aPNR.PNR
+        oSess = New k1aHostToolKit.HostSession
         oPnr.RetrieveCurrent(oSess)
         totalpax = oPnr.NameElements.count
-        cboNumpax.SelectedItem = totalpax
+        cboNumpax.SelectedItem = CStr(totalpax)
         If totalpax > 1 Then
             cboPsgrAssoc.SelectedItem = "1"
             lblErr.Text = "Passenger Select Required. It has been set to 1"
@@ -443,6 +444,13 @@ Public Class frmHotDtl
         'Send the RII commands
         send_RIICmds()
 
+        If rdoPpd.Checked Then
+            SubmitTo = "S"
+            If rdoTrack.Checked Then
+                remark2 = vendet
+                vendet = "0"
+            End If
+        End If
         'make a ms command
         htlMsCmd = "RM*MS" & msNum & SubmitTo & " *VC" & vencode & " *TF" + Format(CDbl(lblBkgTtl.Text), "F") & " *CM$" & vendet & " *TT2 *NR1 *CF" & bkg.cfm & " *NP" & CStr(bkg.numpax)
         htlMsCmd = htlMsCmd & " *SD" + Format(bkg.depdate, "ddMMMyy") + " *ED" + Format(bkg.retdate, "ddMMMyy")
@@ -481,11 +489,6 @@ Public Class frmHotDtl
                 End If
             End If
             htlRiaCmd = htlRiaCmd + ";RIU " + phdata
-            SubmitTo = "S"
-            If rdoTrack.Checked Then
-                remark2 = vendet
-                vendet = "0"
-            End If
             'send ria command
             send_RIACmds()
             ' runinv is public and is set True only when the agent asks for an invoice after a
@@ -513,7 +516,6 @@ Public Class frmHotDtl
         htlSegNo = ""
         htlRiiCmd = ""
         msNum = ""
-        SubmitTo = ""
         bkg.g_htlcmd = ""
         bkg.g_htlRiaCmd = ""
         Me.DialogResult = Windows.Forms.DialogResult.No
@@ -595,7 +597,7 @@ Public Class frmHotDtl
             frmGenReqDialog.txtInfo.Text = htlSegNo
             frmGenReqDialog.ShowDialog()
             If Len(frmGenReqDialog.txtInfo.Text) = 0 Then
-                Do While frmGenReqDialog.txtInfo.Text <> ""
+                Do While frmGenReqDialog.txtInfo.Text = ""
                     frmGenReqDialog.lblInfo.Text = "Enter the segment number for your hotel"
                     frmGenReqDialog.txtInfo.Text = htlSegNo
                     frmGenReqDialog.ShowDialog()
@@ -731,7 +733,7 @@ Public Class frmHotDtl
                 If rdoNightly.Checked Then
                     lblBkgTtl.Text = Format(CDbl(cboNts.Text) * CDbl(txtAmt.Text), "F")
                 Else
-                    If rdoTrack.Checked Then
+                    If rdoTotal.Checked Then
                         lblBkgTtl.Text = txtAmt.Text
                     End If
                 End If

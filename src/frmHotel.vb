@@ -47,7 +47,7 @@ Public Class frmHotel
             oResp = oSess.Send("HL" & txtChain.Text & txtCityCode.Text, True)
         End If
         ShowHotSelDialog()
-        If frmhotsel.DialogResult = Windows.Forms.DialogResult.No Then
+        If frmhotsel.DialogResult <> Windows.Forms.DialogResult.OK Then
             Me.Show()
             Exit Sub
         End If
