@@ -36,9 +36,9 @@ Public Class frmDelExRmks
             delCmd = "XE"
             Dim j As Integer
             For j = 0 To clbRmks.CheckedItems.Count - 1
-                ' The first two characters of each checked item carry the element number. Example:
-                ' items "12 ..." and "15 ..." build "XE12,15,".
-                delCmd = delCmd & Mid(clbRmks.CheckedItems(j), 1, 2) & ","
+                ' The first two characters of each checked item carry the element number, with a
+                ' space after one digit. Example: items "9  ..." and "15 ..." build "XE9,15,".
+                delCmd = delCmd & Trim(Mid(clbRmks.CheckedItems(j), 1, 2)) & ","
             Next
             ' Drops the trailing comma, so "XE12,15," becomes "XE12,15".
             delCmd = Mid(delCmd, 1, Len(delCmd) - 1)

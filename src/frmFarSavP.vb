@@ -97,9 +97,9 @@ Public Class frmFarSavP
                 End If
             End If
         Else
-            ' GetTst sets ttlfare. If the retrieval fails or the pick is cancelled, ttlfare keeps
-            ' its earlier value, 0 at first. Format "F" turns 1234.5 into "1234.50".
-            GetTst()
+            ' GetTst sets ttlfare. If the retrieval fails or the pick is cancelled, the form stays
+            ' open. Format "F" turns 1234.5 into "1234.50".
+            If Not GetTst() Then Exit Sub
             fare = Format(ttlfare, "F")
             bkg.fsFull = fare
         End If
@@ -176,7 +176,7 @@ Public Class frmFarSavP
         End If
     End Sub
 
-    Private Sub GetTst()
+    Private Function GetTst() As Boolean
         Dim i As Short = 2
         Dim line As String
         Dim tstcounter As Integer = 0
@@ -196,7 +196,7 @@ Public Class frmFarSavP
             oTST.RetrieveCurrentTst(oSess)
         Catch ex As Exception
             MsgBox("TST Retrieve Error " & ex.Message)
-            Exit Sub
+            Exit Function
         End Try
         tstcounter = 1
         line = oSess.LastResponse.GetLineFromBuffer(1)
@@ -242,7 +242,7 @@ Public Class frmFarSavP
                         ' On cancel the form is shown again and ttlfare is left unchanged.
                         If fm.DialogResult = Windows.Forms.DialogResult.No Then
                             Me.Show()
-                            Exit Sub
+                            Exit Function
                         Else
                             oTST.RetrieveSpecificTst(oSess, "TQT/T" & fm.tqt)
                         End If
@@ -255,7 +255,7 @@ Public Class frmFarSavP
                     fm.ShowDialog()
                     If fm.DialogResult = Windows.Forms.DialogResult.No Then
                         Me.Show()
-                        Exit Sub
+                        Exit Function
                     Else
                         oTST.RetrieveSpecificTst(oSess, "TQT/T" & fm.tqt)
                     End If
@@ -285,6 +285,7 @@ Public Class frmFarSavP
         End If
         Me.Cursor = Cursors.Default
         Me.Refresh()
-    End Sub
+        Return True
+    End Function
 
 End Class

@@ -15,7 +15,8 @@ Public Class frmFareSave
         Set(ByVal Value As DataSet1)
             DataSet1 = Value
             Me.FCBindingSource.DataSource = DataSet1
-
+            ' The caller stops the job when there is no reason code to choose.
+            If Me.FCBindingSource.Count < 1 Then novendors = True
 
         End Set
     End Property

@@ -299,10 +299,9 @@ Public Class frmLimo
                 outSplInst = txtSplInstOut.Text + ","
             End If
 
-            ' The special instructions go into the line as raw text, with any line breaks kept.
-            ' They are not taken from the comma-joined outSplInst.
+            ' The special instructions go into the line joined with commas, like the addresses.
             If txtSplInstOut.Text <> "" Then
-                tfraRUCmd = tfraRUCmd + txtSplInstOut.Text
+                tfraRUCmd = tfraRUCmd + outSplInst
             End If
             ' Only one trailing comma is stripped, and this must happen before the passenger
             ' association is added, so that "/P2" follows the last field directly.
@@ -349,6 +348,7 @@ Public Class frmLimo
                     inTransfersTo = txtToIn.Text + ","
                 End If
                 tfrbRUCmd = tfrbRUCmd + "Drop Off at: " + inTransfersTo
+                outSplInst = ""
                 If txtSplInstIn.Lines.Length > 1 Then
                     Dim t As Integer
 
@@ -364,7 +364,7 @@ Public Class frmLimo
                     outSplInst = txtSplInstIn.Text + ","
                 End If
                 If txtSplInstIn.Text <> "" Then
-                    tfrbRUCmd = tfrbRUCmd + txtSplInstIn.Text
+                    tfrbRUCmd = tfrbRUCmd + outSplInst
                 End If
                 If tfrbRUCmd.EndsWith(",") Then
                     tfrbRUCmd = Mid(tfrbRUCmd, 1, Len(tfrbRUCmd) - 1)
@@ -455,11 +455,10 @@ Public Class frmLimo
                     Else
                         payCmd += "RM*MS" + bkg.msNum + " *FP" + bkg.fop + payReconcile + psgrAssoc1 + ";"
                     End If
-                    payCmd += "RIA " + Format(AIn, "F") + "-MLimo 2 Charges"
+                    payCmd += "RIA " + Format(AIn, "F") + "-MLimo 2 Charges" + psgrAssoc1
                     If bkg.fop = "CC" Then
-                        payCmd += ";RIA -" + Format(AIn, "F") + "-MLimo 2 Prepaid by " + bkg.fop
+                        payCmd += ";RIA -" + Format(AIn, "F") + "-MLimo 2 Prepaid by " + bkg.fop + psgrAssoc1
                     End If
-                    payCmd += psgrAssoc1
                 End If
 
             End If
