@@ -198,7 +198,7 @@ Partial Public Class clsBkg
                 CCname = "CASH"
             Else
                 If fopline.Contains("CC") Then
-                    CCname = ParseCCFOP(Mid(fopline, InStr(fopline, "CC", CompareMethod.Binary), Len(fopline) - InStr(fopline, "CC", CompareMethod.Binary)))
+                    CCname = ParseCCFOP(Mid(fopline, InStr(fopline, "CC", CompareMethod.Binary), Len(fopline) - InStr(fopline, "CC", CompareMethod.Binary) + 1))
                 End If
             End If
         End If

@@ -203,8 +203,8 @@ Public Class frmFeeMCO
         Else
             ' The PNR is read again because the host assigns the new element number.
             oPnr.RetrievePNR(oSess, "RTM")
-            ' Every ARC MCO element gets a payment link. This includes one that was kept when the
-            ' delete was declined.
+            ' The new MCO is the last ARC MCO element; only it gets the payment link, as one kept
+            ' when the delete was declined has its own.
             For Each elMCO In oPnr.OtherElements
                 Dim ModTmp As String = ""
                 ModTmp = elMCO.Text
@@ -212,11 +212,11 @@ Public Class frmFeeMCO
                     If InStr(ModTmp, "XD ARC") > 0 Then
                         If elMCO.elementno > 0 Then
                             newMCOelno = CStr(elMCO.elementno)
-                            oSess.Send("FP" & feefop & "/L" & newMCOelno, True)
                         End If
                     End If
                 End If
             Next
+            If newMCOelno > 0 Then oSess.Send("FP" & feefop & "/L" & newMCOelno, True)
             ' The session and PNR are released, so the dialog cannot send again.
             oSess = Nothing
             oPnr = Nothing

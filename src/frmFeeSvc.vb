@@ -119,7 +119,7 @@ Public Class frmFeeSvc
                 feeRecCount = feeRecCount + 1
             End If
             If InStr(sCmd, "RIU ") > 0 Then
-                ' An RIU remark already on the record clears the default RIU line, so no new RIU
+                ' An RIU remark kept on the record clears the default RIU line, so no new RIU
                 ' is sent unless CC Merchant rebuilds it.
                 feeRIUCmd = ""
                 If feedelCmd <> "" Then
@@ -152,6 +152,9 @@ Public Class frmFeeSvc
         If feedelCmd <> "" Then
             If MsgBox("Old Service Fees exist. Delete?", MsgBoxStyle.YesNo, "Delete Old Fees") = MsgBoxResult.No Then
                 feedelCmd = ""
+            Else
+                ' The old RIU goes with the old fees, so the new fee gets the default RIU line again.
+                feeRIUCmd = "RIUCHECK"
             End If
         End If
     End Sub
