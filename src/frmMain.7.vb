@@ -867,6 +867,26 @@ Partial Public Class frmMain
         Timer1.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' Enters a retention segment for the home city on the date the agent gives; the date offered is
+    ''' defaultretentiondays from today.
+    ''' </summary>
+    Private Sub btnRetention_Click(sender As Object, e As EventArgs) Handles btnRetention.Click
+        Dim frmRetDate As New frmGenReq
+        frmRetDate.Text = "Retention Segment"
+        frmRetDate.lblInfo.Text = "Retention Date (DDMMMYY)"
+        frmRetDate.txtInfo.Text = UCase(Format(Today.AddDays(oMV.defaultretentiondays), "ddMMMyy"))
+        Do
+            If frmRetDate.ShowDialog() <> DialogResult.OK Then Exit Sub
+            If IsDate(frmRetDate.geninfo) Then Exit Do
+            frmRetDate.lblErr.Text = "Retention Date is Required"
+        Loop
+        oSess = New k1aHostToolKit.HostSessionClass
+        oResp = oSess.Send("RU1AHK1" & oMV.HomeCity & UCase(Format(CDate(frmRetDate.geninfo), "ddMMM")) & "/RETENTION", True)
+        If InStr(oResp.Text, "RP/") = 0 Then MsgBox(oResp.Text, , "Retention Segment")
+        oSess = Nothing
+    End Sub
+
 #Region "Componet Designer"
 
 #End Region
