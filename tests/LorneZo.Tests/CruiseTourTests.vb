@@ -77,16 +77,8 @@ Public Class CruiseTourTests
             .On(Of LorneZo.frmSending)(Sub(f) f.btnOk.PerformClick())
     End Function
 
-    ''' <summary>Clicks the main window's button with the driver answering, and fails on any driver fault.</summary>
-    Private Shared Sub Run(btn As Button, drv As ModalDriver)
-        Using drv
-            btn.PerformClick()
-            drv.AssertClean()
-        End Using
-    End Sub
-
     Private Shared Function Entries(host As TestHost) As String()
-        Return host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).
+        Return host.TranscriptLines().
             Where(Function(l) l.StartsWith("> ")).Select(Function(l) l.Substring(2)).ToArray()
     End Function
 
@@ -112,7 +104,7 @@ Public Class CruiseTourTests
         Using host As New TestHost()
             Dim main = host.StartMain()
             Dim err = "", ships = ""
-            Run(main.btnCruise, Chain(New ModalDriver(40) _
+            TestHost.Run(main.btnCruise, Chain(New ModalDriver(40) _
                 .On(Of LorneZo.frmCruise)(Sub(f)
                                               FillCruise(f)
                                               ships = String.Join("|", f.cboShips.Items.Cast(Of Object).Select(AddressOf f.cboShips.GetItemText))
@@ -145,7 +137,7 @@ Public Class CruiseTourTests
             Assert.Equal("Return Date Must be later than Depart Date None", err)
             Assert.Equal("SUNWAVE HARMONY|SUNWAVE MERIDIAN", ships)
             Assert.True(main.Visible)
-            Run(main.btnCruise, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick())))
+            TestHost.Run(main.btnCruise, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick())))
             InOrder(host, "RU1A HK2MIA05Mar*CRUISE/7 night cruise on SUNWAVE CRUISES SUNWAVE MERIDIAN departing from MIAMI on March 5 2027",
                     "RII Price is Cruise Only", "RII Confirmation number is AB12", "RII Cabin number is 8123 on the Lido Deck",
                     "RII Returning to MIAMI on March 12 2027", "RII Your pre-cruise package at the Bayfront Hotel",
@@ -168,7 +160,7 @@ Public Class CruiseTourTests
         Using host As New TestHost()
             Dim main = host.StartMain()
             Dim err = ""
-            Run(main.btnTour, Chain(New ModalDriver(40) _
+            TestHost.Run(main.btnTour, Chain(New ModalDriver(40) _
                 .On(Of LorneZo.frmInsOpts)(Sub(f) Tick(f.btnOk, f.rdoBtn3ptyIns)) _
                 .On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                f.cboVendor.SelectedIndex = 1
@@ -186,7 +178,7 @@ Public Class CruiseTourTests
                                            End Sub) _
                 .On(Of LorneZo.frmPayment)(Sub(f) Deposit(f, "400.00", "1400.00"))))
             Assert.Equal("Confirmation/Policy Number required", err)
-            Run(main.btnTour, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick())))
+            TestHost.Run(main.btnTour, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick())))
             InOrder(host, "RU1A HK2CUN10Apr*TOUR/7 night tour with GLOBEWAY VACATIONS at Playa Grande departing on April 10 2027",
                     "RU1A HK2CUN" & Format(Today, "ddMMM") & "/Travel Insurance from GUARDWAY TRIP PROTECTION at a cost of 179.00 Policy number P77",
                     "RII Confirmation number is GW778", "RII Tour includes 2 meals per day", "RIA 1800.00-MTour Total",
@@ -211,7 +203,7 @@ Public Class CruiseTourTests
             Dim main = host.StartMain()
             Dim totals As New List(Of String)
             Dim discounts = 0
-            Run(main.btnCruise, Chain(New ModalDriver(40) _
+            TestHost.Run(main.btnCruise, Chain(New ModalDriver(40) _
                 .On(Of LorneZo.frmPricing)(Sub(f)
                                                f.txtFare.Text = "1000.00"
                                                f.txtTaxes.Text = "100.00"
@@ -277,7 +269,7 @@ Public Class CruiseTourTests
                                                f.txtInvCmdLine.Text = "INVJ/RM"
                                                f.btnOk.PerformClick()
                                            End Sub))
-            Run(main.btnCruise, drv)
+            TestHost.Run(main.btnCruise, drv)
             Assert.Equal(2, drv.Log.Where(Function(l) l.StartsWith("frmPricing")).Count())
             Assert.Equal(New Date(2027, 3, 12), back)
             Assert.Equal({"RFLORNEZO;ER", "INVJ/RM"}, Entries(host).Where(Function(e) e.StartsWith("RF") Or e.StartsWith("IN")))
@@ -297,7 +289,7 @@ Public Class CruiseTourTests
         Using host As New TestHost()
             Dim main = host.StartMain()
             Dim total = ""
-            Run(main.btnCruise, Chain(New ModalDriver(40) _
+            TestHost.Run(main.btnCruise, Chain(New ModalDriver(40) _
                 .On(Of LorneZo.frmCliOpts)(Sub(f) Tick(f.btnOk, f.rdoEnterClient)) _
                 .On(Of LorneZo.frmClientInfo)(Sub(f)
                                                   f.txtFirstName.Text = "JOHN"
@@ -373,7 +365,7 @@ Public Class CruiseTourTests
                                                   shown.Add(f.cboCruiseLine.Text & " " & f.txtSegCity.Text & " " & f.txtTtlPrice.Text & " " & f.txtComm.Text)
                                                   If shown.Count = 1 Then f.btnBack.PerformClick() Else f.btnOK.PerformClick()
                                               End Sub))
-            Run(main.btnCruise, drv)
+            TestHost.Run(main.btnCruise, drv)
             Assert.Equal(2, drv.Log.Where(Function(l) l.StartsWith("frmDelRmks")).Count())
             Assert.Equal({"ATLANTIC STAR LINE FLL 1550.00 200.00", "ATLANTIC STAR LINE FLL 1550.00 200.00"}, shown)
             Assert.Contains("XE12", Entries(host))

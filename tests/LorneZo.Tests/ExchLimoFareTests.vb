@@ -7,7 +7,7 @@ Public Class ExchLimoFareTests
 
     ''' <summary>The entries sent from the first one starting with <paramref name="first"/> on.</summary>
     Private Shared Function EntriesFrom(host As TestHost, first As String) As String()
-        Dim all = host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).
+        Dim all = host.TranscriptLines().
             Where(Function(l) l.StartsWith("> ")).ToList()
         Return all.Skip(all.FindIndex(Function(l) l.StartsWith("> " & first))).ToArray()
     End Function

@@ -10,7 +10,7 @@ Public Class FeeTests
 
     ''' <summary>The entries and typed text from the fee form's PNR display on.</summary>
     Private Shared Function Entries(host As TestHost) As String()
-        Return host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).
+        Return host.TranscriptLines().
             Where(Function(l) Not l.StartsWith("[")).SkipWhile(Function(l) Not l.StartsWith("> RT")).ToArray()
     End Function
 

@@ -169,7 +169,7 @@ Public Class HotelCarTests
 
     ''' <summary>The terminal's entries (typed keys left out).</summary>
     Private Shared Function Entries(host As TestHost) As String()
-        Return host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).Where(Function(l) l.StartsWith(">")).ToArray()
+        Return host.TranscriptLines().Where(Function(l) l.StartsWith(">")).ToArray()
     End Function
 
     ''' <summary>frmHotDtl on its own for a hotel already chosen, filled by fill, then Next.</summary>

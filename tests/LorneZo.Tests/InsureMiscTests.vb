@@ -7,15 +7,8 @@ Public Class InsureMiscTests
         File.WriteAllText(cfg, File.ReadAllText(cfg).Replace(was, now))
     End Sub
 
-    Private Shared Sub Run(btn As Button, drv As ModalDriver)
-        Using drv
-            btn.PerformClick()
-            drv.AssertClean()
-        End Using
-    End Sub
-
     Private Shared Function Entries(host As TestHost) As String()
-        Return host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).
+        Return host.TranscriptLines().
             Where(Function(l) l.StartsWith("> ")).Select(Function(l) l.Substring(2)).ToArray()
     End Function
 
@@ -45,7 +38,7 @@ Public Class InsureMiscTests
             Dim main = host.StartMain()
             Dim started = Entries(host).Length
             Dim err = ""
-            Run(main.btnInsure, New ModalDriver(30) _
+            TestHost.Run(main.btnInsure, New ModalDriver(30) _
                 .On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                FillInsurance(f)
                                                f.btnOk.PerformClick()
@@ -72,7 +65,7 @@ Public Class InsureMiscTests
             Dim main = host.StartMain()
             Dim started = Entries(host).Length
             Dim before = host.Pnr()
-            Run(main.btnInsure, New ModalDriver(30).On(Of LorneZo.frmIns3Pty)(Sub(f)
+            TestHost.Run(main.btnInsure, New ModalDriver(30).On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                                                  FillInsurance(f)
                                                                                  f.cboInsureFor.Text = "Air"
                                                                                  f.Close()
@@ -92,7 +85,7 @@ Public Class InsureMiscTests
             Setting(host, "INS3PTY:N", "INS3PTY:Y")
             Dim main = host.StartMain()
             Dim started = Entries(host).Length
-            Run(main.btnInsure, New ModalDriver(30) _
+            TestHost.Run(main.btnInsure, New ModalDriver(30) _
                 .On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                FillInsurance(f)
                                                f.cboInsureFor.Text = "Air"
@@ -113,7 +106,7 @@ Public Class InsureMiscTests
             Dim started = Entries(host).Length
             Dim err = ""
             Dim vendors As String() = Nothing
-            Run(main.btnMisc, New ModalDriver(30) _
+            TestHost.Run(main.btnMisc, New ModalDriver(30) _
                 .On(Of LorneZo.frmInvType)(Sub(f) f.btnFull.PerformClick()) _
                 .On(Of LorneZo.frmDelRmks)(Sub(f) f.btnOK.PerformClick()) _
                 .On(Of LorneZo.frmMisc)(Sub(f)
@@ -193,7 +186,7 @@ Public Class InsureMiscTests
                                               If invs = 1 Then f.btnBack.PerformClick() Else f.btnOk.PerformClick()
                                           End Sub) _
                 .On(Of LorneZo.frmSending)(Sub(f) f.btnOk.PerformClick())
-            Run(main.btnMisc, drv)
+            TestHost.Run(main.btnMisc, drv)
             Assert.Equal(2, drv.Log.Where(Function(s) s.StartsWith("frmPayment")).Count())
             Dim pnr = host.Pnr()
             Assert.Contains("RIA -20.00-MAgency Discount", pnr)
@@ -208,7 +201,7 @@ Public Class InsureMiscTests
             Dim main = host.StartMain()
             Dim started = Entries(host).Length
             Dim err = ""
-            Run(main.btnCInfo, New ModalDriver(30) _
+            TestHost.Run(main.btnCInfo, New ModalDriver(30) _
                 .On(Of LorneZo.frmClientInfo)(Sub(f)
                                                   f.txtFirstName.Text = "ANN"
                                                   f.txtLastName.Text = "JONES"
@@ -252,7 +245,7 @@ Public Class InsureMiscTests
             Setting(host, "PRINTAIAN:Y", "PRINTAIAN:N")
             Dim main = host.StartMain()
             Dim started = Entries(host).Length
-            Run(main.btnCInfo, New ModalDriver(30) _
+            TestHost.Run(main.btnCInfo, New ModalDriver(30) _
                 .On(Of LorneZo.frmClientInfo)(Sub(f)
                                                   f.txtFirstName.Text = "ANN"
                                                   f.txtLastName.Text = "JONES"

@@ -26,7 +26,7 @@ Public Class SendTests
     End Sub
 
     Private Shared Function Entries(host As TestHost) As String()
-        Return host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries).
+        Return host.TranscriptLines().
             Where(Function(l) Not l.StartsWith("[")).ToArray()
     End Function
 

@@ -14,7 +14,7 @@ Public Class SetupTests
     End Function
 
     Private Shared Function Lines(host As TestHost) As String()
-        Return host.Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        Return host.TranscriptLines()
     End Function
 
     ''' <summary>The text typed into the profile (not entered), joined by "|".</summary>

@@ -40,6 +40,19 @@ Public Class TestHost
         Return If(File.Exists(p), File.ReadAllText(p), "")
     End Function
 
+    ''' <summary>The transcript's lines: entries ("&gt; "), typed text ("~ ") and keys ("[KEY]").</summary>
+    Public Function TranscriptLines() As String()
+        Return Transcript().Split({vbCrLf, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>Clicks a main-window button with the driver answering, and fails on any driver fault.</summary>
+    Public Shared Sub Run(btn As Button, drv As ModalDriver)
+        Using drv
+            btn.PerformClick()
+            drv.AssertClean()
+        End Using
+    End Sub
+
     Public Function Pnr() As String
         Return File.ReadAllText(Path.Combine(Dir, "pnr.txt"))
     End Function

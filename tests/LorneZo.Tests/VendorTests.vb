@@ -74,6 +74,34 @@ Public Class VendorTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' frmVendorAdd's hidden Convert reads the RezCue config through NewDataSet (at C:\Program Files\…,
+    ''' which here resolves under the working folder) and types each tour vendor as a note.
+    ''' </summary>
+    <Fact>
+    Public Sub A_RezCue_config_is_read_through_NewDataSet_and_its_tour_vendors_typed()
+        Using host As New TestHost()
+            Dim cwd = Environment.CurrentDirectory
+            Environment.CurrentDirectory = host.Dir
+            Try
+                Directory.CreateDirectory("C:/Program Files/RezCueServer")
+                File.WriteAllText("C:/Program Files/RezCueServer/RezCueConfig.xml",
+                    "<settings><rescard>Y</rescard><tourvendors><tourvendor><tourvendorname>GLOBUS TOURS</tourvendorname>" &
+                    "<tourvendorid>GLO</tourvendorid></tourvendor><tourvendor><tourvendorname>COSMOS</tourvendorname>" &
+                    "<tourvendorid>COS</tourvendorid></tourvendor></tourvendors></settings>")
+                Dim lines = Click(host, Function(m) m.mnuVATourVendorsToolStripMIAdd, Function(d) d.On(Of LorneZo.frmVendorAdd)(
+                    Sub(f)
+                        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                            Invoke(f.btnConvert, {EventArgs.Empty})
+                        f.btnCancel.PerformClick()
+                    End Sub))
+                Assert.Equal({"~ V", "~ GLO        GLOBUS TOURS", "~ V", "~ COS        COSMOS"}, lines.Where(Function(l) l.StartsWith("~")))
+            Finally
+                Environment.CurrentDirectory = cwd
+            End Try
+        End Using
+    End Sub
+
     <Fact>
     Public Sub A_tour_vendor_picked_in_the_list_is_overwritten_on_its_line()
         Using host As New TestHost()
