@@ -76,6 +76,13 @@ Partial Public Class clsBkg
     End Sub
 
     ''' <summary>
+    ''' The invoice total as priced: price, taxes, air, vendor insurance and transfers.
+    ''' </summary>
+    Public Function PricedTotal() As Double
+        Return ttlprice + ttltaxes + ttlairfare + ttlairtax + ttlvenins + ttltransfers
+    End Function
+
+    ''' <summary>
     ''' Keeps the first four and last four characters and fills the rest with X, e.g.
     ''' 1234567812345678 becomes 1234XXXXXXXX5678. Input needs at least 8 characters; shorter input
     ''' makes PadLeft or Substring throw.

@@ -111,8 +111,7 @@ Public Class frmDiscounts
         ' discAmtTtl is only current after the UpdateTotal call above, so that call must stay
         ' before this subtraction. The total is taken again from the pricing amounts, so coming
         ' back here from payment does not take the discount off twice.
-        bkg.invtotal = bkg.ttlprice + bkg.ttltaxes + bkg.ttlairfare + bkg.ttlairtax _
-                         + bkg.ttlvenins + bkg.ttltransfers - discAmtTtl
+        bkg.invtotal = bkg.PricedTotal() - discAmtTtl
         bkg.g_discCmd = disRIACmd
         bkg.ttldiscount = discAmtTtl ' Needed for invoice xml remarks
         Me.DialogResult = DialogResult.OK

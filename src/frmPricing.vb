@@ -190,8 +190,7 @@ Public Class frmPricing
 
         ' The invoice total adds vendor insurance and transfers, which come from bkg and are not
         ' entered here. For example 2000.00 + 175.00 + 600.00 + 80.00 + 120.00 + 0 = 2975.00.
-        bkg.invtotal = bkg.ttlprice + bkg.ttltaxes + bkg.ttlairfare + bkg.ttlairtax _
-                         + bkg.ttlvenins + bkg.ttltransfers
+        bkg.invtotal = bkg.PricedTotal()
 
         bkg.g_priCmd = priCmd
         ' Setting DialogResult closes the modal form and returns OK to the caller.
