@@ -139,7 +139,7 @@ Public Class ExchLimoFareTests
                 Assert.StartsWith(want(i), sent(i))
             Next
             Dim pnr = host.Pnr()
-            Assert.Contains(" 9 RU1A HK1MIA15Jan*LIMO/GLOBEWAY VACATIONS at 305-555-1212,Conf #: C123 Est. Ttl: " & Format(150.0, "C") &
+            Assert.Contains(" 9 RU1A HK1MIA15Jan*LIMO/GLOBEWAY VACATIONS at 305-555-1212,Conf #: C123 Est. Ttl: $150.00" &
                             ",Vehicle Type: SEDAN,Pickup from: MIA,Pickup at: 10:30 AM,Drop Off at: 1 OCEAN DR,CHILD SEAT,TWO BAGS/P2" & vbLf, pnr.Replace(vbCr, ""))
             Assert.Contains("Pickup from: 1 OCEAN DR,", pnr)
             Assert.Contains("Drop Off at: MIA/P2", pnr)
