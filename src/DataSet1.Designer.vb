@@ -2719,11 +2719,11 @@ Public Class DataSet1
         
         Public Property UpdateTime() As String
             Get
-                Try 
+                If Me.IsUpdateTimeNull Then
+                    Return String.Empty
+                Else
                     Return CType(Me(Me.tableLastUpdate.UpdateTimeColumn),String)
-                Catch e As System.InvalidCastException
-                    Throw New System.Data.StrongTypingException("StrongTyping_CananotAccessDBNull", e)
-                End Try
+                End If
             End Get
             Set
                 Me(Me.tableLastUpdate.UpdateTimeColumn) = value

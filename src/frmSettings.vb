@@ -622,7 +622,7 @@ Public Class frmSettings
 
             ' Setting these radios raises their CheckedChanged handlers, which also set setDirty.
             If omv.ClientFoneIF = True Then
-                rdoUsePhone.Checked = True
+                If omv.Foneif = 7 Then rdo7Dig.Checked = True Else rdoUsePhone.Checked = True
             Else
                 rdoNofone.Checked = True
             End If

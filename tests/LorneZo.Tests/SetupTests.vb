@@ -29,6 +29,7 @@ Public Class SetupTests
     <Fact>
     Public Sub Default_Settings_rewrites_TCONFIG_with_what_was_read_and_entered_then_reloads()
         Using host As New TestHost()
+            StartTests.EditProfile(host, "TCONFIG", "FONEIF:10", "FONEIF:7")
             Dim main = Fresh(host)
             Dim oldSettings = main.oMV
             Dim refused As String = Nothing
@@ -49,6 +50,7 @@ Public Class SetupTests
             Dim expected = File.ReadAllLines(StartTests.Prof(host, "TCONFIG")).Where(Function(l) l.StartsWith("C ") AndAlso
                                Not l.StartsWith("C REFRESH:") AndAlso Not l.StartsWith("C INSVEN")).Select(Function(l) l.Substring(2).Replace("HOMECITY:MIA", "HOMECITY:FLL"))
             Assert.Equal(expected, Typed(host).Split("|"c).Where(Function(l) l.Contains(":") AndAlso Not l.StartsWith("REFRESH:")))
+            Assert.Contains("FONEIF:7", Typed(host).Split("|"c))
             Assert.Equal({"> PDN/TCONFIG/", "> PM", "> PN", "> MS4"}, Lines(host).Where(Function(l) l.StartsWith(">")).Take(4))
             Dim reload = After(host, "> PEE")
             Assert.Contains("> PDN/TCONFIG/,NOT/C", reload)

@@ -170,6 +170,7 @@ Public Class StartTests
             Assert.DoesNotContain("> PCN/TCONFIG", t)
             Assert.Contains("> PDN/TCONFIG/" & Environment.NewLine & "> PM" & Environment.NewLine & "> PN" & Environment.NewLine & "> MS4", t)
             Assert.Contains("~ HOMECITY:FLL", t)
+            Assert.True(host.StartMain().Visible)
         End Using
     End Sub
 End Class
