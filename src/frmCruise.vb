@@ -48,7 +48,7 @@ Public Class frmCruise
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         lblErr.Text = ""
 
-        If dtpRet.Value <= dtpDep.Value Then
+        If dtpRet.Value.Date <= dtpDep.Value.Date Then
             lblErr.Text = "Return Date Must be later than Depart Date"
             dtpRet.Focus()
             Exit Sub

@@ -43,11 +43,11 @@ Public Class frmPreCruise
         End If
 
         ' "#.00" drops a leading zero, so 0.5 prints as ".50".
-        preCruCmd = preCruCmd + "RII" + "Pre Cruise package price is " + Format(preCruCst, "#.00")
+        preCruCmd = preCruCmd + "RII" + "Pre Cruise package price is "
         If (rdoBtnAll.Checked = True) Then
-            preCruCmd = preCruCmd + " for all" + ";"
+            preCruCmd = preCruCmd + Format(preCruCst, "#.00") + " for all" + ";"
         Else
-            preCruCmd = preCruCmd + " per person" + ";"
+            preCruCmd = preCruCmd + Format(CDbl(txtAmt.Text), "#.00") + " per person" + ";"
         End If
         preCruCmd = preCruCmd + "RIA" + Format(preCruCst, "#.00") + "-MPre Cruise Package" + ";"
 

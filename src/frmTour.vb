@@ -20,13 +20,13 @@ Public Class frmTour
         lblErr.Text = ""
         ' see if everything except comment is filled in
         Dim ctl As Control
-        ' Focusing each control in turn fires Validating on the field being left. The first
-        ' failing check exits with that field's error shown and the dialog still open. Controls
-        ' with CausesValidation off are skipped.
+        ' Focusing each control in turn fires Validating on the field being left. A failing check
+        ' exits with its error shown and the dialog still open. Controls with CausesValidation off
+        ' are skipped. ValidateChildren, as Mono's Validate() never reports a cancelled check.
         For Each ctl In Me.Controls
             ctl.Focus()
             If ctl.CausesValidation Then
-                If Me.Validate() Then
+                If Me.ValidateChildren() Then
                     Me.DialogResult = DialogResult.None
                 Else
                     Exit Sub
@@ -180,7 +180,7 @@ Public Class frmTour
 
     Private Sub dtpRet_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpRet.Validating
         ' Equal dates are rejected too, forcing at least one night.
-        If dtpRet.Value <= dtpDep.Value Then
+        If dtpRet.Value.Date <= dtpDep.Value.Date Then
             errProv.SetError(dtpRet, "Return Date Must be later than Depart Date")
             dtpRet.Focus()
             e.Cancel = True

@@ -119,6 +119,8 @@ Public Class frmTurAccting
         End If
         If txtSegCity.TextLength <> 3 Then
             lblErr.Text = "Invalid Segment City"
+            txtSegCity.Focus()
+            Exit Sub
         End If
 
         If txtConf.TextLength = 0 Then

@@ -109,6 +109,7 @@ Public Class CruiseTourTests
                                               FillCruise(f)
                                               ships = String.Join("|", f.cboShips.Items.Cast(Of Object).Select(AddressOf f.cboShips.GetItemText))
                                               f.dtpDep.Value = New Date(2027, 3, 5, 9, 0, 0)
+                                              f.dtpRet.Value = New Date(2027, 3, 5, 10, 0, 0)
                                               f.btnOk.PerformClick()
                                               err = f.lblErr.Text & " " & f.DialogResult.ToString()
                                               f.dtpRet.Value = New Date(2027, 3, 12)
@@ -142,7 +143,7 @@ Public Class CruiseTourTests
                     "RII Price is Cruise Only", "RII Confirmation number is AB12", "RII Cabin number is 8123 on the Lido Deck",
                     "RII Returning to MIAMI on March 12 2027", "RII Your pre-cruise package at the Bayfront Hotel",
                     "RII ....is from Mar 4, 2027 to Mar 5, 2027", "RII Hotel to ship transfers are included",
-                    "RII Pre Cruise package price is 300.00 per person", "RIA 300.00-MPre Cruise Package",
+                    "RII Pre Cruise package price is 150.00 per person", "RIA 300.00-MPre Cruise Package",
                     "RII PLEASE RECONFIRM ALL FLIGHTS 72 HOURS BEFORE DEPARTURE", "RII A VALID PASSPORT IS REQUIRED",
                     "RII THANK YOU FOR CHOOSING BAYSIDE TRAVEL", "RIA 2000.00-MCruise Total", "RIA 150.00-MMisc. Cruise Charges",
                     "RIA -100.00-MAgency Discount",
@@ -159,8 +160,16 @@ Public Class CruiseTourTests
     Public Sub Tour_deposit_with_insurance_for_two_then_the_final_payment_reach_the_PNR()
         Using host As New TestHost()
             Dim main = host.StartMain()
-            Dim err = ""
+            Dim err = "", dateErr = "", cityErr = ""
             TestHost.Run(main.btnTour, Chain(New ModalDriver(40) _
+                .On(Of LorneZo.frmTour)(Sub(f)
+                                            FillTour(f)
+                                            f.dtpRet.Value = New Date(2027, 4, 10, 10, 0, 0)
+                                            f.btnOk.PerformClick()
+                                            dateErr = f.errProv.GetError(f.dtpRet) & " " & f.DialogResult.ToString()
+                                            f.dtpRet.Value = New Date(2027, 4, 17)
+                                            f.btnOk.PerformClick()
+                                        End Sub) _
                 .On(Of LorneZo.frmInsOpts)(Sub(f) Tick(f.btnOk, f.rdoBtn3ptyIns)) _
                 .On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                f.cboVendor.SelectedIndex = 1
@@ -178,7 +187,16 @@ Public Class CruiseTourTests
                                            End Sub) _
                 .On(Of LorneZo.frmPayment)(Sub(f) Deposit(f, "400.00", "1400.00"))))
             Assert.Equal("Confirmation/Policy Number required", err)
-            TestHost.Run(main.btnTour, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick())))
+            TestHost.Run(main.btnTour, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick()) _
+                .On(Of LorneZo.frmTurAccting)(Sub(f)
+                                                  f.txtSegCity.Text = ""
+                                                  f.btnOK.PerformClick()
+                                                  cityErr = f.lblErr.Text & " " & f.DialogResult.ToString()
+                                                  f.txtSegCity.Text = "CUN"
+                                                  f.btnOK.PerformClick()
+                                              End Sub)))
+            Assert.Equal("Return Date Must be later than Depart Date None", dateErr)
+            Assert.Equal("Invalid Segment City None", cityErr)
             InOrder(host, "RU1A HK2CUN10Apr*TOUR/7 night tour with GLOBEWAY VACATIONS at Playa Grande departing on April 10 2027",
                     "RU1A HK2CUN" & Format(Today, "ddMMM") & "/Travel Insurance from GUARDWAY TRIP PROTECTION at a cost of 179.00 Policy number P77",
                     "RII Confirmation number is GW778", "RII Tour includes 2 meals per day", "RIA 1800.00-MTour Total",
