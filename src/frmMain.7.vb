@@ -873,16 +873,17 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub btnRetention_Click(sender As Object, e As EventArgs) Handles btnRetention.Click
         Dim frmRetDate As New frmGenReq
+        Dim retDate As Date
         frmRetDate.Text = "Retention Segment"
         frmRetDate.lblInfo.Text = "Retention Date (DDMMMYY)"
         frmRetDate.txtInfo.Text = UCase(Format(Today.AddDays(oMV.defaultretentiondays), "ddMMMyy"))
         Do
             If frmRetDate.ShowDialog() <> DialogResult.OK Then Exit Sub
-            If IsDate(frmRetDate.geninfo) Then Exit Do
+            If Date.TryParseExact(frmRetDate.geninfo, "ddMMMyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, retDate) Then Exit Do
             frmRetDate.lblErr.Text = "Retention Date is Required"
         Loop
         oSess = New k1aHostToolKit.HostSessionClass
-        oResp = oSess.Send("RU1AHK1" & oMV.HomeCity & UCase(Format(CDate(frmRetDate.geninfo), "ddMMM")) & "/RETENTION", True)
+        oResp = oSess.Send("RU1AHK1" & oMV.HomeCity & UCase(retDate.ToString("ddMMM", Globalization.CultureInfo.InvariantCulture)) & "/RETENTION", True)
         If InStr(oResp.Text, "RP/") = 0 Then MsgBox(oResp.Text, , "Retention Segment")
         oSess = Nothing
     End Sub

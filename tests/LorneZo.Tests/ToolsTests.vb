@@ -2,13 +2,13 @@
 Public Class ToolsTests
 
     <Fact>
-    Public Sub Retention_enters_a_misc_segment_for_the_home_city_after_an_empty_date_is_refused()
+    Public Sub Retention_enters_a_misc_segment_for_the_home_city_after_an_impossible_date_is_refused()
         Using host As New TestHost()
             Dim main = host.StartMain()
             Dim errShown As String = Nothing
             Using drv = New ModalDriver().On(Of LorneZo.frmGenReq)(
                     Sub(f)
-                        If f.txtInfo.Text = "" Then errShown = f.lblErr.Text : f.txtInfo.Text = "15MAR27" Else f.txtInfo.Text = ""
+                        If f.txtInfo.Text = "31FEB27" Then errShown = f.lblErr.Text : f.txtInfo.Text = "15MAR27" Else f.txtInfo.Text = "31FEB27"
                         f.btnOk.PerformClick()
                     End Sub)
                 main.btnRetention.PerformClick()
@@ -16,6 +16,7 @@ Public Class ToolsTests
             End Using
             Assert.Equal("Retention Date is Required", errShown)
             Assert.EndsWith("> RU1AHK1MIA15MAR/RETENTION" & Environment.NewLine, host.Transcript())
+            Assert.Single(host.TranscriptLines(), Function(l) l.StartsWith("> RU1A"))
             Assert.Contains("RU1A HK1MIA15MAR/RETENTION", New k1aHostToolKit.HostSession().Send("RT").Text)
         End Using
     End Sub
