@@ -724,11 +724,6 @@ Public Class frmSettings
                 rdo3ptybook.Checked = True
             End If
 
-            If omv.ClientFoneIF = False Then
-                rdoNofone.Checked = True
-            Else
-                If omv.Foneif = 7 Then rdo7Dig.Checked = True Else If omv.Foneif = 10 Then rdoUsePhone.Checked = True
-            End If
             If omv.NONCCPD Then rdoShowPdYes.Checked = True Else rdoShowPdNo.Checked = True
 
         Else
