@@ -401,10 +401,8 @@ Partial Public Class frmMain
                     ShowNonARCDialog()
                 ElseIf msType = "Consolidator" Then
                     ShowConsolidatorDialog()
-                ElseIf msType = "Limo" Then
-                    Me.Show()
-                ElseIf msType = "Hotel" Then
-                    ' The hotel form has already entered its segment and remarks: back to the main window.
+                ElseIf msType = "Limo" Or msType = "Hotel" Then
+                    ' The hotel form has already entered its segment and remarks: back to the main window too.
                     Me.Show()
                 Else
                     Call ShowPaymentDialog()
