@@ -42,10 +42,10 @@ Public Class clsPnr
                             ' Spaces are stripped before the duplicate test below, so stored lines
                             ' carry no spaces.
                             tempstr = tempstr.Replace(" ", Nothing)
-                            If tempstr <> "" Or tempstr <> ">" Then
-                                ' A line already contained in the gathered text is skipped, which
-                                ' keeps lines repeated across MD pages from being stored twice.
-                                If InStr(pnrtxt, Trim(tempstr), CompareMethod.Binary) = 0 Then
+                            If tempstr <> "" And tempstr <> ">" Then
+                                ' A line equal to one already gathered is skipped, which keeps
+                                ' lines repeated across MD pages from being stored twice.
+                                If InStr(vbCrLf & pnrtxt, vbCrLf & tempstr.PadRight(80, " ") & vbCrLf, CompareMethod.Binary) = 0 Then
                                     pnrtxt = pnrtxt & tempstr.PadRight(80, " ") & vbCrLf
                                     If InStr(tempstr, "*MS", CompareMethod.Binary) > 0 Then
                                         pmstr = pmstr & tempstr & vbCrLf
@@ -141,25 +141,27 @@ Public Class clsPnr
         Dim reccount As Integer = 0
         Dim s1 As New s1aPNR.PNR
         Dim sw1 As New System.IO.StreamWriter("c:\clspnr.txt")
-        s1.RetrieveCurrent(oSess)
-        totalpax = s1.NameElements.count
-        totalairsegs = s1.AllAirSegments.count
-        cCollection = New Collection
-        elemcnt = 1
+        Try
+            s1.RetrieveCurrent(oSess)
+            totalpax = s1.NameElements.count
+            totalairsegs = s1.AllAirSegments.count
+            cCollection = New Collection
+            elemcnt = 1
 
-        For Each elem In s1.AllElements
-            ' Elements are read by index from 1; this exit stops after element count - 1, so the
-            ' last element is not written.
-            If elemcnt > s1.AllElements.count - 1 Then Exit For
-            ' A tag such as s1aPNR.X.1 is written as X.
-            line = "<" & Trim(s1.AllElements.item(elemcnt).tag.ToString.Replace("s1aPNR.", "").Replace(".1", "")) & ">" & s1.AllElements.item(elemcnt).text & "</" & s1.AllElements.item(elemcnt).tag.ToString.Replace("s1aPNR.", "").Replace(".1", "") & ">"
+            For Each elem In s1.AllElements
+                ' Elements are read by index from 1; this exit stops after the last element.
+                If elemcnt > s1.AllElements.count Then Exit For
+                ' A tag such as s1aPNR.X.1 is written as X.
+                line = "<" & Trim(s1.AllElements.item(elemcnt).tag.ToString.Replace("s1aPNR.", "").Replace(".1", "")) & ">" & s1.AllElements.item(elemcnt).text & "</" & s1.AllElements.item(elemcnt).tag.ToString.Replace("s1aPNR.", "").Replace(".1", "") & ">"
 
-            sw1.WriteLine(line)
+                sw1.WriteLine(line)
 
-            elemcnt = elemcnt + 1
-        Next
+                elemcnt = elemcnt + 1
+            Next
 
-        sw1.Close()
+        Finally
+            sw1.Close()
+        End Try
         MsgBox("Got " & CStr((elemcnt - 1)) & " items")
 
     End Sub
