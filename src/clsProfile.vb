@@ -30,23 +30,26 @@ Public Class clsProfile
         Dim s1 As New s1aPNR.PNR
         Dim prfl As New AmadeusProfile.Profile
         Dim sw1 As New System.IO.StreamWriter("c:\Amadeus\clsprofile.txt")
-        eName = New AmadeusProfile.NoteElement
-        elemcnt = 1
-        prfl.DisplayProfile(oSess, "PDN/TTOUR")
+        Try
+            eName = New AmadeusProfile.NoteElement
+            elemcnt = 1
+            prfl.DisplayProfile(oSess, "PDN/TTOUR")
 
-        Dim coll2 As New Collection
+            Dim coll2 As New Collection
 
-        coll = prfl.GetProfileLines
+            coll = prfl.GetProfileLines
 
-        sw1.WriteLine(prfl.NumberOfLines.ToString)
+            sw1.WriteLine(prfl.NumberOfLines.ToString)
 
-        For Each elem In coll
-            line = elem
-            sw1.WriteLine(line.ToString)
-            elemcnt = elemcnt + 1
-        Next
+            For Each elem In coll
+                line = elem
+                sw1.WriteLine(line.ToString)
+                elemcnt = elemcnt + 1
+            Next
 
-        sw1.Close()
+        Finally
+            sw1.Close()
+        End Try
         MsgBox("Got " & CStr((elemcnt - 1)) & " items")
 
     End Sub
