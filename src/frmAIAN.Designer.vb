@@ -59,9 +59,9 @@ Partial Class frmAIAN
         '
         Me.lblErr.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblErr.ForeColor = System.Drawing.Color.Red
-        Me.lblErr.Location = New System.Drawing.Point(12, 88)
+        Me.lblErr.Location = New System.Drawing.Point(0, 70)
         Me.lblErr.Name = "lblErr"
-        Me.lblErr.Size = New System.Drawing.Size(250, 23)
+        Me.lblErr.Size = New System.Drawing.Size(209, 23)
         Me.lblErr.TabIndex = 3
         Me.lblErr.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
