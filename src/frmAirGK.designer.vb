@@ -275,7 +275,7 @@ Partial Class frmAirGK
         '
         Me.cboClass1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass1.FormattingEnabled = True
-        Me.cboClass1.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass1.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass1.Location = New System.Drawing.Point(140, 67)
         Me.cboClass1.Name = "cboClass1"
         Me.cboClass1.Size = New System.Drawing.Size(35, 21)
@@ -355,7 +355,7 @@ Partial Class frmAirGK
         Me.cboClass2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass2.Enabled = False
         Me.cboClass2.FormattingEnabled = True
-        Me.cboClass2.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass2.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass2.Location = New System.Drawing.Point(140, 95)
         Me.cboClass2.Name = "cboClass2"
         Me.cboClass2.Size = New System.Drawing.Size(35, 21)
@@ -439,7 +439,7 @@ Partial Class frmAirGK
         Me.cboClass4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass4.Enabled = False
         Me.cboClass4.FormattingEnabled = True
-        Me.cboClass4.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass4.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass4.Location = New System.Drawing.Point(140, 151)
         Me.cboClass4.Name = "cboClass4"
         Me.cboClass4.Size = New System.Drawing.Size(35, 21)
@@ -523,7 +523,7 @@ Partial Class frmAirGK
         Me.cboClass3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass3.Enabled = False
         Me.cboClass3.FormattingEnabled = True
-        Me.cboClass3.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass3.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass3.Location = New System.Drawing.Point(140, 123)
         Me.cboClass3.Name = "cboClass3"
         Me.cboClass3.Size = New System.Drawing.Size(35, 21)
@@ -607,7 +607,7 @@ Partial Class frmAirGK
         Me.cboClass8.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass8.Enabled = False
         Me.cboClass8.FormattingEnabled = True
-        Me.cboClass8.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass8.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass8.Location = New System.Drawing.Point(140, 263)
         Me.cboClass8.Name = "cboClass8"
         Me.cboClass8.Size = New System.Drawing.Size(35, 21)
@@ -691,7 +691,7 @@ Partial Class frmAirGK
         Me.cboClass7.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass7.Enabled = False
         Me.cboClass7.FormattingEnabled = True
-        Me.cboClass7.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass7.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass7.Location = New System.Drawing.Point(140, 235)
         Me.cboClass7.Name = "cboClass7"
         Me.cboClass7.Size = New System.Drawing.Size(35, 21)
@@ -775,7 +775,7 @@ Partial Class frmAirGK
         Me.cboClass6.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass6.Enabled = False
         Me.cboClass6.FormattingEnabled = True
-        Me.cboClass6.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass6.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass6.Location = New System.Drawing.Point(140, 207)
         Me.cboClass6.Name = "cboClass6"
         Me.cboClass6.Size = New System.Drawing.Size(35, 21)
@@ -859,7 +859,7 @@ Partial Class frmAirGK
         Me.cboClass5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboClass5.Enabled = False
         Me.cboClass5.FormattingEnabled = True
-        Me.cboClass5.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "Z", "Y", "Z"})
+        Me.cboClass5.Items.AddRange(New Object() {"", "A", "B", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cboClass5.Location = New System.Drawing.Point(140, 179)
         Me.cboClass5.Name = "cboClass5"
         Me.cboClass5.Size = New System.Drawing.Size(35, 21)
