@@ -98,6 +98,7 @@ Public Class frmAmaCruise
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         lblErr.Text = ""
+        Dim n As Integer
         If Me.txtCruSeg.TextLength = 0 Then
             lblErr.Text = "Cruise Segment Number is required"
             Me.txtCruSeg.Focus()
@@ -107,7 +108,7 @@ Public Class frmAmaCruise
         ElseIf Me.txtNumPax.TextLength = 0 Then
             lblErr.Text = "Number of passengers is required"
             Me.txtNumPax.Focus()
-        ElseIf CInt(Me.txtNumPax.Text) <= 0 Then
+        ElseIf Not Integer.TryParse(Me.txtNumPax.Text, n) OrElse n <= 0 Then
             lblErr.Text = "Invalid Number of passengers"
             Me.txtNumPax.Focus()
         ElseIf cboCruiseLine.Text.Length = 0 Then
@@ -122,13 +123,13 @@ Public Class frmAmaCruise
         ElseIf Me.txtFare.TextLength = 0 Then
             lblErr.Text = "Cruise fare is required"
             Me.txtFare.Focus()
-        ElseIf CDbl(Me.txtFare.Text) < 0 Then
+        ElseIf Not IsNumeric(Me.txtFare.Text) OrElse CDbl(Me.txtFare.Text) < 0 Then
             lblErr.Text = "Cruise fare invalid"
             Me.txtFare.Focus()
         ElseIf Me.txtTtlPrice.TextLength < 1 Then
             lblErr.Text = "Amount is Required"
             Me.txtTtlPrice.Focus()
-        ElseIf CDbl(Me.txtTtlPrice.Text) < 0 Then
+        ElseIf Not IsNumeric(Me.txtTtlPrice.Text) OrElse CDbl(Me.txtTtlPrice.Text) < 0 Then
             lblErr.Text = "Amount must be a positive number"
             Me.txtTtlPrice.Focus()
         ElseIf Me.txtComm.TextLength = 0 Then
@@ -182,9 +183,11 @@ Public Class frmAmaCruise
             End If
 
             Try
-                bkg.msNum = CInt(txtCruSeg.Text)
+                bkg.msNum = Integer.Parse(txtCruSeg.Text)
             Catch ex As Exception
-
+                lblErr.Text = "Invalid Cruise Segment Number"
+                Me.txtCruSeg.Focus()
+                Exit Sub
             End Try
 
             bkg.depdate = CDate(Me.dtpDep.Text)
