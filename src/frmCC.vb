@@ -35,13 +35,13 @@ Public Class frmCC
             txtCCType.Focus()
             Exit Sub
         End If
-        If Not IsNumeric(txtCCNum.Text) Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtCCNum.Text, "^[0-9]+\z") Then
             lblErr.Text = "Invalid CC number"
             txtCCNum.Focus()
             Exit Sub
         End If
 
-        If Not IsNumeric(txtCCExp.Text) Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z") Then
             lblErr.Text = "Invalid Exp Date"
             txtCCExp.Focus()
             Exit Sub
