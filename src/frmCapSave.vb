@@ -111,16 +111,15 @@ Public Class frmCapSave
             Exit Sub
         Else
             filename = sSave.FileName
-            SWFilex = New StreamWriter(filename)
             Try
+                SWFilex = New StreamWriter(filename)
                 ' Writes captext as passed in; edits made in the text box are not saved.
                 SWFilex.Write(captext)
+                SWFilex.Close()
             Catch ex As Exception
                 MsgBox(ex.Message, , "File Save Error")
+                Exit Sub
             End Try
-
-            ' Reached even when Write failed, because that exception is caught above.
-            SWFilex.Close()
 
 
         End If
@@ -160,7 +159,9 @@ Public Class frmCapSave
     Private Sub CopytoClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopytoClipboard.Click
 
         ' Clipboard.SetText throws if captext is Nothing or empty.
-        System.Windows.Forms.Clipboard.SetText(captext)
+        If Not String.IsNullOrEmpty(captext) Then
+            System.Windows.Forms.Clipboard.SetText(captext)
+        End If
 
     End Sub
 
@@ -171,8 +172,11 @@ Public Class frmCapSave
 
         ' Print raises PrintPage for every page before it returns, so the reader can be closed
         ' right after.
-        pd.Print()
-        FiletoPrint.Close()
+        Try
+            pd.Print()
+        Finally
+            FiletoPrint.Close()
+        End Try
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
 
@@ -203,14 +207,14 @@ Public Class frmCapSave
             Exit Sub
         Else
             filename = sSave.FileName
-            SWFilex = New StreamWriter(filename)
             Try
+                SWFilex = New StreamWriter(filename)
                 SWFilex.Write(captext)
+                SWFilex.Close()
             Catch ex As Exception
                 MsgBox(ex.Message, , "File Save Error")
+                Exit Sub
             End Try
-
-            SWFilex.Close()
 
 
         End If
