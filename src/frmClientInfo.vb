@@ -128,6 +128,8 @@ Public Class frmClientInfo
 
         ' The alternate phone and the fax are optional and are built only when a number is
         ' entered.
+        altphone = ""
+        fax = ""
         If txtAltPhNum.TextLength > 0 Then
             txtAltPhNum.Text = txtAltPhNum.Text.Replace("-", "")  'Allows back space for dash after cut and paste
             altphone = txtAltPhArea.Text & "-" & Mid(txtAltPhNum.Text, 1, 3) & "-" & Mid(txtAltPhNum.Text, 4, 4)
@@ -189,7 +191,7 @@ Public Class frmClientInfo
             ' If the passenger dialog is not accepted, this form stays open and bkg.g_cliCmd keeps
             ' its previous value.
             If Me.frmPaxNames.DialogResult = DialogResult.OK Then
-                cliCmd = cliCmd & endi & Me.frmPaxNames.namCmd
+                cliCmd = cliCmd & Me.frmPaxNames.namCmd
                 Me.Show()
             Else
                 Me.Show()
@@ -376,8 +378,10 @@ Public Class frmClientInfo
                 End If
                 ' "5551234" becomes "555-1234" on screen. The dash is removed again before the
                 ' number is used.
-                txtPhNum.Text = Format(CInt(txtPhNum.Text), "###-####")
-                txtPhNum.Refresh()
+                If System.Text.RegularExpressions.Regex.IsMatch(txtPhNum.Text, "^[0-9]+$") Then
+                    txtPhNum.Text = Format(CInt(txtPhNum.Text), "###-####")
+                    txtPhNum.Refresh()
+                End If
             End If
             ' A generated ID only fills an empty field, so a typed ID is never replaced.
             If txtAIAN.TextLength = 0 Then
@@ -407,7 +411,7 @@ Public Class frmClientInfo
 
     Private Sub txtAltPhNum_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAltPhNum.Leave
         txtAltPhNum.Text = txtAltPhNum.Text.Replace("-", "")  'Allows back space for dash after cut and paste
-        If txtAltPhNum.TextLength = 7 Then
+        If txtAltPhNum.TextLength = 7 AndAlso System.Text.RegularExpressions.Regex.IsMatch(txtAltPhNum.Text, "^[0-9]+$") Then
             txtAltPhNum.Text = Format(CInt(txtAltPhNum.Text), "###-####")
             txtAltPhNum.Refresh()
         End If
@@ -420,7 +424,7 @@ Public Class frmClientInfo
     End Sub
     Private Sub txtFaxNum_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFaxNum.Leave
         txtFaxNum.Text = txtFaxNum.Text.Replace("-", "")  'Allows back space for dash after cut and paste
-        If txtFaxNum.TextLength = 7 Then
+        If txtFaxNum.TextLength = 7 AndAlso System.Text.RegularExpressions.Regex.IsMatch(txtFaxNum.Text, "^[0-9]+$") Then
             txtFaxNum.Text = Format(CInt(txtFaxNum.Text), "###-####")
             txtFaxNum.Refresh()
         End If
