@@ -152,6 +152,11 @@ Public Class frmConsolidator
             End If
         End If
         If txtPaid.Text <> "" Then
+            If Not IsNumeric(txtPaid.Text) Then
+                lblErr.Text = "Paid amount must be numeric"
+                txtPaid.Focus()
+                Exit Sub
+            End If
             bkg.invtotal = CDbl(txtPaid.Text)
         End If
         If txtComm.TextLength > 0 Then
@@ -291,7 +296,7 @@ Public Class frmConsolidator
             Catch ex As Exception
             End Try
             txtPaid.Text = txtTotalFare.Text
-            If txtTaxTtl.TextLength = 0 Then
+            If Not IsNumeric(txtTaxTtl.Text) Then
                 txtBaseFare.Text = Format(CDbl(txtTotalFare.Text) - 0, "F")
             Else
                 txtBaseFare.Text = Format(CDbl(txtTotalFare.Text) - CDbl(txtTaxTtl.Text), "F")
