@@ -133,6 +133,7 @@ Public Class frmConvertXML
             MsgBox("Unable to open profile for " & ventype)
             oSess.Send("PNE", True)
             oSess.Send("PIE", True)
+            Me.ventype = ""
         End If
 
     End Sub
@@ -155,24 +156,25 @@ Public Class frmConvertXML
         Else
             Dim result As DialogResult = MsgBox("Rezcue File Not found. Search for file?", MsgBoxStyle.YesNo, "File Not Found")
             If result = DialogResult.Yes Then
-                Dim [of] As New OpenFileDialog()
-                [of].InitialDirectory = "c:\Program Files\RezCueServer"
-                [of].Filter = "xml files (*.xml)|*.xml"
-                [of].FilterIndex = 2
-                [of].RestoreDirectory = True
+                Using [of] As New OpenFileDialog()
+                    [of].InitialDirectory = "c:\Program Files\RezCueServer"
+                    [of].Filter = "xml files (*.xml)|*.xml"
+                    [of].FilterIndex = 2
+                    [of].RestoreDirectory = True
 
-                If [of].ShowDialog() = DialogResult.OK Then
-                    xmlFilePath = [of].FileName
-                    Try
-                        ds.ReadXml(xmlFilePath)
-                        Dim dbug As String = ds.Tables.ToString
-                        Debug.WriteLine(dbug)
-                    Catch ex As Exception
-                        MsgBox(ex.Message)
-                    End Try
-                Else
-                    Exit Sub
-                End If
+                    If [of].ShowDialog() = DialogResult.OK Then
+                        xmlFilePath = [of].FileName
+                        Try
+                            ds.ReadXml(xmlFilePath)
+                            Dim dbug As String = ds.Tables.ToString
+                            Debug.WriteLine(dbug)
+                        Catch ex As Exception
+                            MsgBox(ex.Message)
+                        End Try
+                    Else
+                        Exit Sub
+                    End If
+                End Using
             Else
                 ' Clearing ventype here sends the Select below to Case Else, so nothing is typed.
                 last_line()
