@@ -50,10 +50,10 @@ Public Class frmCruAccting
         If (bkg.itin <> "") Then
             txtSegCity.Text = bkg.itin
         End If
-        ' Load runs this after get_vars, so this decides the final-field visibility. For any type
-        ' other than Final the final fields are shown, and btnOK then requires a final amount and
+        ' Load runs this after get_vars, so this decides the final-field visibility. Only for
+        ' AddDep are the final fields shown, and btnOK then requires a final amount and
         ' a final due date.
-        If bkg.invtype = "Final" Then
+        If bkg.invtype <> "AddDep" Then
             lblFamt.Visible = False
             lblFD.Visible = False
             txtFA.Visible = False
@@ -414,7 +414,7 @@ Public Class frmCruAccting
             ' gives 92, and 93 gives 94.
             msNum2 = Format(CInt(bkg.msNum) + 1, "#")
             payCmd = payCmd & "RM*MS" & msNum2 & "C *RM" & bkg.paytype & " *VC" & bkg.VenCode & _
-               " *TT" & bkg.ttnum & " *TF0.00" & Format(bkg.invcomm, "F") & " *VRAGYCC"
+               " *TT" & bkg.ttnum & " *TF0.00 *CM$" & Format(bkg.invcomm, "F") & " *VRAGYCC"
             payCmd = payCmd & " *IT" & bkg.itin & " *SD" & Format(bkg.depdate, "ddMMMyy") & _
                 " *ED" & Format(bkg.retdate, "ddMMMyy") & " *CF" & bkg.cfm & " *NP" & bkg.numpax & enditem
 
@@ -556,9 +556,9 @@ Public Class frmCruAccting
     End Sub
 
     Private Sub cboWhichCru_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboWhichCru.SelectedIndexChanged
+        If bkg IsNot Nothing Then bkg.msNum = "91"
         If (cboWhichCru.SelectedItem <> "1st") Then
-            ' This adds the digit to whatever bkg.msNum holds now, not to 91. Only get_vars resets
-            ' it to "91".
+            ' This adds the digit to the base block number 91.
             bkg.msNum = bkg.msNum + CInt(Mid(cboWhichCru.SelectedItem, 1, 1))
         End If
     End Sub
