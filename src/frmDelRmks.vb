@@ -11,7 +11,9 @@ Public Class frmDelRmks
   Private Sub frmDelRmks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
     get_rmks()
     If normks Then
-      Me.DialogResult = Windows.Forms.DialogResult.OK
+      If Me.DialogResult <> Windows.Forms.DialogResult.No Then
+        Me.DialogResult = Windows.Forms.DialogResult.OK
+      End If
       Me.Close()
     Else
       Dim msg As String = "Previous accounting remarks found." & vbNewLine & _
@@ -146,7 +148,11 @@ Public Class frmDelRmks
         lnline = fop.Text
         lnline = Trim(lnline.Replace(")>", ""))
         lnline = Trim(lnline.Replace(" ", ""))
-        lnline = fop.ElementNo & " " & Mid(lnline, 2, Len(lnline) - 1)
+        If fop.ElementNo < 10 Then
+          lnline = fop.ElementNo & " " & Mid(lnline, 2, Len(lnline) - 1)
+        Else
+          lnline = fop.ElementNo & " " & Mid(lnline, 3, Len(lnline) - 1)
+        End If
         clbRmks.Items.Add(lnline)
         lncount += 1
       Next fop
@@ -222,11 +228,19 @@ Public Class frmDelRmks
           End If
         Case "FA"
           If bkg.finalamt = 0 Then
-            bkg.finalamt = CDbl(Mid(msdata(n), 3, Len(msdata(n)) - 2))
+            Try
+              bkg.finalamt = CDbl(Mid(msdata(n), 3, Len(msdata(n)) - 2))
+            Catch ex As Exception
+              'do nothing
+            End Try
           End If
         Case "FC"
           If bkg.finalcomm = 0 Then
-            bkg.finalcomm = CDbl(Mid(msdata(n), 3, Len(msdata(n)) - 2))
+            Try
+              bkg.finalcomm = CDbl(Mid(msdata(n), 3, Len(msdata(n)) - 2))
+            Catch ex As Exception
+              'do nothing
+            End Try
           End If
         Case "FD"
           If bkg.fpdate = Nothing Then
