@@ -37,11 +37,21 @@ Public Class frmDiscounts
                 txtDesc1.Focus()
                 Exit Sub
             End If
+            If Not IsNumeric(txtDisc1Amt.Text) Then
+                lblErr.Text = "Discount 1 amount must be a number"
+                txtDisc1Amt.Focus()
+                Exit Sub
+            End If
         End If
         If txtDisc2Amt.TextLength > 0 Then    ' Amount has been entered... 
             If txtDesc2.TextLength = 0 Then   '.. so need description
                 lblErr.Text = "Need Discount 2 description"
                 txtDesc2.Focus()
+                Exit Sub
+            End If
+            If Not IsNumeric(txtDisc2Amt.Text) Then
+                lblErr.Text = "Discount 2 amount must be a number"
+                txtDisc2Amt.Focus()
                 Exit Sub
             End If
         End If
@@ -51,11 +61,21 @@ Public Class frmDiscounts
                 txtDesc3.Focus()
                 Exit Sub
             End If
+            If Not IsNumeric(txtDisc3Amt.Text) Then
+                lblErr.Text = "Discount 3 amount must be a number"
+                txtDisc3Amt.Focus()
+                Exit Sub
+            End If
         End If
         If txtDisc4Amt.TextLength > 0 Then    ' Amount has been entered... 
             If txtDesc4.TextLength = 0 Then   '.. so need description
                 lblErr.Text = "Need Discount 4 description"
                 txtDesc4.Focus()
+                Exit Sub
+            End If
+            If Not IsNumeric(txtDisc4Amt.Text) Then
+                lblErr.Text = "Discount 4 amount must be a number"
+                txtDisc4Amt.Focus()
                 Exit Sub
             End If
         End If
@@ -138,7 +158,7 @@ Public Class frmDiscounts
     ''' becomes 12.50), and the total is refreshed. An empty field counts as zero.
     ''' </summary>
     Private Sub txtDisc1Amt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDisc1Amt.Leave
-        If txtDisc1Amt.TextLength > 0 Then
+        If IsNumeric(txtDisc1Amt.Text) Then
             discAmt1 = txtDisc1Amt.Text
             txtDisc1Amt.Text = Format(discAmt1, "F")
         Else
@@ -155,7 +175,7 @@ Public Class frmDiscounts
     End Sub
 
     Private Sub txtDisc2Amt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDisc2Amt.Leave
-        If txtDisc2Amt.TextLength > 0 Then
+        If IsNumeric(txtDisc2Amt.Text) Then
             discAmt2 = txtDisc2Amt.Text
             txtDisc2Amt.Text = Format(discAmt2, "F")
         Else
@@ -172,7 +192,7 @@ Public Class frmDiscounts
     End Sub
 
     Private Sub txtDisc3Amt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDisc3Amt.Leave
-        If txtDisc3Amt.TextLength > 0 Then
+        If IsNumeric(txtDisc3Amt.Text) Then
             discAmt3 = txtDisc3Amt.Text
             txtDisc3Amt.Text = Format(discAmt3, "F")
         Else
@@ -189,7 +209,7 @@ Public Class frmDiscounts
     End Sub
 
     Private Sub txtDisc4Amt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDisc4Amt.Leave
-        If txtDisc4Amt.TextLength > 0 Then
+        If IsNumeric(txtDisc4Amt.Text) Then
             discAmt4 = txtDisc4Amt.Text
             txtDisc4Amt.Text = Format(discAmt4, "F")
         Else
@@ -204,6 +224,8 @@ Public Class frmDiscounts
         discAmtTtl = discAmt1 + discAmt2 + discAmt3 + discAmt4
         If discAmtTtl > 0 Then
             txtAmount.Text = Format(discAmtTtl, "F")
+        Else
+            txtAmount.Text = ""
         End If
 
     End Sub
