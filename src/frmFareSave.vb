@@ -40,16 +40,18 @@ Public Class frmFareSave
             cboReason.Focus()
         Else
 
-            ' A value that fails to convert is ignored, so fsFull keeps whatever it held before,
-            ' such as the value shown at load.
+            ' A value that fails to convert clears the fare, so fsFull does not keep what it held
+            ' before, such as the value shown at load.
             Try
                 bkg.fsFull = Format(CDbl(txtHighFare.Text), "F")
             Catch ex As Exception
+                bkg.fsFull = ""
             End Try
 
             Try
                 bkg.fsLow = Format(CDbl(txtLoFare.Text), "F")
             Catch ex As Exception
+                bkg.fsLow = ""
             End Try
 
             bkg.fsReason = CStr(cboReason.SelectedValue)
