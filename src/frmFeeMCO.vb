@@ -90,7 +90,7 @@ Public Class frmFeeMCO
             ' When there is at most one ARC MCO, oldMCOelno can refer only to that element.
             If numITA > 1 Then
                 MsgBox("Multiple service fees found.  Please delete them and run script again.")
-                btnBack.PerformClick()
+                btnBack_Click(btnBack, EventArgs.Empty)
             Else
                 If numSvcMCO > 0 Then
                     If MsgBox("Previously issued MCO Fee found. Do you want to delete it?", 4, "Delete old fee?") = vbYes Then
@@ -135,7 +135,7 @@ Public Class frmFeeMCO
                             feefop = bkg.ParseCCFOP(FOPline)
                         Else
                             If MsgBox("CC FOP not found. Continue anyway?", 4, "MCO Fee") = vbNo Then
-                                btnBack.PerformClick()
+                                btnBack_Click(btnBack, EventArgs.Empty)
                             Else
                                 frmCC = New frmCC
                                 frmCC.ShowDialog()
@@ -149,7 +149,7 @@ Public Class frmFeeMCO
                         End If
                     Else
                         If MsgBox("Credit Card FOP not found. Continue anyway?", 4, "MCO Fee") = vbNo Then
-                            btnBack.PerformClick()
+                            btnBack_Click(btnBack, EventArgs.Empty)
                         Else
                             frmCC = New frmCC
                             frmCC.ShowDialog()
@@ -195,6 +195,7 @@ Public Class frmFeeMCO
                               "/*" & cboFeeDesc.Text & "/**-*TT" & cboTT.SelectedValue & passn
         If delCmd <> "" Then
             oResp = oSess.Send(delCmd, True)
+            delCmd = ""
         End If
         oResp = oSess.Send(FeeMCOcmd, True)
         ' Only this response text counts as a rejection. Any other reply goes on to linking.
