@@ -70,10 +70,10 @@ Public Class frmHotSel
                                     lstChoice.Focus()
                                 Else
                                     BufRow = 1
-                                    BufLine = oSess.LastResponse.GetLineFromBuffer(BufRow)
+                                    BufLine = s
                                     ' Property code is columns 12-13 plus 15-20 of the first
-                                    ' response line, skipping column 14; a line with "AB" at 12-13
-                                    ' and "123456" at 15-20 gives "AB123456".
+                                    ' non-blank response line, skipping column 14; a line with
+                                    ' "AB" at 12-13 and "123456" at 15-20 gives "AB123456".
                                     bkg.propertycode = Mid(BufLine, 12, 2) & Mid(BufLine, 15, 6)
                                     ' Hotel name is up to 45 characters from column 24, trimmed.
                                     bkg.hotelname = Trim(Mid(BufLine, 24, 45))
@@ -212,5 +212,6 @@ Public Class frmHotSel
             oSess.Send("MPHL", True)
             Me.Refresh()
         End If
+        frmHotView.Dispose()
     End Sub
 End Class
