@@ -176,7 +176,7 @@ Public Class frmHtlSplits
         End If
         If txtRate3.TextLength > 0 Then
             riamtthree = txtRate3.Text * txtDays3.Text
-            txtRate3Ttl.Text = Format((riamtthree), "")
+            txtRate3Ttl.Text = Format((riamtthree), "F")
         End If
 
         ' Unlike the running total in the TextChanged handlers, this adds all three rows even when
@@ -254,10 +254,10 @@ Public Class frmHtlSplits
     'Fill in the total for rate 1 and allow the user to input the days
     Private Sub txtRate1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRate1.TextChanged
         ' This fires on every keystroke. The count box opens only while a rate is present, and the
-        ' row total is updated only when both rate and count have text.
+        ' row total is updated only when the count has text and the rate is a number.
         If txtRate1.TextLength > 0 Then
             txtDays1.Enabled = True
-            If txtDays1.TextLength > 0 Then
+            If txtDays1.TextLength > 0 And IsNumeric(txtRate1.Text) Then
                 txtRate1Ttl.Text = Format((txtRate1.Text) * (txtDays1.Text), "F")
             End If
         Else
@@ -285,7 +285,7 @@ Public Class frmHtlSplits
     Private Sub txtRate2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRate2.TextChanged
         If txtRate2.TextLength > 0 Then
             txtDays2.Enabled = True
-            If txtDays2.TextLength > 0 Then
+            If txtDays2.TextLength > 0 And IsNumeric(txtRate2.Text) Then
                 txtRate2Ttl.Text = Format((txtRate2.Text) * (txtDays2.Text), "F")
             End If
         Else
@@ -311,7 +311,7 @@ Public Class frmHtlSplits
     Private Sub txtRate3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRate3.TextChanged
         If txtRate3.TextLength > 0 Then
             txtDays3.Enabled = True
-            If txtDays3.TextLength > 0 Then
+            If txtDays3.TextLength > 0 And IsNumeric(txtRate3.Text) Then
                 txtRate3Ttl.Text = Format((txtRate3.Text) * (txtDays3.Text), "F")
             End If
         Else
