@@ -25,10 +25,16 @@ Public Class frmInsure
             Exit Sub
         End If
 
+        If Not IsNumeric(txtAmt.Text) Then
+            lblErr.Text = "Amount must be numeric"
+            txtAmt.Focus()
+            Exit Sub
+        End If
+
         Dim insAmt As Double
 
         If rboBtnPer.Checked = True Then
-            If cboNumPax.Text = "" Then
+            If cboNumPax.Text = "" OrElse Not IsNumeric(cboNumPax.Text) Then
                 lblErr.Text = "Number passengers required"
                 cboNumPax.Focus()
                 Exit Sub
