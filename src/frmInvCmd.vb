@@ -96,9 +96,11 @@ Public Class frmInvCmd
             frmInvEdit.ShowDialog()
             If frmInvEdit.DialogResult = Windows.Forms.DialogResult.OK Then
                 invstr = frmInvEdit.InvCmdMod
+                frmInvEdit.Dispose()
             Else
                 ' Cancelling the edit keeps this dialog open without saving a command; the next
                 ' Next click rebuilds the command from the controls.
+                frmInvEdit.Dispose()
                 frmInvEdit = Nothing
                 editcmd = False
                 Exit Sub
@@ -108,6 +110,8 @@ Public Class frmInvCmd
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
     Private Sub Update_Inv()
+        editcmd = False
+        bkg.g_Inv_NoEnter = False
         If rdoJustEnd.Checked = True Then
             ' JustEnd and ER Only are told apart by these two values in g_InvCmd.
             invstr = "JustEnd"
@@ -144,7 +148,7 @@ Public Class frmInvCmd
             ' With Air may already have added /NoFare, so it is added only once.
             If InStr(invstr, "/NoFare") = 0 Then
                 invstr &= "/NoFare"
-                lblCmd.Text = "CMD:" & invstr
+                lblCmd.Text = "CMD:" & invstr & If(rdoLeave.Checked, " No Enter", "")
 
             End If
 
@@ -153,7 +157,7 @@ Public Class frmInvCmd
         If cbxCredit.Checked = True Then
 
             invstr &= "/Credit"
-            lblCmd.Text = "CMD:" & invstr
+            lblCmd.Text = "CMD:" & invstr & If(rdoLeave.Checked, " No Enter", "")
 
         End If
 
