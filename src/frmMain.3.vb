@@ -85,7 +85,7 @@ Partial Public Class frmMain
             Exit Do
         Loop
 
-        Do While i < oResp.NumberOfLines
+        Do While i <= oResp.NumberOfLines
             sline = oResp.GetLineFromBuffer(i - 1)
             ' A remote office line wins at once. cid is columns 1-9, GTID is columns 11-18, and
             ' remotecid is columns 45-53.
@@ -160,7 +160,7 @@ Partial Public Class frmMain
         Do While i <= oResp.NumberOfLines
             sline = oResp.GetLineFromBuffer(i - 1)
             sline = Trim(sline.Replace(")>", ""))
-            If sline <> "" Or sline <> ">" Then
+            If sline <> "" And sline <> ">" Then
                 ' A line is skipped if its text already appears anywhere in InScreen. This keeps
                 ' lines repeated across scrolled pages only once.
                 If InStr(InScreen, Trim(sline)) = 0 Then
@@ -175,16 +175,15 @@ Partial Public Class frmMain
         If InStr(InScreen, "END OF DISPLAY") = 0 Then
             Do
                 oResp = oSess.Send("MD")
-                ' This leaves Read_Config before any key is parsed, so oMV keeps the values it was
-                ' created with.
+                ' This stops paging, and the keys collected so far are parsed below.
                 If InStr(oResp.Text, "REQUESTED DISPLAY NOT SCROLLABLE") > 0 Then
-                    Exit Sub
+                    Exit Do
                 End If
                 i = 1
                 Do While i <= oResp.NumberOfLines
                     sline = oResp.GetLineFromBuffer(i - 1)
                     sline = Trim(sline.Replace(")>", ""))
-                    If sline <> "" Or sline <> ">" Then
+                    If sline <> "" And sline <> ">" Then
                         If InStr(InScreen, Trim(sline)) = 0 Then
                             InScreen = InScreen & sline.PadRight(80, " ") & vbCrLf
                         End If
