@@ -11,6 +11,7 @@ Partial Public Class frmMain
         Dim td As String
         Dim nxts As String = ""
         Dim lstt As String = ""
+        Dim prevTxt As String = ""
         ' The table is emptied first so a reload never stacks rows on top of an earlier load.
         DataSet11.Clear()
         ' With constraints enforced, a row that breaks a table constraint throws at the add, where
@@ -47,6 +48,7 @@ Partial Public Class frmMain
             If pj > 0 Then
                 oResp = oSess.Send("MD")
             End If
+            j = 0
 
             If InStr(oResp.Text, ")>") = 0 Then
                 If lstt <> "" Then
@@ -91,10 +93,11 @@ Partial Public Class frmMain
 
                 End If
             Next
-            ' After the first page, this marker is the only way out of the paging loop.
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            ' After the first page, this marker or an unchanged page ends the paging loop.
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             pj = pj + 1
         Loop
     End Sub
@@ -318,6 +321,8 @@ Partial Public Class frmMain
                 Call ShowMiscDialog()
             Case "Consolidator"
                 ShowConsolidatorDialog()
+            Case "Limo"
+                ShowLimoDialog()
             Case Else
                 MsgBox("Unable to determine transaction type", , "CheckClientInfoResults")
                 Me.Show()
