@@ -377,10 +377,12 @@ Partial Public Class frmMain
         PrintFont = New System.Drawing.Font("Courier New", 10)
         ' Start reading the file.
         FiletoPrint = New StreamReader(outpath)
-        pd.Print()
-
-        ' Close the file.
-        FiletoPrint.Close()
+        Try
+            pd.Print()
+        Finally
+            ' Close the file.
+            FiletoPrint.Close()
+        End Try
 
     End Sub
 
@@ -422,7 +424,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-
+            MsgBox("Printing Failed. " & ex.Message)
         End Try
     End Sub
 
