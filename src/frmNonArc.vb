@@ -147,7 +147,13 @@ Public Class frmNonArc
         End If
         ' The *TF amount and the RIA line use the paid amount, not the total fare field. Leaving
         ' the total fare copies it into Paid.
-        If txtPaid.Text <> "" Then : bkg.invtotal = CDbl(txtPaid.Text)
+        If txtPaid.Text <> "" Then
+            If IsNumeric(txtPaid.Text) = False Then
+                lblErr.Text = "Paid amount must be numeric"
+                txtPaid.Focus()
+                Return
+            End If
+            bkg.invtotal = CDbl(txtPaid.Text)
         End If
         If txtComm.TextLength > 0 Then
             If IsNumeric(txtComm.Text) Then
@@ -243,7 +249,7 @@ Public Class frmNonArc
             End Try
             ' Base is total minus taxes. Example: 250.00 with taxes 38.60 gives 211.40.
             txtPaid.Text = txtTotalFare.Text
-            If txtTaxTtl.TextLength = 0 Then
+            If txtTaxTtl.TextLength = 0 OrElse IsNumeric(txtTaxTtl.Text) = False Then
                 txtBaseFare.Text = Format(CDbl(txtTotalFare.Text) - 0, "F")
             Else
                 txtBaseFare.Text = Format(CDbl(txtTotalFare.Text) - CDbl(txtTaxTtl.Text), "F")
