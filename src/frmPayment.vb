@@ -8,6 +8,7 @@ Public Class frmPayment
     Private payCmd As String
     Dim ccmerchor As String
     Dim msNum2 As String
+    Dim msBase As String
     ''' <summary>
     ''' Ends each remark entry, so every segment appended to payCmd must finish with it.
     ''' </summary>
@@ -63,6 +64,7 @@ Public Class frmPayment
                 lblWhichCru.Text = "Item on this PNR"
                 bkg.msNum = "21"
         End Select
+        msBase = bkg.msNum
         ' Any choice other than "1st" adds its leading digit to the base number. For example, a
         ' Cruise ("91") with "3rd" selected becomes 94.
         If cboWhichCru.SelectedItem <> "1st" Then
@@ -84,6 +86,10 @@ Public Class frmPayment
         End If
         If txtComm.TextLength = 0 Then
             lblErr.Text = "Comm Amount is required. Use 0.00 if none"
+            txtComm.Focus()
+            Exit Sub
+        ElseIf Not IsNumeric(txtComm.Text) Then
+            lblErr.Text = "Comm Amount must be a number"
             txtComm.Focus()
             Exit Sub
         Else
@@ -122,6 +128,10 @@ Public Class frmPayment
                 lblErr.Text = "Final Amount is required"
                 txtFA.Focus()
                 Exit Sub
+            ElseIf Not IsNumeric(txtFA.Text) Then
+                lblErr.Text = "Final Amount must be positive number"
+                txtFA.Focus()
+                Exit Sub
             ElseIf CDbl(txtFA.Text) < 0 Then
                 lblErr.Text = "Final Amount must be positive number"
                 txtFA.Focus()
@@ -137,7 +147,7 @@ Public Class frmPayment
             End If
         End If
         If dtpFD.Visible Then
-            If dtpFD.Value.DayOfYear = Today.DayOfYear Then
+            If dtpFD.Value.Date = Today Then
                 If MessageBox.Show("Is this correct? ", "Final Payment Date is today", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
                     dtpFD.Focus()
                     Exit Sub
@@ -403,10 +413,11 @@ Public Class frmPayment
 
 
     ''' <summary>
-    ''' The offset is added to whatever bkg.msNum holds at that moment; only get_vars resets it to
-    ''' the base number.
+    ''' The offset is added to the base number that get_vars recorded, so bkg.msNum is reset to
+    ''' that base first.
     ''' </summary>
     Private Sub cboWhichCru_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboWhichCru.SelectedIndexChanged
+        If msBase IsNot Nothing Then bkg.msNum = msBase
         If cboWhichCru.SelectedItem <> "1st" Then
             bkg.msNum = CDbl(bkg.msNum) + CInt(Mid(cboWhichCru.SelectedItem, 1, 1))
         End If
