@@ -16,7 +16,7 @@ Public Class frmPostCruise
             Exit Sub
         Else
             postCruCmd = "RII" + "Your post-cruise package " + txtBoxPrePkg.Text + ";"
-            postCruCmd = postCruCmd + "RII" + "....is from " + Format(dtpDep.Value, "MMM d, yyyy") + " to " + Format(dtpRet.Value, "MMM d,yyyy") + ";"
+            postCruCmd = postCruCmd + "RII" + "....is from " + Format(dtpDep.Value, "MMM d, yyyy") + " to " + Format(dtpRet.Value, "MMM d, yyyy") + ";"
 
 
             If rdoShpHtlIncl.Checked = True Then
