@@ -53,16 +53,22 @@ Public Class frmPrevInvInfo
             End If
 
         End If
-        If dtpDep.Value >= dtpRet.Value Then
-            lblErr.Text = "Return date is same or earlier than return"
+        If dtpDep.Value > dtpRet.Value Then
+            lblErr.Text = "Return date is earlier than return"
             dtpRet.Focus()
+            Exit Sub
+        End If
+        Dim iNumPax As Integer
+        If Not Integer.TryParse(txtNumPax.Text, iNumPax) Then
+            lblErr.Text = "Number of passengers must be a number"
+            txtNumPax.Focus()
             Exit Sub
         End If
         bkg.depdate = dtpDep.Value
         bkg.retdate = dtpRet.Value
         bkg.vencode = txtVenCode.Text
-        ' txtNumPax allows two characters; text that is not a number makes CInt throw here.
-        bkg.numpax = CInt(txtNumPax.Text)
+        ' txtNumPax allows two characters; its text was parsed into iNumPax above.
+        bkg.numpax = iNumPax
         bkg.cfm = txtConf.Text
         bkg.itin = txtCity.Text
         ' Reached only after every check passes; closes the dialog with OK.
