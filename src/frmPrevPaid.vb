@@ -4,8 +4,8 @@ Public Class frmPrevPaid
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         'Make sure at least one amount has been entered and then close the window
-        If txtAmount1.TextLength = 0 Then
-            ' Only the first box is checked, and only for length, so spaces or non-numeric text
+        If txtAmount1.TextLength = 0 AndAlso txtAmount2.TextLength = 0 AndAlso txtAmount3.TextLength = 0 AndAlso txtAmount4.TextLength = 0 Then
+            ' The boxes are checked only for length, so spaces or non-numeric text
             ' pass here and count as zero in the total.
             lblErr.Text = "Please Enter at Least One Amount"
             txtAmount1.Focus()
