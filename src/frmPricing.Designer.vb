@@ -535,7 +535,7 @@ Partial Class frmPricing
         Me.txtOC1Amt.Name = "txtOC1Amt"
         Me.txtOC1Amt.Size = New System.Drawing.Size(68, 20)
         Me.txtOC1Amt.TabIndex = 7
-        Me.txtOC1Amt.TabStop = False
+        Me.txtOC1Amt.TabStop = True
         '
         'txtOc1Desc
         '
