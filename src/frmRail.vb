@@ -125,6 +125,11 @@ Public Class frmRail
             End If
 
             ' The invoice total comes from Amount Paid, not from Total Fare.
+            If txtPaid.Text <> "" AndAlso Not IsNumeric(txtPaid.Text) Then
+                lblErr.Text = "Amount Paid must be numeric"
+                txtPaid.Focus()
+                Exit Sub
+            End If
             If txtPaid.Text <> "" Then bkg.invtotal = CDbl(txtPaid.Text)
 
             If txtComm.TextLength > 0 Then If IsNumeric(txtComm.Text) Then bkg.invcomm = txtComm.Text
@@ -215,7 +220,7 @@ Public Class frmRail
             If txtTaxTtl.TextLength = 0 Then
                 ' Base fare is total minus taxes. For example, 120.00 - 20.50 = 99.50.
                 txtBaseFare.Text = Format(CDbl(txtTotalFare.Text) - 0, "F")
-            Else
+            ElseIf IsNumeric(txtTaxTtl.Text) Then
                 txtBaseFare.Text = Format(CDbl(txtTotalFare.Text) - CDbl(txtTaxTtl.Text), "F")
             End If
         End If
