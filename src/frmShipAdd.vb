@@ -94,6 +94,11 @@ Public Class frmShipAdd
             End If
         Else
             create_vendor()
+            oResp = oSess.Send("PDN/TSHIPS/,NOT", True)
+            If InStr(oResp.Text, "*PROFILE MODE*") = 0 Then
+                oResp = oSess.Send("PM", True)
+                oResp = oSess.Send("PN", True)
+            End If
         End If
         ' Reads the five characters after the "PROFILE NOTES" label, which is 13 characters plus
         ' one separator, as the last used note number; for "   12" the first blank is 13. Without
@@ -169,8 +174,8 @@ Public Class frmShipAdd
         tdata.ReadXml("C:\Program Files\RezCueServer\RezCueConfig.xml")
         For Each myserver In tdata.shipname
             ' add_a_line reads SelectedValue, so each ship is stored under whichever entry this
-            ' text selects.
-            Me.cboCruiseLine.Text = myserver.cruiselineRow.cruiseid
+            ' value selects.
+            Me.cboCruiseLine.SelectedValue = myserver.cruiselineRow.cruiseid
             Me.cboCruiseLine.Refresh()
             txtShipName.Text = myserver.shipname_Text
             Me.add_a_line()
