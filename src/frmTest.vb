@@ -143,7 +143,8 @@ Public Class frmTest
 
 
         ' CDate throws on text it cannot parse, including the empty string InputBox returns on
-        ' Cancel, and nothing here catches it.
+        ' Cancel, so such input is ignored.
+        If Not IsDate(checkdate) Then Exit Sub
         seruntime = CDate(checkdate)
 
         ' Counts whole minutes from the current clock time, so a past date gives a negative
