@@ -257,10 +257,10 @@ Public Class frmTour
         ' Saved values are loaded only for these invoice types. Dates still at the Date default
         ' are skipped.
         If bkg.invtype = "Final" Or bkg.invtype = "AddDep" Then
-            If bkg.depdate.ToString <> "1/1/0001 12:00:00 AM" Then
+            If bkg.depdate <> Date.MinValue Then
                 dtpDep.Value = bkg.depdate
             End If
-            If bkg.retdate.ToString <> "1/1/0001 12:00:00 AM" Then
+            If bkg.retdate <> Date.MinValue Then
                 dtpRet.Value = bkg.retdate
             End If
             If bkg.vencode <> "" Then
@@ -273,7 +273,7 @@ Public Class frmTour
                 txtConf.Text = bkg.cfm
             End If
             If bkg.itin <> "" Then
-                txtSegCity.Text = bkg.itin
+                txtArrCity.Text = bkg.itin
             End If
         End If
         ' Home city fills the depart city only when nothing was loaded into it.
