@@ -289,7 +289,7 @@ Partial Class frmTransfers
         '
         Me.dtpDepTime.BackColor = System.Drawing.Color.LightYellow
         Me.dtpDepTime.CalendarMonthBackground = System.Drawing.Color.LightYellow
-        Me.dtpDepTime.CustomFormat = "HH:mm tt"
+        Me.dtpDepTime.CustomFormat = "hh:mm tt"
         Me.dtpDepTime.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtpDepTime.Location = New System.Drawing.Point(80, 176)
         Me.dtpDepTime.Name = "dtpDepTime"
