@@ -194,6 +194,9 @@ Public Class frmTravelTypes
 
         Try
             appdata = System.Environment.GetFolderPath(SpecialFolder.ApplicationData)
+            If appdata <> "" Then
+                My.Computer.FileSystem.CreateDirectory(appdata & "\AmaTrams")
+            End If
         Catch ex As Exception
             If appdata <> "" Then
                 Try
@@ -206,7 +209,7 @@ Public Class frmTravelTypes
         End Try
 
         If appdata <> "" Then
-            cleanup = appdata
+            cleanup = appdata & "\AmaTrams\TramsVendors.xml"
             Try
                 System.IO.File.Delete(cleanup)
             Catch ex As Exception
