@@ -46,31 +46,31 @@ Public Class frmVendorAdd
                     txtVenCode.MaxLength = 2
                     txtVenName.MaxLength = 80
                 End If
-                ' The entry position is only set when the host is not already in profile mode.
-                ' Otherwise firstblank stays 0 and first_line is never sent.
+                ' PM is only sent when the host is not already in profile mode; the notes are
+                ' opened and the entry position is set either way.
                 If InStr(oResp.Text, "*PROFILE MODE*") = 0 Then
                     oResp = oSess.Send("PM", True)
-                    If needppr Then
-                        oSess.Send("PPR/PROFILE USED BY LORNEZO - DO NOT DELETE", True)
-                        oSess.Send("PPR/MODIFY ONLY BY USING SCRIPT UTILITY", True)
-                        oSess.Send("PER", True)
-                        needppr = False
-                    End If
-                    oResp = oSess.Send("PN", True)
-                    If InStr(oResp.Text, "PROFILE NOTES") > 0 Then
-                        Dim sline As String
+                End If
+                If needppr Then
+                    oSess.Send("PPR/PROFILE USED BY LORNEZO - DO NOT DELETE", True)
+                    oSess.Send("PPR/MODIFY ONLY BY USING SCRIPT UTILITY", True)
+                    oSess.Send("PER", True)
+                    needppr = False
+                End If
+                oResp = oSess.Send("PN", True)
+                If InStr(oResp.Text, "PROFILE NOTES") > 0 Then
+                    Dim sline As String
 
-                        sline = Mid(oResp.Text, InStr(oResp.Text, "PROFILE NOTES") + 14, 3)
-                        ' This caps the list at 400 notes. Anything above that closes the form
-                        ' without writing.
-                        If CInt(sline) < 401 Then ' This should give us 400 vendors 
-                            firstblank = CInt(sline) + 1
-                            oSess.Send("MS" & firstblank, True)
-                            first_line()
-                        Else
-                            MsgBox("Too many vendors. Give me a break! Terminating")
-                            Me.Close()
-                        End If
+                    sline = Mid(oResp.Text, InStr(oResp.Text, "PROFILE NOTES") + 14, 3)
+                    ' This caps the list at 400 notes. Anything above that closes the form
+                    ' without writing.
+                    If CInt(sline) < 401 Then ' This should give us 400 vendors 
+                        firstblank = CInt(sline) + 1
+                        oSess.Send("MS" & firstblank, True)
+                        first_line()
+                    Else
+                        MsgBox("Too many vendors. Give me a break! Terminating")
+                        Me.Close()
                     End If
                 End If
             Else
@@ -163,9 +163,9 @@ Public Class frmVendorAdd
         Dim aline As String
         Dim vname As String
         ' The code is padded to 11 characters so the name starts in column 12: "AB" followed by
-        ' the name puts the name nine spaces later. The trim only strips leading blanks, so a code
-        ' that starts with spaces shifts the name left.
-        aline = LTrim(Me.txtVenCode.Text.PadRight(11, " "c))
+        ' the name puts the name nine spaces later. Leading blanks are trimmed before padding, so
+        ' the name always starts in column 12.
+        aline = LTrim(Me.txtVenCode.Text).PadRight(11, " "c)
         vname = LTrim(Me.txtVenName.Text)
         next_line()
         oSess.Send(aline & vname, False)
