@@ -194,6 +194,10 @@ Public Class frmVendorDel
     End Sub
 
     Private Sub btnMB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMB.Click
+        If goodcursor = False Then
+            oSess.SendSpecialKey(AmaKeyValues.k1aAmaKeyValueBackTab)
+            goodcursor = True
+        End If
         oSess.Send("MB", True)
         Read_Lines()
 
