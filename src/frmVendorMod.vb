@@ -169,6 +169,10 @@ Public Class frmVendorMod
     End Sub
 
     Private Sub btnMB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMB.Click
+        If Not goodcursor Then
+            oSess.SendSpecialKey(k1aHostConstantsLib.AmaKeyValues.xkEndKey)
+            goodcursor = True
+        End If
         oSess.Send("MB", True)
         Read_Lines()
     End Sub
@@ -218,6 +222,12 @@ Public Class frmVendorMod
             Exit Sub
         End If
 
+        If Not IsNumeric(txtFixFrom.Text) Or Not IsNumeric(txtFixto.Text) Then
+            lblErr.Text = "Fix From and Fix To must be line numbers"
+            txtFixFrom.Focus()
+            Exit Sub
+        End If
+
         ' For example, From 5 and To 9 gives 5 lines.
         linect = CInt(txtFixto.Text) - CInt(txtFixFrom.Text) + 1
         If linect > 99 Then
@@ -234,7 +244,7 @@ Public Class frmVendorMod
             ' The code is read from the third buffer line. Setting Line2Mod to 2 below moves the
             ' cursor down two lines from Home, onto that same line.
             linebuf = oSess.LastResponse.GetLineFromBuffer(3)
-            loccode = InStr(1, linebuf, "V*", CompareMethod.Binary)
+            loccode = InStr(1, linebuf, Mid(veecheck, 2, 2), CompareMethod.Binary)
             locspace = InStr(loccode + 1, linebuf, " ", CompareMethod.Binary)
             If loccode > 0 And locspace > 0 Then
                 locid = Mid(linebuf, loccode + 2, locspace - loccode - 2)
@@ -245,6 +255,7 @@ Public Class frmVendorMod
                 errcode = Trim(Mid(linebuf, loccode + 2 + numspaces, 11 - numspaces))
             Else
                 MsgBox("Can't find code")
+                locid = ""
             End If
             If errcode = "" Then
                 If MsgBox(locid & " spacing appears ok. Continue?", MsgBoxStyle.YesNo, "Space Check") = MsgBoxResult.No Then Exit Sub
@@ -254,6 +265,7 @@ Public Class frmVendorMod
                     ' first double blank after that.
                     toline = InStr(locspace, linebuf, errcode, CompareMethod.Binary)
                     locv = InStr(toline + 1, linebuf, "  ", CompareMethod.Binary)
+                    If locv = 0 Then locv = Len(linebuf) + 1
                     locline = locv - locspace
                     locname = Mid(linebuf, locspace + 1, locline)
                 End If
