@@ -97,7 +97,7 @@ Partial Public Class frmMain
                     ' Only lines starting with the list's letter are entries; headers and other
                     ' lines are ignored.
                     If Mid(code, 1, 1) = "T" Then
-                        If code <> "" Or code <> ">" Then
+                        If code <> "" And code <> ">" Then
                             temp = code
                             ' Travel type layout: the code is characters 3-4 and the description
                             ' starts at character 6. For "T AB Sample", vcode is "AB" and desc is
@@ -172,7 +172,7 @@ Partial Public Class frmMain
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         ' Vendor layout: the code is characters 3-12 and the description starts at
                         ' character 14, up to 60 characters.
@@ -239,7 +239,7 @@ Partial Public Class frmMain
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         vcode = Trim(Mid(code, 3, 10))
                         desc = Trim(Mid(code, 14, 60))
@@ -302,7 +302,7 @@ Partial Public Class frmMain
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "S" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         ' Ship lines use the vendor layout. Here the code is the owning cruise
                         ' vendor's IID, and the description is the ship name.
@@ -375,7 +375,7 @@ Partial Public Class frmMain
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         vcode = Trim(Mid(code, 3, 10))
                         desc = Trim(Mid(code, 14, 60))
@@ -438,7 +438,7 @@ NoLink:
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         vcode = Trim(Mid(code, 3, 10))
                         desc = Trim(Mid(code, 14, 60))
@@ -499,7 +499,7 @@ NoLink2:
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         vcode = Trim(Mid(code, 3, 10))
                         desc = Trim(Mid(code, 14, 60))
@@ -563,7 +563,7 @@ NoLink3:
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         vcode = Trim(Mid(code, 3, 10))
                         desc = Trim(Mid(code, 14, 60))
@@ -627,7 +627,7 @@ NoLink4:
                 code = code.Replace(")>", "")
                 code = Trim(code)
                 If Mid(code, 1, 1) = "V" Then
-                    If code <> "" Or code <> ">" Then
+                    If code <> "" And code <> ">" Then
                         temp = code
                         vcode = Trim(Mid(code, 3, 10))
                         desc = Trim(Mid(code, 14, 60))

@@ -75,7 +75,7 @@ Partial Public Class frmMain
                 ' Only lines starting with "T" are parsed. For "T AB DESCRIPTION", Mid(3,2) gives
                 ' "AB" as the code and Mid(6,60) gives "DESCRIPTION".
                 If Mid(TmpStr, 1, 1) = "T" Then
-                    If TmpStr <> "" Or TmpStr <> ">" Then
+                    If TmpStr <> "" And TmpStr <> ">" Then
                         lstt = TmpStr
                         tc = Trim(Mid(TmpStr, 3, 2))
                         td = Trim(Mid(TmpStr, 6, 60))
