@@ -36,6 +36,7 @@ Partial Public Class frmMain
         Dim desc2 As String
         Dim temp As String = ""
         Dim temp2 As String = ""
+        Dim prevTxt As String = ""
 
         ' Clearing first makes a rerun replace the lists rather than merge into them. Enforcing
         ' constraints means a duplicate key raises ConstraintException, which every section
@@ -67,11 +68,13 @@ Partial Public Class frmMain
             Dim u As Integer = 0
             I = 0
             ' Paging loop: the first pass parses the PDN response, and each later pass asks for
-            ' the next page with MD. The loop ends only when "END OF DISPLAY" appears in a page.
+            ' the next page with MD. The loop ends when "END OF DISPLAY" appears in a page, or when
+            ' MD brings back the same page again.
             Do
                 If u > 0 Then
                     oResp = oSess.Send("MD", True)
                 End If
+                I = 0
                 If InStr(oResp.Text, ")>") = 0 Then
                     If temp <> "" Then
                         If InStr(oResp.Text, temp) > 0 Then
@@ -118,9 +121,10 @@ Partial Public Class frmMain
                         End If
                     End If
                 Next
-                If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+                If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                     Exit Do
                 End If
+                prevTxt = oResp.Text
                 u = u + 1
             Loop
 
@@ -149,6 +153,7 @@ Partial Public Class frmMain
             If k > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -192,9 +197,10 @@ Partial Public Class frmMain
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             k = k + 1
         Loop
 
@@ -216,6 +222,7 @@ Partial Public Class frmMain
             If l > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -255,9 +262,10 @@ Partial Public Class frmMain
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             l = l + 1
         Loop
 
@@ -279,6 +287,7 @@ Partial Public Class frmMain
             If m > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -330,9 +339,10 @@ Partial Public Class frmMain
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             m = m + 1
         Loop
 
@@ -352,6 +362,7 @@ Partial Public Class frmMain
             If n > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -393,9 +404,10 @@ Partial Public Class frmMain
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             n = n + 1
         Loop
 
@@ -415,6 +427,7 @@ NoLink:
             If o > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -454,9 +467,10 @@ NoLink:
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             o = o + 1
         Loop
 
@@ -476,6 +490,7 @@ NoLink2:
             If p > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -518,9 +533,10 @@ NoLink2:
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             p = p + 1
         Loop
 
@@ -540,6 +556,7 @@ NoLink3:
             If q > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -581,9 +598,10 @@ NoLink3:
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             q = q + 1
         Loop
 
@@ -604,6 +622,7 @@ NoLink4:
             If r > 0 Then
                 oResp = oSess.Send("MD", True)
             End If
+            I = 0
             If InStr(oResp.Text, ")>") = 0 Then
                 If temp <> "" Then
                     If InStr(oResp.Text, temp) > 0 Then
@@ -644,9 +663,10 @@ NoLink4:
                 End If
             Next
 
-            If InStr(oResp.Text, "END OF DISPLAY") > 0 Then
+            If InStr(oResp.Text, "END OF DISPLAY") > 0 Or oResp.Text = prevTxt Then
                 Exit Do
             End If
+            prevTxt = oResp.Text
             r = r + 1
         Loop
 
