@@ -325,7 +325,7 @@ Public Class frmAncillary
             txtCCNum.BackColor = Color.White
         End If
 
-        If IsNumeric(txtCCNum.Text) = False Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtCCNum.Text, "^[0-9]+\z") = False Then
             txtCCNum.Text = ""
             txtCCNum.Focus()
         End If
@@ -338,7 +338,7 @@ Public Class frmAncillary
             txtCCExp.BackColor = Color.White
         End If
 
-        If IsNumeric(txtCCExp.Text) = False Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z") = False Then
             txtCCExp.Text = ""
             txtCCExp.Focus()
         End If

@@ -385,7 +385,7 @@ Public Class frmConsolidator
         Else
             txtCCNum.BackColor = Color.White
         End If
-        If Not (IsNumeric(txtCCNum.Text)) Then
+        If Not (System.Text.RegularExpressions.Regex.IsMatch(txtCCNum.Text, "^[0-9]+\z")) Then
             txtCCNum.Text = ""
             txtCCNum.Focus()
         End If
@@ -397,7 +397,7 @@ Public Class frmConsolidator
         Else
             txtCCExp.BackColor = Color.White
         End If
-        If Not (IsNumeric(txtCCExp.Text)) Then
+        If Not (System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z")) Then
             txtCCExp.Text = ""
             txtCCExp.Focus()
         End If

@@ -332,7 +332,7 @@ Public Class frmNonArc
             txtCCNum.BackColor = Color.LightYellow
         Else : txtCCNum.BackColor = Color.White
         End If
-        If IsNumeric(txtCCNum.Text) = False Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtCCNum.Text, "^[0-9]+\z") = False Then
             txtCCNum.Text = ""
             txtCCNum.Focus()
         End If
@@ -343,7 +343,7 @@ Public Class frmNonArc
             txtCCExp.BackColor = Color.LightYellow
         Else : txtCCExp.BackColor = Color.White
         End If
-        If IsNumeric(txtCCExp.Text) = False Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z") = False Then
             txtCCExp.Text = ""
             txtCCExp.Focus()
         End If

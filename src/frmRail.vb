@@ -318,7 +318,7 @@ Public Class frmRail
         Else
             txtCCNum.BackColor = Color.White
         End If
-        If Not IsNumeric(txtCCNum.Text) Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtCCNum.Text, "^[0-9]+\z") Then
             txtCCNum.Text = ""
             txtCCNum.Focus()
         Else
@@ -331,7 +331,7 @@ Public Class frmRail
         Else
             txtCCExp.BackColor = Color.White
         End If
-        If Not IsNumeric(txtCCExp.Text) Then
+        If Not System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z") Then
             txtCCExp.Text = ""
             txtCCExp.Focus()
         Else
