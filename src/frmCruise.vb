@@ -269,10 +269,9 @@ Public Class frmCruise
     Private Sub frmCruise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblITVar.Text = bkg.invtype
         If bkg.invtype = "Final" Or bkg.invtype = "AddDep" Then
-            ' Leaves the picker alone while the stored date is still DateTime's default, compared
-            ' by its en-US string.
-            If bkg.depdate.ToString <> "1/1/0001 12:00:00 AM" Then dtpDep.Value = bkg.depdate
-            If bkg.retdate.ToString <> "1/1/0001 12:00:00 AM" Then dtpRet.Value = bkg.retdate
+            ' Leaves the picker alone while the stored date is still DateTime's default.
+            If bkg.depdate <> Date.MinValue Then dtpDep.Value = bkg.depdate
+            If bkg.retdate <> Date.MinValue Then dtpRet.Value = bkg.retdate
             If Not bkg.vencode = "" Then cboCruiseLine.SelectedValue = bkg.vencode
             If bkg.numpax > 0 Then txtNumPax.Text = CStr(bkg.numpax)
             If bkg.cfm <> "" Then txtConf.Text = bkg.cfm
