@@ -393,4 +393,28 @@ Public Class CruiseTourTests
                     "RIA -1550.00-MFinal Paid by CHECK")
         End Using
     End Sub
+
+    ''' <summary>
+    ''' A final payment for the third cruise of a PNR, paid with the agency's card: the block number
+    ''' follows the last choice (94, not 91 + 2 + 3), and the agency-card block carries the
+    ''' commission as its own item.
+    ''' </summary>
+    <Fact>
+    Public Sub Agency_card_payment_for_the_third_cruise_writes_both_blocks()
+        Using host As New TestHost()
+            File.AppendAllLines(Path.Combine(host.Dir, "pnr.txt"), {
+                " 9 RM *MS91S *RMCruise *VCASL *TT4 *TF500.00 *CM$0.00 *ITFLL *SD05Mar27 *ED12Mar27 *CFAB12",
+                "10 RM *MS91*FA1550.00 *FC200.00 *FD05Jan27"})
+            Dim main = host.StartMain()
+            TestHost.Run(main.btnCruise, Chain(New ModalDriver(40) _
+                .On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick()) _
+                .On(Of LorneZo.frmCruAccting)(Sub(f)
+                                                  f.cboWhichCru.SelectedIndex = 1
+                                                  f.cboWhichCru.SelectedIndex = 2
+                                                  Tick(f.btnOK, f.cbxUseTACC)
+                                              End Sub)))
+            InOrder(host, "RM *MS94S *RMCruise *VCASL *TT5 *TF1550.00 *CM$0.00 *VRAGYCC",
+                    "RM *MS95C *RMCruise *VCASL *TT5 *TF0.00 *CM$200.00 *VRAGYCC *ITFLL")
+        End Using
+    End Sub
 End Class
