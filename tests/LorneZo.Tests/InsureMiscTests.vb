@@ -234,6 +234,7 @@ Public Class InsureMiscTests
                 Assert.Contains(el, pnr)
             Next
             Assert.Equal("RFLORNEZO;ER", Entries(host).Last())
+            Assert.DoesNotContain(Entries(host), Function(e) e.Contains(";;"))
             Assert.True(main.Visible)
         End Using
     End Sub
