@@ -1,7 +1,7 @@
 ' Stand-in for the Amadeus terminal's k1aHostConstantsLib library: the key names the program passes to
 ' HostSession.SendSpecialKey. The terminal stand-in records keys and does not act on them, so the values
-' only need to be distinct; AmaCK_RESET is 322 because frmMain.5.vb sends that literal where its sibling
-' sends AmaCK_RESET.
+' only need to be distinct; AmaCK_RESET is 322 because frmMain.InvoiceSteps.vb sends that literal where
+' its sibling sends AmaCK_RESET.
 Namespace k1aHostConstantsLib
 
     Public Enum AmaKeyValues
@@ -62,8 +62,8 @@ Namespace k1aHostConstantsLib
     End Enum
 
     ''' <summary>
-    ''' The CUA keys as the library also offers them at namespace level (frmMain.6.vb uses them
-    ''' unqualified).
+    ''' The CUA keys as the library also offers them at namespace level (frmMain.ExtrasAndSetup.vb uses
+    ''' them unqualified).
     ''' </summary>
     Public Module CuaKeys
         Public Const CUA_RIGHT As AmaKeyValues = AmaKeyValues.CUA_RIGHT

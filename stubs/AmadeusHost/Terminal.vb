@@ -243,7 +243,7 @@ Namespace k1aHostToolKit
         ''' columns (frmVendorMod's spacing fix finds the end of a name by the blanks after it).
         ''' MS n shows note n-1 first, so note n stands on the display's second row (buffer line 3),
         ''' where frmVendorMod's spacing fix reads it; Home and Down then reach note n-1, as the REFRESH
-        ''' stamp (frmMain.6.vb, after MS4) reaches TCONFIG's note 3.
+        ''' stamp (frmMain.ExtrasAndSetup.vb, after MS4) reaches TCONFIG's note 3.
         ''' </summary>
         Private Function ShowNotes(n As Integer) As List(Of String)
             If profName Is Nothing OrElse Not File.Exists(ProfilePath(profName)) Then Return Lines(InvalidFormat)
