@@ -271,7 +271,7 @@ Public Class frmVendorMod
                 End If
                 txtVenCode.Text = Trim(locid)
                 txtVenName.Text = Trim(locname)
-                Line2Mod = CStr(2)
+                Line2Mod = "2"
                 Cursor2Line()
                 goodcursor = False
                 codenamestr = Trim(locid).PadRight(11, " "c) & Trim(locname)
