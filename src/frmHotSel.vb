@@ -69,7 +69,6 @@ Public Class frmHotSel
                                     lstChoice.SetSelected(lstChoice.SelectedIndex, False)
                                     lstChoice.Focus()
                                 Else
-                                    BufRow = 1
                                     BufLine = s
                                     ' Property code is columns 12-13 plus 15-20 of the first
                                     ' non-blank response line, skipping column 14; a line with
