@@ -85,20 +85,14 @@ Public Class frmShipAdd
             End If
         Loop
 
-        If InStr(oResp.Text, ventype) > 0 Then
-            ' Profile and notes modes are entered only when the host is not already in profile
-            ' mode.
-            If InStr(oResp.Text, "*PROFILE MODE*") = 0 Then
-                oResp = oSess.Send("PM", True)
-                oResp = oSess.Send("PN", True)
-            End If
-        Else
+        If InStr(oResp.Text, ventype) = 0 Then
             create_vendor()
             oResp = oSess.Send("PDN/TSHIPS/,NOT", True)
-            If InStr(oResp.Text, "*PROFILE MODE*") = 0 Then
-                oResp = oSess.Send("PM", True)
-                oResp = oSess.Send("PN", True)
-            End If
+        End If
+        ' Profile and notes modes are entered only when the host is not already in profile mode.
+        If InStr(oResp.Text, "*PROFILE MODE*") = 0 Then
+            oResp = oSess.Send("PM", True)
+            oResp = oSess.Send("PN", True)
         End If
         ' Reads the five characters after the "PROFILE NOTES" label, which is 13 characters plus
         ' one separator, as the last used note number; for "   12" the first blank is 13. Without
