@@ -128,11 +128,7 @@ Public Class frmPayment
                 lblErr.Text = "Final Amount is required"
                 txtFA.Focus()
                 Exit Sub
-            ElseIf Not IsNumeric(txtFA.Text) Then
-                lblErr.Text = "Final Amount must be positive number"
-                txtFA.Focus()
-                Exit Sub
-            ElseIf CDbl(txtFA.Text) < 0 Then
+            ElseIf Not IsNumeric(txtFA.Text) OrElse CDbl(txtFA.Text) < 0 Then
                 lblErr.Text = "Final Amount must be positive number"
                 txtFA.Focus()
                 Exit Sub
