@@ -18,7 +18,7 @@ Public Class dlgUpdate
 
     End Sub
     Public Sub GetUpdate()
-        System.Diagnostics.Process.Start("http://www.zalravel.com/files/Amadeus/install/ts-setup.exe")
+        System.Diagnostics.Process.Start("https://www.zalravel.com/files/Amadeus/install/ts-setup.exe")
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click

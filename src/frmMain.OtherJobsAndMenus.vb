@@ -444,7 +444,7 @@ Partial Public Class frmMain
 
     End Sub
     Public Sub GetUpdate()
-        Process.Start("http://www.zalravel.com/files/Amadeus/install/ts-setup.exe")
+        Process.Start("https://www.zalravel.com/files/Amadeus/install/ts-setup.exe")
     End Sub
 
     Private Sub mnuContentsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles mnuContentsToolStripMenuItem.Click
