@@ -3,7 +3,7 @@ Public Class frmPwd
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
-        If txtPwd.Text = "password" Then
+        If txtPwd.Text = My.Settings.SettingsPassword Then
             Me.Close()
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             frmSettings.ShowDialog()

@@ -59,6 +59,15 @@ Namespace My
                 Return CType(Me("LorneZo_com_talmenex_www_Service"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("password")>  _
+        Public ReadOnly Property SettingsPassword() As String
+            Get
+                Return CType(Me("SettingsPassword"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
