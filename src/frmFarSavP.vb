@@ -217,7 +217,7 @@ Public Class frmFarSavP
                         End If
                     Else
                         If InStr(line, tstconunt) > 0 Then
-                            tsttotal = Mid(line, 1, 2)
+                            tsttotal = Val(Mid(line, 1, 2))
                             tstmatch += 1
                         End If
                         If InStr(line, "DELETED") > 0 Then

@@ -117,6 +117,9 @@ Public Class frmLimo
         ElseIf txtAmountOut.Text = "" Then
             lblErr.Text = "Amount is required"
             txtAmountOut.Focus()
+        ElseIf Not IsNumeric(txtAmountOut.Text) Then
+            lblErr.Text = "Invalid Amount"
+            txtAmountOut.Focus()
         Else
             If cbxRT.Checked Then
                 If txtFromIn.TextLength = 0 Then
@@ -143,14 +146,20 @@ Public Class frmLimo
 
                     Exit Sub
                 End If
-                If txtInProvCtc.Text = "" Then
-                    lblErr.Text = "Limo Contact is required"
-                    txtInProvCtc.Focus()
+                If txtVehTypeIn.TextLength = 0 Then
+                    lblErr.Text = "Vehicle type is required"
+                    txtVehTypeIn.Focus()
 
                     Exit Sub
                 End If
                 If txtAmountIn.Text = "" Then
                     lblErr.Text = "Amount is required"
+                    txtAmountIn.Focus()
+
+                    Exit Sub
+                End If
+                If Not IsNumeric(txtAmountIn.Text) Then
+                    lblErr.Text = "Invalid Amount"
                     txtAmountIn.Focus()
 
                     Exit Sub

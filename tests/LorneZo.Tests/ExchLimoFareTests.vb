@@ -120,8 +120,16 @@ Public Class ExchLimoFareTests
                             f.txtCCType.Text = "VI"
                             f.txtCCNum.Text = "41111111"
                             f.txtCCExp.Text = "0829"
+                            f.txtAmountOut.Text = "15O"
+                            f.txtVehTypeIn.Text = ""
                             f.btnOk.PerformClick()
                             errShown = f.lblErr.Text
+                            f.txtAmountOut.Text = "150"
+                            f.btnOk.PerformClick()
+                            errShown &= "|" & f.lblErr.Text
+                            f.txtVehTypeIn.Text = "SEDAN"
+                            f.btnOk.PerformClick()
+                            errShown &= "|" & f.lblErr.Text
                             f.txtCCNum.Text = "4111111111111111"
                         End If
                         f.btnOk.PerformClick()
@@ -131,7 +139,7 @@ Public Class ExchLimoFareTests
                 main.btnLimo.PerformClick()
                 drv.AssertClean()
             End Using
-            Assert.Equal("Credit card number is required", errShown)
+            Assert.Equal("Invalid Amount|Vehicle type is required|Credit card number is required", errShown)
             Dim sent = EntriesFrom(host, "XE"), want = {"> XE9", "> RU1AHK1MIA15Jan*LIMO/", "> RU1AHK1MIA16Jan*LIMO/", "> RIIMEET",
                                                          "> RM*MS71S", "> RFLORNEZO;ER", "> INVJ"}
             Assert.Equal(want.Length, sent.Length)
@@ -199,6 +207,7 @@ Public Class ExchLimoFareTests
     Public Sub FareSave_reads_the_picked_TST_and_the_lowest_fare_for_the_remark()
         Using host As New TestHost()
             AddElements(host, " 9 RM *FF300.00*LF250.00*FJEX")
+            File.AppendAllLines(Path.Combine(host.Dir, "screens", "TQT.txt"), {"                       TOTAL  572.90"})
             Dim main = host.StartMain()
             Dim errShown As String = Nothing, picks As String() = Nothing
             Using drv = New ModalDriver().On(Of LorneZo.frmDelRmks)(
