@@ -64,6 +64,11 @@ Public Class frmTransfers
               txtAmount.Focus()
               Exit Sub
             End If
+            If Not IsNumeric(txtAmount.Text) Then
+              lblErr.Text = "Invalid Amount"
+              txtAmount.Focus()
+              Exit Sub
+            End If
 
       
             amount = CDbl(txtAmount.Text)

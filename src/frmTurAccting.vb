@@ -521,6 +521,7 @@ Public Class frmTurAccting
     End Sub
 
     Private Sub cboWhichTur_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboWhichTur.SelectedIndexChanged
+        If bkg IsNot Nothing Then bkg.msNum = "81"
         If cboWhichTur.SelectedItem <> "1st" Then
             bkg.msNum += CInt(Mid(cboWhichTur.SelectedItem, 1, 1))
         End If

@@ -189,6 +189,8 @@ Public Class CruiseTourTests
             Assert.Equal("Confirmation/Policy Number required", err)
             TestHost.Run(main.btnTour, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick()) _
                 .On(Of LorneZo.frmTurAccting)(Sub(f)
+                                                  f.cboWhichTur.SelectedItem = "3rd"
+                                                  f.cboWhichTur.SelectedItem = "1st"
                                                   f.txtSegCity.Text = ""
                                                   f.btnOK.PerformClick()
                                                   cityErr = f.lblErr.Text & " " & f.DialogResult.ToString()
@@ -259,6 +261,7 @@ Public Class CruiseTourTests
             Dim main = host.StartMain()
             Dim opts = 0, tfrs = 0
             Dim back As Date
+            Dim amountErr = ""
             Dim drv = Chain(New ModalDriver(40) _
                 .On(Of LorneZo.frmPrePostOpts)(Sub(f)
                                                    opts += 1
@@ -274,6 +277,11 @@ Public Class CruiseTourTests
                                                  f.txt2ShipProv.Text = "BAY SHUTTLE"
                                                  f.txtFromShip2.Text = "MIA AIRPORT"
                                                  f.txtFromShipProv.Text = "BAY SHUTTLE"
+                                                 If tfrs = 1 Then
+                                                     f.txtAmount.Text = "8O"
+                                                     f.btnOk.PerformClick()
+                                                     amountErr = f.lblErr.Text
+                                                 End If
                                                  f.txtAmount.Text = If(tfrs = 1, "80", "50")
                                                  If tfrs = 2 Then f.rdo2ShipNo.Checked = True
                                                  f.btnOk.PerformClick()
@@ -290,6 +298,7 @@ Public Class CruiseTourTests
             TestHost.Run(main.btnCruise, drv)
             Assert.Equal(2, drv.Log.Where(Function(l) l.StartsWith("frmPricing")).Count())
             Assert.Equal(New Date(2027, 3, 12), back)
+            Assert.Equal("Invalid Amount", amountErr)
             Assert.Equal({"RFLORNEZO;ER", "INVJ/RM"}, Entries(host).Where(Function(e) e.StartsWith("RF") Or e.StartsWith("IN")))
             InOrder(host, "RII Ship to MIA AIRPORT transfers are included", "RII On March 12 2027 at", "RII provided by BAY SHUTTLE",
                     "RIA 2000.00-MCruise Total", "RII Transfer total price is 50.00", "RIA 50.00-MTransfers")
