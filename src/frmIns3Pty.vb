@@ -146,10 +146,11 @@ Public Class frmIns3Pty
             comttl_n = txtComm.Text
         Else 'Per Pax given
             ' Per-person amounts are multiplied by the passenger count. For example, 45.50 for 3
-            ' passengers gives 136.50. Commission is multiplied the same way, so a per-person
-            ' percent is multiplied too.
+            ' passengers gives 136.50. A dollar commission is multiplied the same way; a percent
+            ' stays as entered.
             insttl_n = (txtTtlPrice.Text) * numpax
-            comttl_n = (txtComm.Text) * numpax
+            comttl_n = (txtComm.Text)
+            If cboDlrPcnt.Text = "$" Then comttl_n = comttl_n * numpax
 
         End If
         ' "F" keeps two decimals, so 136.5 becomes "136.50". These strings, not the Double values,

@@ -61,6 +61,11 @@ Public Class frmMisc
             txtNumPax.Focus()
             Exit Sub
         End If
+        If IsNumeric(txtNumPax.Text) = False Then
+            lblErr.Text = "Invalid Number of passengers"
+            txtNumPax.Focus()
+            Exit Sub
+        End If
         If cboTT.SelectedIndex < 0 Then
             lblErr.Text = "Travel Types is required"
             cboTT.Focus()

@@ -9,7 +9,7 @@ Public Class frmPricing
     ''' Each command string holds several remark lines joined with ";".
     ''' </summary>
     Dim priCmd, priRiiCmd As String
-    Dim othchg1, othchg2, misctax As Double
+    Dim othchg1, othchg2, misctax, taxesinfinal As Double
 
     ''' <summary>
     ''' Checks the entries, totals them into bkg and builds the remark strings. An Exit Sub here
@@ -37,6 +37,7 @@ Public Class frmPricing
         ' Each Next totals afresh, so going back and forward does not add the charges twice.
         misctax = 0 : othchg1 = 0 : othchg2 = 0
         bkg.ttltaxes = 0 : bkg.ttlothertaxes = 0 : bkg.ttlfuelcharge = 0
+        bkg.finalamt = bkg.finalamt - taxesinfinal : taxesinfinal = 0
         If txtTaxes.TextLength > 0 Then
             ' Text is converted to Double implicitly. The Leave handlers have already reduced each
             ' amount box to formatted numeric text or to empty.
@@ -79,6 +80,7 @@ Public Class frmPricing
 
         If bkg.ttltaxes > 0 Then
             bkg.finalamt = bkg.finalamt + bkg.ttltaxes
+            taxesinfinal = bkg.ttltaxes
         End If
 
         If txtAirFare.Visible = True Then

@@ -75,7 +75,10 @@ Public Class InsureMiscTests
         End Using
     End Sub
 
-    ''' <summary>With INS3PTY:Y the sale is booked for the back office too, under the insurance travel type (8).</summary>
+    ''' <summary>
+    ''' With INS3PTY:Y the sale is booked for the back office too, under the insurance travel type (8);
+    ''' a price per passenger is multiplied, a percent commission is not.
+    ''' </summary>
     <Theory>
     <InlineData(2, False, "RM*MS60C*VCGUARDWAY*TF179.00*CM10.00 *TT8;RM*MS60 *CFP77 *FPCCVI4111111111111111 *XP0829")>
     <InlineData(3, True, "RM*MS60S *VCGUARDWAY *TF179.00 *CM0 *TT8;RM*MS60 *CFP77 *FPCCVI4111111111111111 *XP0829*CP4;" &
@@ -89,6 +92,7 @@ Public Class InsureMiscTests
                 .On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                FillInsurance(f)
                                                f.cboInsureFor.Text = "Air"
+                                               If Not twoBookings Then f.txtTtlPrice.Text = "89.50" : f.rboBtnPer.Checked = True
                                                f.cboPayMethod.SelectedIndex = payMethod
                                                f.cbo2Bkgs.Checked = twoBookings
                                                f.btnOk.PerformClick()
@@ -120,6 +124,9 @@ Public Class InsureMiscTests
                                             f.txtDesc.Text = "Snorkel excursion"
                                             f.btnOk.PerformClick()
                                             err = f.lblErr.Text
+                                            f.txtNumPax.Text = "two"
+                                            f.btnOk.PerformClick()
+                                            err &= "|" & f.lblErr.Text
                                             f.txtNumPax.Text = "2"
                                             f.btnOk.PerformClick()
                                         End Sub) _
@@ -136,7 +143,7 @@ Public Class InsureMiscTests
                                            End Sub) _
                 .On(Of LorneZo.frmInvCmd)(Sub(f) f.btnOk.PerformClick()) _
                 .On(Of LorneZo.frmSending)(Sub(f) f.btnOk.PerformClick()))
-            Assert.Equal("Number of passengers is required", err)
+            Assert.Equal("Number of passengers is required|Invalid Number of passengers", err)
             ' The air, consolidator, tour and insurance vendors in one list, by name.
             Assert.Equal({"ATLAS CONSOLIDATED FARES", "BLUE PELICAN AIRWAYS", "GLOBEWAY VACATIONS", "GUARDWAY TRIP PROTECTION",
                           "MAYAN COAST HOLIDAYS", "PALM ISLAND TOURS", "SKYLARK AIR", "SKYNET WHOLESALE TRAVEL",
@@ -152,13 +159,18 @@ Public Class InsureMiscTests
         End Using
     End Sub
 
-    ''' <summary>A Misc final with a discount; Previous on the invoice entry returns to the payment.</summary>
+    ''' <summary>
+    ''' A Misc final with a discount; the balance read from the deposit gets the taxes once, though
+    ''' a zero fare stops the first Next; Previous on the invoice entry returns to the payment.
+    ''' </summary>
     <Fact>
     Public Sub Misc_discount_and_going_back_from_the_invoice_entry()
         Using host As New TestHost()
+            File.AppendAllLines(Path.Combine(host.Dir, "pnr.txt"), {" 9 RM *MS41*FA250.00 *FC25.00 *FD05Jan27"})
             Dim main = host.StartMain()
             Dim started = Entries(host).Length
             Dim invs = 0
+            Dim received = ""
             Dim drv = New ModalDriver(30) _
                 .On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick()) _
                 .On(Of LorneZo.frmDelRmks)(Sub(f) f.btnOK.PerformClick()) _
@@ -168,6 +180,9 @@ Public Class InsureMiscTests
                                             f.btnOk.PerformClick()
                                         End Sub) _
                 .On(Of LorneZo.frmPricing)(Sub(f)
+                                               f.txtTaxes.Text = "10.00"
+                                               f.txtFare.Text = "0"
+                                               f.btnOk.PerformClick()
                                                f.txtFare.Text = "300.00"
                                                f.cbxDiscount.Checked = True
                                                f.btnOk.PerformClick()
@@ -177,6 +192,7 @@ Public Class InsureMiscTests
                                                  f.btnOk.PerformClick()
                                              End Sub) _
                 .On(Of LorneZo.frmPayment)(Sub(f)
+                                               If received = "" Then received = f.txtAmtRcvd.Text
                                                f.txtAmtRcvd.Text = f.lblInvTTl.Text
                                                f.txtComm.Text = "28.00"
                                                f.btnOK.PerformClick()
@@ -188,10 +204,11 @@ Public Class InsureMiscTests
                 .On(Of LorneZo.frmSending)(Sub(f) f.btnOk.PerformClick())
             TestHost.Run(main.btnMisc, drv)
             Assert.Equal(2, drv.Log.Where(Function(s) s.StartsWith("frmPayment")).Count())
+            Assert.Equal("260.00", received)
             Dim pnr = host.Pnr()
             Assert.Contains("RIA -20.00-MAgency Discount", pnr)
-            Assert.Contains("RM *MS41S *RMMisc *VCSKL *TT1 *TF280.00 *CM$28.00", pnr)
-            Assert.Contains("RIA -280.00-MFinal Paid by CASH", pnr)
+            Assert.Contains("RM *MS41S *RMMisc *VCSKL *TT1 *TF290.00 *CM$28.00", pnr)
+            Assert.Contains("RIA -290.00-MFinal Paid by CASH", pnr)
         End Using
     End Sub
 
