@@ -449,9 +449,9 @@ Partial Public Class frmCarDtl
 
         End If
         txtAmt.BackColor = Color.White
-        If rdoDaily.Checked Then
+        If rdoDaily.Checked And IsNumeric(cboDays.Text) Then
             ' For example, 3 days at 49.99 shows "149.97"; with Total selected the entry is shown
-            ' as typed.
+            ' as typed. With no days yet the total waits for them.
             lblBkgTtl.Text = Format(CType(cboDays.Text, Double) * CType(txtAmt.Text, Double), "F")
         ElseIf rdoTotal.Checked Then
             lblBkgTtl.Text = txtAmt.Text
@@ -658,7 +658,7 @@ Partial Public Class frmCarDtl
             Exit Sub
         End If
         dtpDrop.Value = DateAdd(DateInterval.Day, (CType(cboDays.Text, Double)), dtpPickUp.Value)
-        If txtAmt.TextLength > 0 Then
+        If txtAmt.TextLength > 0 And rdoDaily.Checked Then
             lblBkgTtl.Text = Format(CType(cboDays.Text, Double) * CType(txtAmt.Text, Double), "F")
         End If
         ' While the prepaid box is shown, each change of days overwrites the prepaid amount with
@@ -689,7 +689,7 @@ Partial Public Class frmCarDtl
         Else
             dtpDrop.Value = DateAdd(DateInterval.Day, (CType(cboDays.Text, Double)), dtpPickUp.Value)
         End If
-        If txtAmt.TextLength > 0 Then
+        If txtAmt.TextLength > 0 And rdoDaily.Checked Then
             lblBkgTtl.Text = Format(CType(cboDays.Text, Double) * CType(txtAmt.Text, Double), "F")
         End If
         If txtPpdAmt.Visible = True Then

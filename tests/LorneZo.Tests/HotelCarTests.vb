@@ -146,6 +146,7 @@ Public Class HotelCarTests
             Using drv = New ModalDriver(30) _
                 .On(Of LorneZo.frmCarDtl)(Sub(f)
                                               errs.Add(f.lblErr.Text)
+                                              If errs.Count = 1 Then f.cboDays.Text = "" : f.txtAmt.Text = "55.00" ' amount before the days
                                               FillCar(f)
                                               If errs.Count = 1 Then f.dtpDrop.Value = CkIn.AddDays(-1) ' drop-off before pick-up
                                               f.txtRII1.Text = "Unlimited mileage"
@@ -245,6 +246,7 @@ Public Class HotelCarTests
                         x.cboCardType.Text = "VI"
                         x.txtCCNum.Text = "4111111111111111"
                         x.txtCCExp.Text = "0829"
+                        x.rdoTotal.Checked = True : x.txtAmt.Text = "110.00" : x.cboDays.Text = "3" : x.cboDays.Text = "2"
                         x.btnOk.PerformClick()
                     End Sub)
                 f.ShowDialog()
