@@ -399,8 +399,8 @@ Public Class frmSettings
         ' An unset choice is saved as Yes rather than rejected.
         If rdoShowPdYes.Checked = False And rdoShowPdNo.Checked = False Then rdoShowPdYes.Checked = True
 
-        ' Assigning Text raises txtSfAmt_TextChanged, which marks the form dirty and reformats the
-        ' value to fixed-point.
+        ' Assigning a different text raises txtSfAmt_TextChanged, which marks the form dirty and,
+        ' once the box has lost the focus, reformats the value to fixed-point.
         If txtSfAmt.TextLength > 0 Then txtSfAmt.Text = Format(CDbl(txtSfAmt.Text), "")
 
         ' setDirty gates every host write. When it is False, OK only validates, and the dialog
@@ -831,15 +831,16 @@ Public Class frmSettings
         End If
     End Sub
     ''' <summary>
-    ''' Non-numeric text is cleared and anything else is shown in fixed-point. For example, 12.5
-    ''' becomes 12.50 where the culture uses two decimals.
+    ''' Non-numeric text is cleared. Numeric text is shown in fixed-point once it is not being
+    ''' typed in (on load and on OK). For example, 12.5 becomes 12.50 where the culture uses two
+    ''' decimals.
     ''' </summary>
     Private Sub txtSfAmt_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSfAmt.TextChanged
         setDirty = True
         If txtSfAmt.TextLength > 0 Then
             If Not IsNumeric(txtSfAmt.Text) Then
                 txtSfAmt.Text = ""
-            Else
+            ElseIf Not txtSfAmt.Focused Then
                 txtSfAmt.Text = Format(CDbl(txtSfAmt.Text), "F")
             End If
         End If

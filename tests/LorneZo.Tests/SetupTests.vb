@@ -37,6 +37,9 @@ Public Class SetupTests
                     On(Of LorneZo.frmSettings)(Sub(f)
                                                    If f.txtHomeCity.Text = "MIA" Then
                                                        f.txtHomeCity.Text = "FLL"
+                                                       f.tabSettings.SelectedTab = f.tpFees ' the fee typed key by key
+                                                       f.txtSfAmt.Focus() : f.txtSfAmt.SelectAll()
+                                                       f.txtSfAmt.SelectedText = "3" : f.txtSfAmt.SelectedText = "5"
                                                    Else
                                                        refused = f.lblErr.Text
                                                        f.rdo3ptyrmks.Checked = True
@@ -48,7 +51,7 @@ Public Class SetupTests
             End Using
             Assert.Equal("3rd Party Insurance Book or Remarks is required", refused)
             Dim expected = File.ReadAllLines(StartTests.Prof(host, "TCONFIG")).Where(Function(l) l.StartsWith("C ") AndAlso
-                               Not l.StartsWith("C REFRESH:") AndAlso Not l.StartsWith("C INSVEN")).Select(Function(l) l.Substring(2).Replace("HOMECITY:MIA", "HOMECITY:FLL"))
+                               Not l.StartsWith("C REFRESH:") AndAlso Not l.StartsWith("C INSVEN")).Select(Function(l) l.Substring(2).Replace("HOMECITY:MIA", "HOMECITY:FLL").Replace("SVCFEEAM:25.00", "SVCFEEAM:35"))
             Assert.Equal(expected, Typed(host).Split("|"c).Where(Function(l) l.Contains(":") AndAlso Not l.StartsWith("REFRESH:")))
             Assert.Contains("FONEIF:7", Typed(host).Split("|"c))
             Assert.Equal({"> PDN/TCONFIG/", "> PM", "> PN", "> MS4"}, Lines(host).Where(Function(l) l.StartsWith(">")).Take(4))
