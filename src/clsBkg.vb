@@ -190,7 +190,7 @@ Partial Public Class clsBkg
                 Dim x, y As Integer
                 x = InStr(fopline, "CC", CompareMethod.Binary)
                 y = InStr(x, fopline, "/", CompareMethod.Binary)
-                CCname = Mid(fopline, x + 2, y + 4 - x)
+                If y > 0 Then CCname = Mid(fopline, x + 2, y + 4 - x)
             End If
         End If
 

@@ -177,6 +177,7 @@ Public Class FeeTests
         Assert.Equal("CCVI4111111111111111/0829", bkg.ParseFOPLine(" FP CCVI4111111111111111/0829"))
         Assert.Equal("CCVI4111111111111111/    ", bkg.ParseFOPLine(" FP CCVI4111111111111111/" & lastMonth))
         Assert.Equal("CASH", bkg.ParseFOPLine(" FP CASH"))
+        Assert.Equal("CASH", bkg.ParseFOPLine(" FP CASH+CCVI4111111111111111"))
         Assert.Equal("CHECK", bkg.ParseFOPLine(" FP CHECK/P2"))
         Assert.Equal("", bkg.ParseFOPLine(""))
         Assert.Equal("CCAX378282246310005/0829", bkg.ParseCCFOP("CCAX378282246310005/0829/N12345"))
