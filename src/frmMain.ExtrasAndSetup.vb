@@ -158,6 +158,7 @@ Partial Public Class frmMain
                     If frmIns3pty.novendors = True Then
                         MsgBox("No Insurance vendors found. Add Insurance Vendor" & vbCrLf & _
                             "In Tools,Vendors,Insurance and Try again")
+                        Me.Show()
                         Exit Sub
                     Else
                         ShowIns3ptyDialog()
