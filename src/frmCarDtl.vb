@@ -236,7 +236,7 @@ Partial Public Class frmCarDtl
             Else
                 bkg.fop = "CC" + cboCardType.Text + bkg.mask_cc(txtCCNum.Text)
                 ' bkg.fop gets the card number passed through bkg.mask_cc, while vpc keeps it as
-                ' typed; vpc is what goes into the RIU and *FP remarks.
+                ' typed; vpc goes into the *FP remark as it is, and into the RIU line masked.
                 vpc = cboCardType.Text + txtCCNum.Text + " *XP" + txtCCExp.Text
 
                 ' Only "CC Merchant" adds *CP4; "CC Direct to Vendor" and any other typed method
@@ -323,7 +323,7 @@ Partial Public Class frmCarDtl
             carRiaCmd = "RIA" & Format(bkg.invtotal, "F") & "-C" & "Prepaid Car with " & carcompany & " Total;"
             carRiaCmd = carRiaCmd & "RIA -" & Format(bkg.invtotal, "F") & "-C" & "Car Paid by " & bkg.fop
             carRiaCmd = carRiaCmd & " on " & Format(bkg.rcvdate, "MMMM d yyyy")
-            carRiaCmd = carRiaCmd & ";RIU " & vpc
+            carRiaCmd = carRiaCmd & ";RIU " & If(gbxCC.Visible, vpc.Replace(txtCCNum.Text, bkg.mask_cc(txtCCNum.Text)), vpc)
             oResp = oSess.Send(carRiaCmd, True)
 
             ' SubmitTo follows msNum directly in the first MS remark: "S" when prepaid, "C"

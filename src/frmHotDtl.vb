@@ -294,7 +294,8 @@ Public Class frmHotDtl
             ElseIf cboPayMethod.Text = "CC Merchant" Then
                 phdata = " *FP" + cboCardType.Text + txtCCNum.Text + " *XP" + txtCCExp.Text + " *CP4"
                 ' The stored form of payment uses the card number passed through bkg.mask_cc. The
-                ' full number goes only into phdata, which is sent to the host.
+                ' full number goes into phdata, which the *FP remark carries as it is and the RIU
+                ' line masked.
                 bkg.fop = cboCardType.Text + bkg.mask_cc(txtCCNum.Text) + "/" + bkg.fpxp
             ElseIf cboPayMethod.Text = "CC Direct to Vendor" Then
                 phdata = " *FP" + cboCardType.Text + txtCCNum.Text + " *XP" + txtCCExp.Text
@@ -488,7 +489,7 @@ Public Class frmHotDtl
                     htlRiaCmd = htlRiaCmd + " on " + Format(bkg.rcvdate, "MMMM d yyyy")
                 End If
             End If
-            htlRiaCmd = htlRiaCmd + ";RIU " + phdata
+            htlRiaCmd = htlRiaCmd + ";RIU " + If(gbxCC.Visible, phdata.Replace(txtCCNum.Text, bkg.mask_cc(txtCCNum.Text)), phdata)
             'send ria command
             send_RIACmds()
             ' runinv is public and is set True only when the agent asks for an invoice after a

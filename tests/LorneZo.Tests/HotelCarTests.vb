@@ -215,6 +215,17 @@ Public Class HotelCarTests
                           "> RM*MS9S *VCBZMIA123 *TF300.00 *CM$30.00 *TT2 *NR1 *CFT300 *NP2 *SD" & D(CkIn) & " *ED" & D(CkIn.AddDays(3)) & ";RM*MS9 *FP CHECK",
                           "> RIA 300.00-HPrepaid BAYFRONT GRAND HOTEL Total;RIA -300.00-HHotel Paid by Check on " & Format(Now, "MMMM d yyyy") & ";RIU  *FP CHECK"},
                          Entries(host).Skip(1))
+            ' Paid by card, the invoice line shows the card masked.
+            BookHotel("BZMIA123", "T301", Sub(f)
+                                              f.rdoPpd.Checked = True
+                                              f.txtAmt.Text = "300.00"
+                                              f.txtPpdAmt.Text = "300.00"
+                                              f.cboPayMethod.SelectedItem = "CC Merchant"
+                                              f.cboCardType.Text = "VI"
+                                              f.txtCCNum.Text = "4111111111111111"
+                                              f.txtCCExp.Text = "0829"
+                                          End Sub)
+            Assert.EndsWith(";RIU  *FPVI4111XXXXXXXX1111 *XP0829 *CP4", Entries(host).Last())
         End Using
     End Sub
 
@@ -258,6 +269,7 @@ Public Class HotelCarTests
             Assert.Matches("^> CU1A.*ICAR/HERTZ", e(1))
             Assert.Equal(5, e.Length)
             Assert.StartsWith("> RIA110.00-CPrepaid Car with HERTZ CORP Total;RIA -110.00-CCar Paid by CCVI4111XXXXXXXX1111 on ", e(3))
+            Assert.EndsWith(";RIU VI4111XXXXXXXX1111 *XP0829 *CP4", e(3))
             Assert.Matches("^> RM\*MS(\d+)S \*VCZE \*TF110.00 \*CM\$0 .*;RM\*MS\1\1C \*VCZE \*TF0.00 \*CM\$11.00 ", e(4))
         End Using
     End Sub
