@@ -831,9 +831,9 @@ Public Class frmSettings
         End If
     End Sub
     ''' <summary>
-    ''' Non-numeric text is cleared. Numeric text is shown in fixed-point once it is not being
-    ''' typed in (on load and on OK). For example, 12.5 becomes 12.50 where the culture uses two
-    ''' decimals.
+    ''' Non-numeric text is cleared. Numeric text set while the box has no focus, as on load, is
+    ''' shown in fixed-point; typed text stays as typed. For example, 12.5 becomes 12.50 where the
+    ''' culture uses two decimals.
     ''' </summary>
     Private Sub txtSfAmt_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSfAmt.TextChanged
         setDirty = True
