@@ -196,7 +196,7 @@ Partial Public Class frmCarDtl
                 txtCCNum.Focus()
                 Exit Sub
             End If
-            If txtCCExp.TextLength <> 4 Then
+            If txtCCExp.TextLength <> 4 Or Not System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z") Then
                 lblErr.Text = "Invalid Expiration Date"
                 txtCCExp.Focus()
                 Exit Sub

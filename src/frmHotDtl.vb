@@ -178,7 +178,7 @@ Public Class frmHotDtl
                 txtCCNum.Focus()
                 Exit Sub
             End If
-            If txtCCExp.TextLength <> 4 Then
+            If txtCCExp.TextLength <> 4 Or Not System.Text.RegularExpressions.Regex.IsMatch(txtCCExp.Text, "^[0-9]+\z") Then
                 lblErr.Text = "Invalid Expiration Date"
                 txtCCExp.Focus()
                 Exit Sub
@@ -199,7 +199,7 @@ Public Class frmHotDtl
             End If
         End If
         If rdoPpd.Checked Then
-            If txtPpdAmt.TextLength = 0 Then
+            If Not IsNumeric(txtPpdAmt.Text) Then
                 lblErr.Text = "Prepaid Amount is required"
                 txtPpdAmt.Focus()
                 Exit Sub
@@ -210,7 +210,7 @@ Public Class frmHotDtl
                 Exit Sub
             End If
         End If
-        If txtAmt.TextLength = 0 Then
+        If Not IsNumeric(txtAmt.Text) Then
             lblErr.Text = "Amount is required"
             If rdoSplitRate.Checked Then
                 btnSplits.Focus()
@@ -229,7 +229,7 @@ Public Class frmHotDtl
             cboCtype.Focus()
             Exit Sub
         End If
-        If txtComm.TextLength = 0 Then
+        If Not IsNumeric(txtComm.Text) Then
             lblErr.Text = "Commission is required"
             txtComm.Focus()
             Exit Sub
@@ -682,7 +682,7 @@ Public Class frmHotDtl
             cboNts.Focus()
         Else
             dtpCkOut.Value = DateAdd(DateInterval.Day, CDbl(cboNts.Text), dtpCkIn.Value)
-            If txtAmt.TextLength > 0 Then
+            If IsNumeric(txtAmt.Text) And rdoNightly.Checked Then
                 lblBkgTtl.Text = Format(CDbl(cboNts.Text) * CDbl(txtAmt.Text), "F")
             End If
             If txtPpdAmt.Visible Then txtPpdAmt.Text = lblBkgTtl.Text
@@ -690,9 +690,9 @@ Public Class frmHotDtl
     End Sub
 
     ''' <summary>
-    ''' Text that is not numeric is cleared. A valid number moves check-out and recomputes the
-    ''' total, e.g. 3 × 120.00 = 360.00. It also copies that total into the prepaid amount while
-    ''' that field is shown.
+    ''' Text that is not numeric is cleared. A valid number moves check-out and, for a nightly rate,
+    ''' recomputes the total, e.g. 3 × 120.00 = 360.00. It also copies that total into the prepaid
+    ''' amount while that field is shown.
     ''' </summary>
     Private Sub cboNts_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboNts.TextChanged
         If cboNts.Text.Length = 0 Then
@@ -705,7 +705,7 @@ Public Class frmHotDtl
             cboNts.Focus()
         Else
             dtpCkOut.Value = DateAdd(DateInterval.Day, CDbl(cboNts.Text), dtpCkIn.Value)
-            If txtAmt.TextLength > 0 Then
+            If IsNumeric(txtAmt.Text) And rdoNightly.Checked Then
                 lblBkgTtl.Text = Format(CDbl(cboNts.Text) * CDbl(txtAmt.Text), "F")
             End If
             If txtPpdAmt.Visible Then txtPpdAmt.Text = lblBkgTtl.Text
@@ -714,16 +714,17 @@ Public Class frmHotDtl
 
     ''' <summary>
     ''' The amount is normalised to two decimals on leaving the field, e.g. "99.5" becomes "99.50".
+    ''' Text that is not a number is left for Next to refuse.
     ''' </summary>
     Private Sub txtAmt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmt.Leave
-        If txtAmt.TextLength > 0 Then
+        If IsNumeric(txtAmt.Text) Then
             txtAmt.Text = Format(CDbl(txtAmt.Text), "F")
         End If
     End Sub
 
     ''' <summary>
     ''' In split-rate mode the amount is the split total, so it is copied to the booking total
-    ''' without multiplying by nights.
+    ''' without multiplying by nights. A nightly total waits for numbers in both boxes.
     ''' </summary>
     Private Sub txtAmt_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmt.TextChanged
         If Not rdoSplitRate.Checked Then
@@ -731,7 +732,7 @@ Public Class frmHotDtl
                 txtAmt.BackColor = Drawing.Color.LightYellow
             Else
                 txtAmt.BackColor = Drawing.Color.White
-                If rdoNightly.Checked Then
+                If rdoNightly.Checked And IsNumeric(cboNts.Text) And IsNumeric(txtAmt.Text) Then
                     lblBkgTtl.Text = Format(CDbl(cboNts.Text) * CDbl(txtAmt.Text), "F")
                 Else
                     If rdoTotal.Checked Then
@@ -966,6 +967,8 @@ Public Class frmHotDtl
         If rdoSplitRate.Checked Then
             btnSplits.Visible = True
             txtAmt.Enabled = False
+            ' A split-rate amount comes only from the splits dialog, so one typed before is cleared.
+            txtAmt.Text = ""
         Else
             btnSplits.Visible = False
             txtAmt.Enabled = True

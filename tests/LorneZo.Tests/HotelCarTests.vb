@@ -51,7 +51,9 @@ Public Class HotelCarTests
                                               f.txtCCNum.Text = "4111111111111111"
                                               f.txtCCExp.Text = "0829"
                                               f.cboXlBy.SelectedItem = "6 pm day of arrival"
-                                              If seen.Count = 6 Then f.txtAmt.Text = "189.00" ' the rate was left empty
+                                              If seen.Count = 5 Then f.txtCCExp.Text = "08A9" : f.txtAmt.Text = "189.0O"
+                                              If seen.Count = 7 Then f.txtAmt.Text = "189.00" : f.rdoSplitRate.Checked = True ' split rate, its dialog not opened
+                                              If seen.Count = 8 Then f.rdoNightly.Checked = True : f.txtAmt.Text = "189.00"
                                               f.btnNext.PerformClick()
                                           End Sub) _
                 .On(Of LorneZo.frmSending)(Sub(f) f.btnOk.PerformClick())
@@ -60,7 +62,7 @@ Public Class HotelCarTests
             End Using
             Assert.Equal(3, lists)
             Assert.StartsWith("PROPERTY   BZ MIA123   BAYFRONT GRAND HOTEL", seen(0))
-            Assert.Equal({"", "Amount is required"}, seen.Skip(4))
+            Assert.Equal({"", "Invalid Expiration Date", "Amount is required", "Amount is required"}, seen.Skip(4))
             Dim n As String = Nothing
             Assert.Equal("11AHS BZMIA123" & D(CkIn, "ddMMM") & "-2/CF-BZ55501/RQ-USD189.00/RO-KING/P1", Segment(host, "BZ55501", n).Substring(3))
             Dim pnr = host.Pnr()
@@ -78,6 +80,7 @@ Public Class HotelCarTests
     Public Sub Hotel_not_in_Amadeus_prepaid_in_cash_with_its_invoice(goBack As Boolean)
         Using host As New TestHost()
             Dim main = host.StartMain()
+            Dim errs As New List(Of String)
             Using drv = New ModalDriver(30) _
                 .On(Of LorneZo.frmHotel)(Sub(f)
                                              f.txtCityCode.Text = "MIA"
@@ -85,6 +88,7 @@ Public Class HotelCarTests
                                              f.btnNext.PerformClick()
                                          End Sub) _
                 .On(Of LorneZo.frmHotDtl)(Sub(f)
+                                              errs.Add(f.lblErr.Text)
                                               f.dtpCkIn.Value = CkIn
                                               f.txtHotelName.Text = "CASA LUNA INN"
                                               f.txtHtlAddr.Text = "100 OCEAN DR"
@@ -96,6 +100,8 @@ Public Class HotelCarTests
                                               f.txtAmt.Text = "150.00"
                                               f.rdoPpd.Checked = True
                                               f.cboPayMethod.SelectedItem = "Cash"
+                                              f.txtPpdAmt.Text = If(errs.Count = 1, "300.0O", "300.00")
+                                              f.txtComm.Text = If(errs.Count = 2, "1O", "10")
                                               f.btnNext.PerformClick()
                                           End Sub) _
                 .OnMessageBox(DialogResult.Yes, "print an invoice") _
@@ -104,6 +110,7 @@ Public Class HotelCarTests
                 main.btnHotel.PerformClick()
                 drv.AssertClean()
             End Using
+            Assert.Equal({"Prepaid Amount is required", "Commission is required"}, errs.Skip(1))
             If goBack Then ' Previous on the invoice step: back at the main window, the PNR not ended
                 Assert.True(main.Visible)
                 Assert.DoesNotContain("CL7788", host.Pnr())
@@ -203,11 +210,11 @@ Public Class HotelCarTests
     Public Sub Hotel_total_rate_is_spread_over_the_nights_and_a_deducted_commission_stays_on_the_sale()
         Using host As New TestHost()
             BookHotel("BZMIA123", "T300", Sub(f)
-                                              f.cboNts.Text = "3"
                                               f.rdoTotal.Checked = True
                                               f.rdoPpd.Checked = True
                                               f.rdoDeduct.Checked = True
                                               f.txtAmt.Text = "300.00"
+                                              f.cboNts.Text = "3"
                                               f.txtPpdAmt.Text = "300.00"
                                               f.cboPayMethod.SelectedItem = "Check"
                                           End Sub)
@@ -256,14 +263,14 @@ Public Class HotelCarTests
                         x.cboPayMethod.SelectedItem = "CC Merchant"
                         x.cboCardType.Text = "VI"
                         x.txtCCNum.Text = "4111111111111111"
-                        x.txtCCExp.Text = "0829"
+                        x.txtCCExp.Text = If(errs.Count = 2, "08A9", "0829")
                         x.rdoTotal.Checked = True : x.txtAmt.Text = "110.00" : x.cboDays.Text = "3" : x.cboDays.Text = "2"
                         x.btnOk.PerformClick()
                     End Sub)
                 f.ShowDialog()
                 drv.AssertClean()
             End Using
-            Assert.Equal({"", "Invalid Car Type"}, errs)
+            Assert.Equal({"", "Invalid Car Type", "Invalid Expiration Date"}, errs)
             Dim e = Entries(host)
             Assert.Matches("^> CU1A.*XXXX/HERTZ", e(0))
             Assert.Matches("^> CU1A.*ICAR/HERTZ", e(1))
