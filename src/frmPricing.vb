@@ -85,7 +85,7 @@ Public Class frmPricing
 
         If txtAirFare.Visible = True Then
             bkg.ttlairfare = txtAirFare.Text
-            bkg.ttlairtax = txtAirTaxes.Text
+            If txtAirTaxes.Text <> "" Then bkg.ttlairtax = txtAirTaxes.Text Else bkg.ttlairtax = 0
         End If
 
         ' The bkg fields above are already written at this point. A zero fare stops here without
@@ -120,9 +120,10 @@ Public Class frmPricing
             End If
         Else
             ' UpdateTotals refills txtCalcTotal from the breakdown rows. Refresh repaints the form
-            ' so the new totals show before the check below.
+            ' so the new totals show before the check below. A gap it reports stops here.
             UpdateTotals()
             Refresh()
+            If lblErr.Text <> "" Then Exit Sub
             If rdoBkdwn.Checked = True Then
                 ' This compares text, not numbers. It works because txtFare and txtCalcTotal are
                 ' both formatted with "F", so 500 entered shows as "500.00" on both sides.

@@ -160,7 +160,7 @@ Public Class CruiseTourTests
     Public Sub Tour_deposit_with_insurance_for_two_then_the_final_payment_reach_the_PNR()
         Using host As New TestHost()
             Dim main = host.StartMain()
-            Dim err = "", dateErr = "", cityErr = ""
+            Dim err = "", dateErr = "", cityErr = "", calcErr = ""
             TestHost.Run(main.btnTour, Chain(New ModalDriver(40) _
                 .On(Of LorneZo.frmTour)(Sub(f)
                                             FillTour(f)
@@ -183,10 +183,18 @@ Public Class CruiseTourTests
                                            End Sub) _
                 .On(Of LorneZo.frmPricing)(Sub(f)
                                                f.txtFare.Text = "1800.00"
+                                               f.rdoBkdwn.Checked = True
+                                               f.txtNumAdts.Text = "2" : f.txtPPAdt.Text = "900.00"
+                                               f.btnCalc.PerformClick()
+                                               f.txtPPAdt.Text = "" ' the price taken out again
+                                               f.btnOk.PerformClick()
+                                               calcErr = f.lblErr.Text & " " & f.DialogResult.ToString()
+                                               f.txtPPAdt.Text = "900.00"
                                                f.btnOk.PerformClick()
                                            End Sub) _
                 .On(Of LorneZo.frmPayment)(Sub(f) Deposit(f, "400.00", "1400.00"))))
             Assert.Equal("Confirmation/Policy Number required", err)
+            Assert.Equal("Missing value None", calcErr)
             TestHost.Run(main.btnTour, Chain(New ModalDriver(40).On(Of LorneZo.frmInvType)(Sub(f) f.btnFinal.PerformClick()) _
                 .On(Of LorneZo.frmTurAccting)(Sub(f)
                                                   f.cboWhichTur.SelectedItem = "3rd"
@@ -201,7 +209,8 @@ Public Class CruiseTourTests
             Assert.Equal("Invalid Segment City None", cityErr)
             InOrder(host, "RU1A HK2CUN10Apr*TOUR/7 night tour with GLOBEWAY VACATIONS at Playa Grande departing on April 10 2027",
                     "RU1A HK2CUN" & Format(Today, "ddMMM") & "/Travel Insurance from GUARDWAY TRIP PROTECTION at a cost of 179.00 Policy number P77",
-                    "RII Confirmation number is GW778", "RII Tour includes 2 meals per day", "RIA 1800.00-MTour Total",
+                    "RII Confirmation number is GW778", "RII Tour includes 2 meals per day",
+                    "RII 2 Adults at 900.00 per person for a Total of 1800.00", "RIA 1800.00-MTour Total",
                     "RIA 179.00-M GUARDWAY TRIP PROTECTION insurance", "RIA -179.00-M Paid by Check", "RIU CHECK",
                     "RM *MS81S *RMTour *VCGWV *TT6 *TF400.00 *CM$0.00 *ITCUN *SD10Apr27 *ED17Apr27 *CFGW778",
                     "RM *MS81*FA1400.00 *FC200.00 *FD05Jan27", "RIA -400.00-MDeposit Paid by CHECK",
@@ -349,8 +358,10 @@ Public Class CruiseTourTests
                                               Tick(f.btnOk, f.rboBtnPer)
                                           End Sub) _
                 .On(Of LorneZo.frmPricing)(Sub(f)
-                                               f.txtFare.Text = "2000.00"
                                                f.txtAirFare.Text = "600.00"
+                                               f.txtFare.Text = "0.00" : f.txtAirTaxes.Text = "" ' no air taxes yet: a zero fare keeps the form open
+                                               f.btnOk.PerformClick()
+                                               f.txtFare.Text = "2000.00"
                                                f.txtAirTaxes.Text = "80.00"
                                                f.btnOk.PerformClick()
                                            End Sub) _
