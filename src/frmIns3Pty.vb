@@ -82,8 +82,9 @@ Public Class frmIns3Pty
             txtTtlPrice.Focus()
             Exit Sub
         End If
-        ' The text is compared numerically, so "0.00" is also rejected.
-        If txtTtlPrice.Text = 0 Then
+        ' Text that is not a number is rejected. A number is compared as such, so "0.00" is rejected
+        ' too.
+        If Not IsNumeric(txtTtlPrice.Text) OrElse txtTtlPrice.Text = 0 Then
             lblErr.Text = "Amount is required and must be a positive number"
             txtTtlPrice.Focus()
             Exit Sub
@@ -93,7 +94,7 @@ Public Class frmIns3Pty
             cboDlrPcnt.Focus()
             Exit Sub
         End If
-        If txtComm.TextLength = 0 Then
+        If txtComm.TextLength = 0 OrElse Not IsNumeric(txtComm.Text) Then
             lblErr.Text = "Commission is required"
             txtComm.Focus()
             Exit Sub

@@ -41,13 +41,20 @@ Public Class InsureMiscTests
             TestHost.Run(main.btnInsure, New ModalDriver(30) _
                 .On(Of LorneZo.frmIns3Pty)(Sub(f)
                                                FillInsurance(f)
+                                               f.txtTtlPrice.Text = "179.0O" : f.txtComm.Text = "10%"
                                                f.btnOk.PerformClick()
                                                err = f.lblErr.Text
+                                               f.txtTtlPrice.Text = "179.00"
+                                               f.btnOk.PerformClick()
+                                               err &= "|" & f.lblErr.Text
+                                               f.txtComm.Text = "10"
+                                               f.btnOk.PerformClick()
+                                               err &= "|" & f.lblErr.Text
                                                f.cboInsureFor.Text = "Air"
                                                f.btnOk.PerformClick()
                                            End Sub) _
                 .On(Of LorneZo.frmSending)(Sub(f) f.btnOk.PerformClick()))
-            Assert.Equal("Insure For is required", err)
+            Assert.Equal("Amount is required and must be a positive number|Commission is required|Insure For is required", err)
             Dim day = Format(Today, "ddMMM")
             Assert.Equal({"RT", "RU1AHK2MIA" & day & "/Travel Insurance from GUARDWAY TRIP PROTECTION at a cost of 179.00 " &
                           "Policy number P77 Please ask your agent or see brochure for details. Some restrictions apply.",
