@@ -94,7 +94,7 @@ Public Class frmIns3Pty
             cboDlrPcnt.Focus()
             Exit Sub
         End If
-        If txtComm.TextLength = 0 OrElse Not IsNumeric(txtComm.Text) Then
+        If Not IsNumeric(txtComm.Text) Then
             lblErr.Text = "Commission is required"
             txtComm.Focus()
             Exit Sub
